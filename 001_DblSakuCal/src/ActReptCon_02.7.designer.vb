@@ -1,0 +1,4 @@
+Partial Public Class ActReptCon_02
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+End Class

@@ -1,0 +1,49 @@
+Partial Class FrmConInput
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblTani_T As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents gpbCalc As System.Windows.Forms.GroupBox
+    Friend WithEvents btnEnd As System.Windows.Forms.Button
+    Friend WithEvents btnNext As System.Windows.Forms.Button
+    Friend WithEvents btnMenu As System.Windows.Forms.Button
+    Friend WithEvents ChkAnka As System.Windows.Forms.CheckBox
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents cmbTsuchiKind As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbWire As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbDoshitusu As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents txtγc As DblSakuCal.TextBox_Cust
+    Friend WithEvents txtθ As DblSakuCal.TextBox_Cust
+    Friend WithEvents txtqf As DblSakuCal.TextBox_Cust
+    Friend WithEvents txtq As DblSakuCal.TextBox_Cust
+    Friend WithEvents txtα As DblSakuCal.TextBox_Cust
+    Friend WithEvents txtT As DblSakuCal.TextBox_Cust
+    Friend WithEvents txtB1 As DblSakuCal.TextBox_Cust
+    Friend WithEvents txtHw As DblSakuCal.TextBox_Cust
+    Friend WithEvents txth2 As DblSakuCal.TextBox_Cust
+    Friend WithEvents txth1 As DblSakuCal.TextBox_Cust
+    Friend WithEvents txtSunT As DblSakuCal.TextBox_Cust
+    Friend WithEvents txtB2 As DblSakuCal.TextBox_Cust
+    Friend WithEvents txtμ As DblSakuCal.TextBox_Cust
+    Friend WithEvents txtγe As DblSakuCal.TextBox_Cust
+    Friend WithEvents txtσsa As DblSakuCal.TextBox_Cust
+    Friend WithEvents txtσta As DblSakuCal.TextBox_Cust
+    Friend WithEvents txtτ As DblSakuCal.TextBox_Cust
+    Friend WithEvents txtAnkaHonsu As DblSakuCal.TextBox_Cust
+    Friend WithEvents txtd As DblSakuCal.TextBox_Cust
+    Friend WithEvents txtFd As DblSakuCal.TextBox_Cust
+    Friend WithEvents txtF As DblSakuCal.TextBox_Cust
+    Friend WithEvents txtWireHonsu As DblSakuCal.TextBox_Cust
+    Friend WithEvents tsmKisokaju As System.Windows.Forms.ToolStripMenuItem
+End Class

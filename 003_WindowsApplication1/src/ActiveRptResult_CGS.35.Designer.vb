@@ -1,0 +1,86 @@
+Partial Public Class ActiveRptResult_CGS
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+#Region " ActiveReport Designer generated code "
+
+    Friend WithEvents Label57 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label58 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label60 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label61 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label62 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label63 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label64 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label65 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label66 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label67 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label68 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label69 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label70 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label71 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label72 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label73 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label74 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label82 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label83 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label84 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label85 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label86 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label87 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label88 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label90 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label89 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label91 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label92 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label93 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label94 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label95 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label96 As DataDynamics.ActiveReports.Label
+    Friend WithEvents PageBreak1 As DataDynamics.ActiveReports.PageBreak
+    Friend WithEvents Label15 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label22 As DataDynamics.ActiveReports.Label
+    Friend WithEvents H_L1 As DataDynamics.ActiveReports.Label
+    Friend WithEvents H_Sijiten As DataDynamics.ActiveReports.Label
+    Friend WithEvents H_L0 As DataDynamics.ActiveReports.Label
+    Friend WithEvents H_h1 As DataDynamics.ActiveReports.Label
+    Friend WithEvents H_h2 As DataDynamics.ActiveReports.Label
+    Friend WithEvents H_KeikanNo As DataDynamics.ActiveReports.Label
+    Friend WithEvents MaxKeikan As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label97 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label98 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label99 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label100 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label101 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label102 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label103 As DataDynamics.ActiveReports.Label
+    Friend WithEvents PageBreak2 As DataDynamics.ActiveReports.PageBreak
+    Friend WithEvents Kentou3 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label105 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label104 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label106 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label107 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label108 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label109 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label110 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label111 As DataDynamics.ActiveReports.Label
+    Friend WithEvents a_i_ℓ As DataDynamics.ActiveReports.Label
+    Friend WithEvents a_i_β1 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label112 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label113 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label114 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label115 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label116 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label117 As DataDynamics.ActiveReports.Label
+    Friend WithEvents a_ii_W01 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label118 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label119 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label120 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label121 As DataDynamics.ActiveReports.Label
+    Friend WithEvents a_i_β2 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label122 As DataDynamics.ActiveReports.Label
+    Friend WithEvents a_i_β3 As DataDynamics.ActiveReports.Label
+    Friend WithEvents a_i_L As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label126 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label127 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label128 As DataDynamics.ActiveReports.Label
+#End Region
+End Class

@@ -1,0 +1,3 @@
+Partial Public Class ActiveRptResult_SI
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class ActiveRptResult_SI
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+End Class

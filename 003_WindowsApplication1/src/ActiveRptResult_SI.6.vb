@@ -1,0 +1,9 @@
+Option Strict Off
+Option Explicit On
+Partial Public Class ActiveRptResult_SI
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+#Region "Windows フォーム デザイナで生成されたコード"
+
+#End Region
+
+End Class

@@ -1,0 +1,47 @@
+Imports PLCMessage
+
+Module modComG
+    Private m_mainForm As Form
+    ''' <summary>
+    ''' Rounds half away from zero despite its name. With DecPoint 2, 1.235 gives Floor(124.0)/100 =
+    ''' 1.24 and -1.235 gives -1.24. Zero takes the Else branch: Ceiling(-0.5) is 0.
+    ''' </summary>
+    Public Function ToRoundDown(ByVal value As Decimal, ByVal DecPoint As Integer) As Double
+        Dim result As Decimal
+        result = 0D
+
+        Dim evaluate As Decimal
+        evaluate = Convert.ToDecimal(Math.Pow(10, Convert.ToDouble(DecPoint)))
+
+        If value > 0D Then
+            result = Math.Floor(value * evaluate + 0.5D) / evaluate
+        Else
+            result = Math.Ceiling(value * evaluate - 0.5D) / evaluate
+        End If
+
+        Return Convert.ToDouble(result)
+    End Function
+
+    ''アプリケーションを終了処理終了
+    Public Sub GComAppEnd()
+        ' GComMainSet must have been called first.
+        m_mainForm.Close()
+    End Sub
+
+    ''メインフォーム設定
+    Public Sub GComMainSet(ByVal mainFrm As Form)
+        m_mainForm = mainFrm
+    End Sub
+
+    ''メインフォーム表示
+    Public Function GComMainShow() As DialogResult
+        ' The result is returned so the caller closes itself only on Yes.
+        Dim res As DialogResult = S017EndlessT.MSG_MainMenuRe()
+
+        If res = DialogResult.Yes Then
+            m_mainForm.Show()
+        End If
+
+        Return res
+    End Function
+End Module

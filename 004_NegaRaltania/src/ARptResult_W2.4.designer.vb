@@ -1,0 +1,80 @@
+Imports DataDynamics.ActiveReports 
+Imports DataDynamics.ActiveReports.Document 
+
+Partial Public Class ARptResult_W2
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+    Friend WithEvents Line1 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line2 As DataDynamics.ActiveReports.Line
+    Friend WithEvents txtTitle1 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTitle2 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtChusyaku As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox1 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox2 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox3 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox4 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox5 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox7 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox8 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox9 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox13 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox16 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox19 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox20 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents picFront As DataDynamics.ActiveReports.Picture
+    Friend WithEvents picSide As DataDynamics.ActiveReports.Picture
+    Friend WithEvents PageBreak1 As DataDynamics.ActiveReports.PageBreak
+    Friend WithEvents TextBox23 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox24 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtPsShikiMain As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtPs As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox27 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox28 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtNegaHikiageTairyokuResult As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox34 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox35 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox36 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox39 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox40 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox42 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDeltamTeigiBunbo As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtHasseiMageOuryokudo As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtRaltaniaMageOuryokudoResult As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox57 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox58 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox61 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox62 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtKyoyouSendanOuryokudo As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox69 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox74 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox75 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtHasseiSendanOuryokudo As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtRaltaniaSendanOuryokudoResult As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents PageBreak2 As DataDynamics.ActiveReports.PageBreak
+    Friend WithEvents txtPageNo As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox79 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox80 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtKyoyouShiatsuOuryokudo As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox82 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtWireMakitsukeKinKentouResult As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox89 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox90 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox91 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox92 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtShiyouWireRope As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDaitsukeWireHitsuyouAnzenritsu_2 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDaitsukeWireKentouResult As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox104 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox105 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox106 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDaitsukeSouteiKajyuu As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDaitsukeSetsudanKajyuu_2 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDaitsukeWireHonsuu As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents Shape1 As DataDynamics.ActiveReports.Shape
+    Friend WithEvents Shape2 As DataDynamics.ActiveReports.Shape
+    Friend WithEvents TextBox113 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox114 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox115 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox116 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox117 As DataDynamics.ActiveReports.TextBox
+End Class
