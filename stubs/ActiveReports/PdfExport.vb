@@ -76,17 +76,16 @@ Namespace Global.DataDynamics.ActiveReports.Export.Pdf
                         If it.BackColor.A > 0 Then sb.Append(rgb(it.BackColor) & " rg " & rect & "f" & vbLf)
                         sb.Append("0.75 w " & rgb(it.Color) & " RG " & rect & "S" & vbLf)
                     Case PageItem.Kinds.Text
-                        Dim lines As String() = it.Text.Replace(vbCrLf, vbLf).Split(CChar(vbLf), CChar(vbCr))
                         Dim size As Single = it.FontSize / 72
+                        Dim lines As List(Of String) = Wrap(it.Text, it.W, size)
                         Dim y As Single = it.Y + size * 0.88!
                         If it.VAlign <> StringAlignment.Near Then
-                            y += (it.H - size * lines.Length) / If(it.VAlign = StringAlignment.Center, 2, 1)
+                            y += (it.H - size * lines.Count) / If(it.VAlign = StringAlignment.Center, 2, 1)
                         End If
                         For Each line As String In lines
                             Dim x As Single = it.X
                             If it.Align <> StringAlignment.Near Then
-                                Dim width As Single = line.Sum(Function(c) If(AscW(c) < &H100 OrElse (AscW(c) >= &HFF61 AndAlso AscW(c) <= &HFF9F), 0.5!, 1.0!)) * size
-                                x += (it.W - width) / If(it.Align = StringAlignment.Center, 2, 1)
+                                x += (it.W - TextWidth(line, size)) / If(it.Align = StringAlignment.Center, 2, 1)
                             End If
                             sb.Append("BT /F1 " & n(it.FontSize) & " Tf " & rgb(it.Color) & " rg " & px(x) & " " & py(y) & " Td <" &
                                       String.Concat(line.Select(Function(c) AscW(c).ToString("X4"))) & "> Tj ET" & vbLf)
@@ -95,6 +94,34 @@ Namespace Global.DataDynamics.ActiveReports.Export.Pdf
                 End Select
             Next
             Return sb.ToString()
+        End Function
+
+        ''' <summary>
+        ''' 幅（インチ）。半角は文字の大きさの半分、全角は文字の大きさ。
+        ''' </summary>
+        Private Shared Function TextWidth(ByVal text As String, ByVal size As Single) As Single
+            Return text.Sum(Function(c) If(AscW(c) < &H100 OrElse (AscW(c) >= &HFF61 AndAlso AscW(c) <= &HFF9F), 0.5!, 1.0!)) * size
+        End Function
+
+        ''' <summary>
+        ''' 改行と枠の幅で行に分ける（折り返した行の頭の空白は落とす）
+        ''' </summary>
+        Private Shared Function Wrap(ByVal text As String, ByVal width As Single, ByVal size As Single) As List(Of String)
+            Dim lines As New List(Of String)
+            For Each part As String In text.Replace(vbCrLf, vbLf).Split(CChar(vbLf), CChar(vbCr))
+                Dim line As String = ""
+                Dim wrapped As Boolean = False
+                For Each c As Char In part
+                    If line <> "" AndAlso TextWidth(line & c, size) > width + 0.01! Then
+                        lines.Add(line.TrimEnd())
+                        line = ""
+                        wrapped = True
+                    End If
+                    If Not (wrapped AndAlso line = "" AndAlso c = " "c) Then line &= c
+                Next
+                lines.Add(line.TrimEnd())
+            Next
+            Return lines
         End Function
 
     End Class

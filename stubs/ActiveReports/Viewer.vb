@@ -43,6 +43,13 @@ Namespace Global.DataDynamics.ActiveReports.Viewer
             End Set
         End Property
 
+        ''' <summary>
+        ''' スクロールで見えているページを現在のページにする（スクロールはしない）
+        ''' </summary>
+        Friend Sub SetCurrentPage(ByVal value As Integer)
+            m_currentPage = value
+        End Sub
+
         Public Property ViewType As ViewType
             Get
                 Return m_viewType
@@ -202,6 +209,17 @@ Namespace Global.DataDynamics.ActiveReports.Viewer
             Next
         End Sub
 
+        Private Sub m_canvas_Scroll(ByVal sender As Object, ByVal e As ScrollEventArgs) Handles m_canvas.Scroll
+            Dim top As Single = -m_canvas.AutoScrollPosition.Y
+            For Each kv As KeyValuePair(Of Integer, RectangleF) In m_places
+                If kv.Value.Bottom > top + Gap Then
+                    ReportViewer.SetCurrentPage(kv.Key)
+                    ShowPageNumber()
+                    Return
+                End If
+            Next
+        End Sub
+
         Private Sub m_canvas_Resize(ByVal sender As Object, ByVal e As EventArgs) Handles m_canvas.Resize
             If ReportViewer.ViewType = ViewType.MultiplePage Then LayoutPages()
         End Sub
@@ -282,6 +300,11 @@ Namespace Global.DataDynamics.ActiveReports.Viewer
             Protected Overrides Sub OnScroll(ByVal se As ScrollEventArgs)
                 MyBase.OnScroll(se)
                 Invalidate()
+            End Sub
+
+            Protected Overrides Sub OnMouseWheel(ByVal e As MouseEventArgs)
+                MyBase.OnMouseWheel(e)
+                OnScroll(New ScrollEventArgs(ScrollEventType.ThumbPosition, -AutoScrollPosition.Y))
             End Sub
 
         End Class
