@@ -1,6 +1,7 @@
 ' Stand-in for System.Data.OleDb (see OleDbConnection.vb): a command handed on to SQLite through
-' Mono.Data.Sqlite. Parameters are SQLite's own; "?" placeholders bind in the order they are added,
-' as with OleDb.
+' Mono.Data.Sqlite. Parameters are SQLite's own (AddWithValue): "?" placeholders bind in the order
+' the parameters are added, as with OleDb, when their names differ from each other; "@name"
+' placeholders bind by name.
 Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb

@@ -35,7 +35,8 @@ Public MustInherit Class MsgCommon
     ''' <param name="cleared">切り替えでクリアされる入力値</param>
     Protected Shared Function UnitChange(ByVal msg As String, ByVal cleared As String) As DialogResult
         Return Confirm(msg & "に切り替えます。" & Environment.NewLine & _
-                       cleared & "がクリアされますがよろしいですか？", "単位系の切り替え確認")
+                       cleared & "がクリアされます。" & Environment.NewLine & _
+                       "よろしいですか？", "単位系の切り替え確認")
     End Function
 
     ''' <summary>入力の誤りを知らせる</summary>
