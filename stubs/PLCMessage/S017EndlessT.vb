@@ -26,13 +26,13 @@ Public NotInheritable Class S017EndlessT
     ''' <param name="itemName">項目名</param>
     Public Shared Sub MSG_InputNull(ByVal itemName As String)
         Warn("「" & itemName.Trim & "」が未入力です。" & Environment.NewLine & _
-                 "入力項目を確認してください。", "未入力項目")
+             "入力項目を確認してください。", "未入力項目")
     End Sub
 
     ''' <summary>一括印刷: 計算の終わった項目がない</summary>
     Public Shared Sub MSG_ALLPRINT_NOTCALC()
         Warn("計算が終了した項目がありません。" & Environment.NewLine & _
-                 "各検討の計算を行ってから一括印刷してください。", "一括印刷")
+             "各検討の計算を行ってから一括印刷してください。", "一括印刷")
     End Sub
 
     ''' <summary>一括印刷: 印刷する項目が選ばれていない</summary>
