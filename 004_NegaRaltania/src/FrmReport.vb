@@ -44,7 +44,7 @@ Public Class FrmReport
         '============================================================
         'フォーム
         Me.Icon = My.Resources.icon
-        ChangeFormSize(Me, , 1000, 860, 50, 50)
+        ChangeFormSize(Me, False, 1000, 860, 50, 50)
         CenterToScreen()
 
     End Sub

@@ -108,12 +108,9 @@ Public Class FrmResult
             lblHikiageHitsuyouAnzenritsu.Text = "引揚耐力必要安全率 sf = @@".Replace("@@", _dtInput.Rows(0)("引揚耐力の必要安全率sf").ToString)
             lblHikiageHasseiAnzenritsu.Text = "引揚耐力発生安全率    = @@".Replace("@@", _dtResult.Rows(0)("引揚発生安全率").ToString)
 
-            ' The OK test compares the raw value, but the NG test first passes the value through
-            ' MyRound(..., 2, ...). A value that fails the raw test but not the rounded one
-            ' matches neither branch. The function then returns the default False and leaves
-            ' lblOK1 and the result text as they were. The CType to Decimal throws if a cell holds
-            ' DBNull.
-            If System.Decimal.Compare(CType(_dtResult.Rows(0)("引揚発生安全率"), Decimal), CType(_dtInput.Rows(0)("引揚耐力の必要安全率sf"), Decimal)) >= 0 Then
+            ' Both tests pass the value through MyRound(..., 2, ...), so one branch always
+            ' returns. The CType to Decimal throws if a cell holds DBNull.
+            If System.Decimal.Compare(Cls.ClsMy.MyRound(CType(_dtResult.Rows(0)("引揚発生安全率"), Decimal), 2, False, ""), CType(_dtInput.Rows(0)("引揚耐力の必要安全率sf"), Decimal)) >= 0 Then
                 ' OK
                 lblHikiageAnzenritsuResult.Text = "∴ 引揚発生安全率 (= @@1 ) ≧ @@2".Replace("@@1", _dtResult.Rows(0)("引揚発生安全率").ToString).Replace("@@2", _dtInput.Rows(0)("引揚耐力の必要安全率sf").ToString)
                 ' The OK and NG paths both set the text, the colour and the bold font. Each call
@@ -143,7 +140,7 @@ Public Class FrmResult
             lblHikiageHitsuyouAnzenritsu.Text = "引揚耐力必要安全率 sf = @@".Replace("@@", _dtInput.Rows(0)("引揚耐力の必要安全率sf").ToString)
             lblHikiageHasseiAnzenritsu.Text = "引揚耐力発生安全率    = @@".Replace("@@", _dtResult.Rows(1)("引揚発生安全率").ToString)
 
-            If System.Decimal.Compare(CType(_dtResult.Rows(1)("引揚発生安全率"), Decimal), CType(_dtInput.Rows(1)("引揚耐力の必要安全率sf"), Decimal)) >= 0 Then
+            If System.Decimal.Compare(Cls.ClsMy.MyRound(CType(_dtResult.Rows(1)("引揚発生安全率"), Decimal), 2, False, ""), CType(_dtInput.Rows(1)("引揚耐力の必要安全率sf"), Decimal)) >= 0 Then
                 ' OK
                 lblHikiageAnzenritsuResult.Text = "∴ 引揚発生安全率 (= @@1 ) ≧ @@2".Replace("@@1", _dtResult.Rows(1)("引揚発生安全率").ToString).Replace("@@2", _dtInput.Rows(1)("引揚耐力の必要安全率sf").ToString)
                 With lblOK1

@@ -410,14 +410,8 @@ Public Class dlgCalcTaniTrans
 
     Private Sub textBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTaniJyuuryou.TextChanged, txtNTaniJyuuryou.TextChanged, txtKgfTaniJyuuryou.TextChanged, txtJyuuryou.TextChanged
         '入力チェック
-        If Not txtJyuuryou.Text = "" Then
-            CheckInputValue(txtJyuuryou)
-        ElseIf Not txtTaniJyuuryou.Text = "" Then
-            CheckInputValue(txtTaniJyuuryou)
-        ElseIf Not txtNTaniJyuuryou.Text = "" Then
-            CheckInputValue(txtNTaniJyuuryou)
-        ElseIf Not txtKgfTaniJyuuryou.Text = "" Then
-            CheckInputValue(txtKgfTaniJyuuryou)
+        If Not CType(sender, TextBox).Text = "" Then
+            CheckInputValue(CType(sender, TextBox))
         End If
     End Sub
 

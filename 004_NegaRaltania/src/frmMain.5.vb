@@ -414,6 +414,7 @@ Partial Public Class FrmMain
             ' 1からの読込の場合はテンポラリにTrue、2からの読込の場合はテンポラリにFalseが格納されている
             .TaniTrans = .TaniTransTemp
             .AutoSave = tsmAutoSaveSetting.Checked
+            .Save()
         End With
     End Sub
 
