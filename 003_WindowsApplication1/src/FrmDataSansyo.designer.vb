@@ -42,7 +42,7 @@ Partial Class FrmDataSansyo
         Me.rtxtMessage = New System.Windows.Forms.RichTextBox
         Me.btnPre = New System.Windows.Forms.Button
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
-        Me.fileView = New WindowsApplication1.DataGridView_Cust
+        Me.fileView = New DblSakuCal.DataGridView_Cust
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -335,7 +335,7 @@ Partial Class FrmDataSansyo
     Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents fileView As WindowsApplication1.DataGridView_Cust
+    Friend WithEvents fileView As DblSakuCal.DataGridView_Cust
     Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column3 As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -75,7 +75,7 @@ Public Class FrmWireOkosakuKekka
     'Windowsの閉じるイベント、コントロールメニューの閉じるイベント
     '*****************************************************************************
     <System.Diagnostics.DebuggerStepThrough()> _
-    Protected Overrides Sub WndProc(ByRef m As Message)
+    Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         Select Case m.Msg
             ' The system menu Close and the title bar X arrive as SC_CLOSE; they end the whole
             ' application, and Exit Sub skips the base handler.

@@ -60,7 +60,7 @@ Public Class FrmWireRikakuKekkaNotOK
     End Sub
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Protected Overrides Sub WndProc(ByRef m As Message)
+    Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         Select Case m.Msg
             Case WM_SYSCOMMAND
                 ' Closing from the title bar or system menu ends the whole application; Exit Sub

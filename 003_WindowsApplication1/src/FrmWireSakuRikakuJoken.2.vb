@@ -7,6 +7,9 @@ Partial Public Class FrmWireSakuRikakuJoken
 
     Dim m_sansyo As Boolean = False
 
+    ''' <summary>ワイヤ・ロープデータ（Wire.mdb の WireData、cmbWireSet で取得）</summary>
+    Public dt As New DataTable
+
 #Region "起動時の処理"
     ''' <summary>初期処理</summary>
     Public Sub New()

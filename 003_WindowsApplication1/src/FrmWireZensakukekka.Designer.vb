@@ -70,7 +70,7 @@ Partial Class FrmWireZensakukekka
         Me.rdoKgf = New System.Windows.Forms.RadioButton
         Me.GroupBox6 = New System.Windows.Forms.GroupBox
         Me.GroupBox7 = New System.Windows.Forms.GroupBox
-        Me.kekkaView = New WindowsApplication1.DataGridView_Cust
+        Me.kekkaView = New DblSakuCal.DataGridView_Cust
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -766,7 +766,7 @@ Partial Class FrmWireZensakukekka
     Friend WithEvents btnNext As System.Windows.Forms.Button
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents btnPrint As System.Windows.Forms.Button
-    Friend WithEvents kekkaView As WindowsApplication1.DataGridView_Cust
+    Friend WithEvents kekkaView As DblSakuCal.DataGridView_Cust
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
     Friend WithEvents rdoKn As System.Windows.Forms.RadioButton
     Friend WithEvents rdoKgf As System.Windows.Forms.RadioButton
