@@ -147,9 +147,9 @@ Partial Public Class FrmWireSakuRikakuJoken
                 If m_tani = "SI" Then
                     ' The calculation follows m_tani, but the result screens below follow rdoKgf.
                     ' Tani_Click keeps the two in step. The returned code is 0 to 6.
-                    Hantei = CInt(WireKeisan(1))
+                    Hantei = CInt(WireKeisan(1, strErr))
                 Else
-                    Hantei = CInt(WireKeisan(0))
+                    Hantei = CInt(WireKeisan(0, strErr))
                 End If
 
                 ' Only code 6 marks the wire calculation finished. Any other outcome clears the
@@ -165,7 +165,7 @@ Partial Public Class FrmWireSakuRikakuJoken
                 Call PINF_setCalcFin(calcType.SHITU, False)
 
                 Select Case Hantei
-                    ' strErr is never filled here, so the message starts with an empty line.
+                    ' strErr holds the reason WireKeisan gives (L0 not shorter than the span).
                     Case 0
                         'エラーの場合
                         MsgBox(strErr & vbNewLine & "計算を失敗しました。", MsgBoxStyle.Exclamation, "エンドレスタイラ方式" & ChrW(&H3000) & "キャリア索道")

@@ -22,20 +22,20 @@ Partial Public Class FrmWireSakuRikakuJoken
                     Case 0
                         g_Wiredt.Rows(j).Item("弾性係数_CGS") = DataGridView_Syu.Rows(0).Cells(4).Value
                         ' Cell 4 holds the modulus in whichever unit is checked. In kgf mode the
-                        ' kN value is derived as value × 0.00980665, because 1 kgf = 9.80665 N.
-                        ' For example, 10000 gives 98.0665 before ToRoundDown to 2 digits.
-                        g_Wiredt.Rows(j).Item("弾性係数_SI") = modComG.ToRoundDown(DataGridView_Syu.Rows(0).Cells(4).Value * 0.00980665D, 2)
+                        ' kN value is derived as value × 9.80665, as WireDataSet does: 10.000
+                        ' [10³ kgf/mm²] gives 98.0665 before ToRoundDown to 2 digits.
+                        g_Wiredt.Rows(j).Item("弾性係数_SI") = modComG.ToRoundDown(DataGridView_Syu.Rows(0).Cells(4).Value * 9.80665D, 2)
                         ' The modulus columns are written even when nothing is selected. Only the
                         ' catalogue columns below are skipped. The check has to come before them,
                         ' because dt.Rows(-1) would throw.
                         If cmbWireSyu.SelectedIndex = -1 Then GoTo Jump
                     Case 1
                         g_Wiredt.Rows(j).Item("弾性係数_CGS") = DataGridView_Yoko.Rows(0).Cells(4).Value
-                        g_Wiredt.Rows(j).Item("弾性係数_SI") = modComG.ToRoundDown(DataGridView_Yoko.Rows(0).Cells(4).Value * 0.00980665D, 2)
+                        g_Wiredt.Rows(j).Item("弾性係数_SI") = modComG.ToRoundDown(DataGridView_Yoko.Rows(0).Cells(4).Value * 9.80665D, 2)
                         If cmbWireYoko.SelectedIndex = -1 Then GoTo Jump
                     Case 2
                         g_Wiredt.Rows(j).Item("弾性係数_CGS") = DataGridView_Maki.Rows(0).Cells(4).Value
-                        g_Wiredt.Rows(j).Item("弾性係数_SI") = modComG.ToRoundDown(DataGridView_Maki.Rows(0).Cells(4).Value * 0.00980665D, 2)
+                        g_Wiredt.Rows(j).Item("弾性係数_SI") = modComG.ToRoundDown(DataGridView_Maki.Rows(0).Cells(4).Value * 9.80665D, 2)
                         If cmbWireMaki.SelectedIndex = -1 Then GoTo Jump
                 End Select
 
@@ -47,17 +47,17 @@ Partial Public Class FrmWireSakuRikakuJoken
                     Case 0
                         g_Wiredt.Rows(j).Item("弾性係数_SI") = DataGridView_Syu.Rows(0).Cells(4).Value
                         ' This is the reverse conversion, kept to 3 digits. For example, 98.06 /
-                        ' 0.00980665 ≈ 9999.337, so a kgf → kN → kgf round trip does not return
-                        ' exactly 10000.
-                        g_Wiredt.Rows(j).Item("弾性係数_CGS") = modComG.ToRoundDown(DataGridView_Syu.Rows(0).Cells(4).Value / 0.00980665D, 3)
+                        ' 9.80665 ≈ 9.999, so a kgf → kN → kgf round trip does not return
+                        ' exactly 10.
+                        g_Wiredt.Rows(j).Item("弾性係数_CGS") = modComG.ToRoundDown(DataGridView_Syu.Rows(0).Cells(4).Value / 9.80665D, 3)
                         If cmbWireSyu.SelectedIndex = -1 Then GoTo Jump
                     Case 1
                         g_Wiredt.Rows(j).Item("弾性係数_SI") = DataGridView_Yoko.Rows(0).Cells(4).Value
-                        g_Wiredt.Rows(j).Item("弾性係数_CGS") = modComG.ToRoundDown(DataGridView_Yoko.Rows(0).Cells(4).Value / 0.00980665D, 3)
+                        g_Wiredt.Rows(j).Item("弾性係数_CGS") = modComG.ToRoundDown(DataGridView_Yoko.Rows(0).Cells(4).Value / 9.80665D, 3)
                         If cmbWireYoko.SelectedIndex = -1 Then GoTo Jump
                     Case 2
                         g_Wiredt.Rows(j).Item("弾性係数_SI") = DataGridView_Maki.Rows(0).Cells(4).Value
-                        g_Wiredt.Rows(j).Item("弾性係数_CGS") = modComG.ToRoundDown(DataGridView_Maki.Rows(0).Cells(4).Value / 0.00980665D, 3)
+                        g_Wiredt.Rows(j).Item("弾性係数_CGS") = modComG.ToRoundDown(DataGridView_Maki.Rows(0).Cells(4).Value / 9.80665D, 3)
                         If cmbWireMaki.SelectedIndex = -1 Then GoTo Jump
 
                 End Select

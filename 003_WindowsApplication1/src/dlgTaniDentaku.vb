@@ -22,7 +22,7 @@ Public Class dlgTaniDentaku
             If txtVal1.Text = "" Then
                 Exit Sub
             Else
-                txtChange1.Text = Gslsn08.Sys.ConvertSn.TaniTrans(CDec(txtVal1.Text), kN2kgf, 2) & " tf"
+                txtChange1.Text = Gslsn08.Sys.ConvertSn.TaniTrans(CDec(txtVal1.Text), kN2kgf, 2) & " kgf"
             End If
         End If
     End Sub

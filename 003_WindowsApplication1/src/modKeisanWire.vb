@@ -19,9 +19,10 @@ Module modKeisanWire
     '****************************************************************
 
     '
-    Public Function WireKeisan(ByRef tani As Integer)
+    Public Function WireKeisan(ByRef tani As Integer, Optional ByRef strMsg As String = "")
         ' Runs both the SI and the CGS calculation every time, SI first, so both result rows are
         ' always filled. tani = 1 returns the SI code; any other value returns the CGS code.
+        ' strMsg receives the reason when a calculation stops with code 0.
         Dim SI_kekka As Integer
         Dim CGS_kekka As Integer
         Dim Msg As String
@@ -33,6 +34,7 @@ Module modKeisanWire
         mod_RikakuResultIni()
         SI_kekka = WireKeisanSI(Msg)
         CGS_kekka = WireKeisanCGS(Msg)
+        strMsg = Msg
         If tani = 1 Then
             WireKeisan = SI_kekka
         Else
@@ -488,7 +490,7 @@ Module modKeisanWire
         dtRow.Item("WWSAKU") = Math.Sqrt(dtRow.Item("W1M") ^ 2 + (20.292352638260773 * g_Wiredt.Rows(0).Item("径") * 0.001) ^ 2)
         ' 20.292352638260773 equals 0.199 × 1000 / 9.80665, which matches the SI coefficient when
         ' weights are kept unscaled.
-        dtRow.Item("WWCHU") = Math.Sqrt((1.05 * dtRow.Item("W1M") ^ 2) + ((20.292352638260773 * g_Wiredt.Rows(0).Item("径") * 0.001) ^ 2))
+        dtRow.Item("WWCHU") = Math.Sqrt((1.05 * dtRow.Item("W1M")) ^ 2 + ((20.292352638260773 * g_Wiredt.Rows(0).Item("径") * 0.001) ^ 2))
         dtRow.Item("P1N") = g_Sekkeidt.Rows(0).Item("P1")
         dtRow.Item("P9N") = g_Sekkeidt.Rows(0).Item("P3")
         dtRow.Item("P8N") = g_Sekkeidt.Rows(0).Item("P2")
