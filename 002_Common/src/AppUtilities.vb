@@ -2,7 +2,9 @@ Imports System.Runtime.InteropServices
 Imports System.Data.OleDb
 Imports Gslsn08
 
-Public Class AppUtilities
+Namespace Global.Cls
+
+Public Class ClsMy
 
     ''' <summary>
     ''' Used only with EM_GETLINECOUNT, where wParam and lParam are both 0.
@@ -33,15 +35,15 @@ Public Class AppUtilities
             ' defValue True reads FormMainLocationDef. The setter ignores defValue and always
             ' writes FormMainLocation.
             If defValue = True Then
-                Dim LocDef As Point = My.MySettings.Default.FormMainLocationDef
+                Dim LocDef As Point = Global.Common.My.MySettings.Default.FormMainLocationDef
                 Return LocDef
             Else
-                Dim LocOv As Point = My.Settings.FormMainLocation
+                Dim LocOv As Point = Global.Common.My.Settings.FormMainLocation
                 Return LocOv
             End If
         End Get
         Set(ByVal Value As Point)
-            My.Settings.FormMainLocation = Value
+            Global.Common.My.Settings.FormMainLocation = Value
         End Set
     End Property
 
@@ -798,3 +800,5 @@ Public Class AppUtilities
 #End Region
 
 End Class
+
+End Namespace

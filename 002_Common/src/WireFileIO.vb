@@ -6,7 +6,9 @@ Imports System.Windows.Forms.MessageBox
 Imports System.IO
 Imports Microsoft.VisualBasic.FileIO 'TextFieldParserを使うために必要
 
-Public Class WireFileIO
+Namespace Global.Cls
+
+Public Class ClsIO
 
 #Region "定数関連"
 
@@ -130,40 +132,40 @@ Public Class WireFileIO
         mdbSql &= "単位重量"
         mdbSql &= " FROM WireData ORDER BY 種別, 径, 線種"
 
-        WireFileIO.GetDtFromMdb(ClsCH._CnWireName, WireFileIO._dtWireData, mdbSql)
+        ClsIO.GetDtFromMdb(ClsIO._CnWireName, ClsIO._dtWireData, mdbSql)
 
         ' _dtWireOrg keeps the database values without the display column or the CGS scaling. Rows
         ' in both tables share one index order because one is a copy of the other.
-        WireFileIO._dtWireOrg = WireFileIO._dtWireData.Copy()
-        For i As Integer = 0 To WireFileIO._dtWireOrg.Columns.Count - 1
-            If WireFileIO._dtWireOrg.Columns(i).ColumnName = "完全種別名" Then
-                WireFileIO._dtWireOrg.Columns.Remove(WireFileIO._dtWireOrg.Columns("完全種別名"))
+        ClsIO._dtWireOrg = ClsIO._dtWireData.Copy()
+        For i As Integer = 0 To ClsIO._dtWireOrg.Columns.Count - 1
+            If ClsIO._dtWireOrg.Columns(i).ColumnName = "完全種別名" Then
+                ClsIO._dtWireOrg.Columns.Remove(ClsIO._dtWireOrg.Columns("完全種別名"))
             End If
         Next
         ' Clear in GetDtFromMdb keeps columns, so on a repeat call the column already exists and
         ' is not added again.
-        If WireFileIO._dtWireData.Columns("完全種別名") Is Nothing Then
-            WireFileIO._dtWireData.Columns.Add("完全種別名", GetType(String))
+        If ClsIO._dtWireData.Columns("完全種別名") Is Nothing Then
+            ClsIO._dtWireData.Columns.Add("完全種別名", GetType(String))
         End If
 
-        For i As Integer = 0 To WireFileIO._dtWireOrg.Rows.Count - 1
+        For i As Integer = 0 To ClsIO._dtWireOrg.Rows.Count - 1
             ' Worked example: 種別 "HAL", 線種 "10", 径 "5" becomes "[1]:HAL A種  5[mm]", and the last
             ' Replace collapses it to "[1]:HAL A種 5[mm]". "0" is replaced first and no replacement
             ' text contains a digit, so the Replace order is safe.
-            WireFileIO._dtWireData.Rows(i)("完全種別名") = ("[" & (i + 1).ToString & "]:" & _
-                                               WireFileIO._dtWireOrg.Rows(i)("種別").ToString & " " & _
-                                               WireFileIO._dtWireData.Rows(i)("線種").ToString.
+            ClsIO._dtWireData.Rows(i)("完全種別名") = ("[" & (i + 1).ToString & "]:" & _
+                                               ClsIO._dtWireOrg.Rows(i)("種別").ToString & " " & _
+                                               ClsIO._dtWireData.Rows(i)("線種").ToString.
                                                 Replace("0", " ").Replace("1", "A種").Replace("2", "B種").Replace("3", "C種").Replace("4", "G種").Replace("5", "特種") & " " & _
-                                               WireFileIO._dtWireData.Rows(i)("径").ToString & "[mm]").Replace("   ", " ").Replace("  ", " ")
+                                               ClsIO._dtWireData.Rows(i)("径").ToString & "[mm]").Replace("   ", " ").Replace("  ", " ")
 
             ' The value is scaled from _dtWireOrg, so a second call never multiplies it twice,
             ' e.g. 1.5 becomes 1500. A DBNull cell makes Convert.ToDecimal throw.
-            WireFileIO._dtWireData.Rows(i)("切断荷重_CGS") = Convert.ToDecimal(WireFileIO._dtWireOrg.Rows(i)("切断荷重_CGS")) * 1000
+            ClsIO._dtWireData.Rows(i)("切断荷重_CGS") = Convert.ToDecimal(ClsIO._dtWireOrg.Rows(i)("切断荷重_CGS")) * 1000
         Next
 
         ' Marks the derived name and scaled load as unchanged, so they are not seen as pending
         ' edits.
-        WireFileIO._dtWireData.AcceptChanges()
+        ClsIO._dtWireData.AcceptChanges()
     End Sub
 
 #End Region
@@ -281,7 +283,7 @@ Public Class WireFileIO
                     Return False
                 End If
                 Try
-                    System.IO.Directory.CreateDirectory(WireFileIO.PLCDataDirPath)
+                    System.IO.Directory.CreateDirectory(ClsIO.PLCDataDirPath)
                     System.IO.File.Copy(BackupFilePath, PLCDataFilePath)
                 Catch ex As Exception
                     System.Diagnostics.Trace.WriteLine(ex.Message)
@@ -458,3 +460,5 @@ Public Class WireFileIO
 #End Region 'CSV関連
 
 End Class
+
+End Namespace

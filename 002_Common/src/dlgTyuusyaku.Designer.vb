@@ -1,3 +1,5 @@
+Namespace Global.Cls
+
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class dlgTyuusyaku
     Inherits System.Windows.Forms.Form
@@ -96,3 +98,5 @@ Partial Class dlgTyuusyaku
     Friend WithEvents Label1 As System.Windows.Forms.Label
 
 End Class
+
+End Namespace

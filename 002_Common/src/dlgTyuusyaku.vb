@@ -1,5 +1,7 @@
 Imports System.Text
 
+Namespace Global.Cls
+
 Public Class dlgTyuusyaku
 
     Public Sub New()
@@ -56,3 +58,5 @@ Public Class dlgTyuusyaku
 
     End Sub
 End Class
+
+End Namespace
