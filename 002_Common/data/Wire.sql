@@ -2,6 +2,8 @@
 -- in every screen). The build makes backup/Wire.mdb (SQLite) from this script; the program restores C:/PLCData/Wire.mdb
 -- from it. Units: 径 and 上層素線径 mm, 計算断面積 mm², 切断荷重_SI kN (= tf × 9.80665), 切断荷重_CGS tf (never empty),
 -- 単位重量 kg/m. 線種: 0 なし, 1 A種, 2 B種, 3 C種, 4 G種, 5 特種.
+-- Rows 21 (6×Fi(25) 20 mm) and 17 (6×Fi(25) 12 mm) are the main and traverse/hoist ropes of the wire study's worked
+-- example, with its figures (row 21 keeps the example's 235 kN); row 13 (6×7 8 mm) is its weaker hoist rope.
 CREATE TABLE WireData (
     Key INTEGER PRIMARY KEY,
     [No] INTEGER,
