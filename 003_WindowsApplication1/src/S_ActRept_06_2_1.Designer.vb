@@ -40,7 +40,7 @@ Partial Public Class S_ActRept_06_2_1
         Me.Label1.Left = 0.3125!
         Me.Label1.Name = "Label1"
         Me.Label1.Style = "font-size: 9pt; font-family: ＭＳ 明朝; "
-        Me.Label1.Text = "Hys = T1 × | cosφs2 - cosφs11 |      φs11 = tan⁻¹( h1 / S1 )"
+        Me.Label1.Text = "Hys = T1 × | cosφs2 - cosφs11 |      φs11 = tan-1( h1 / S1 )"
         Me.Label1.Top = 0.0!
         Me.Label1.Width = 6.5!
         '

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Sub-report of S_ActRept_06_2 for an end pole (支柱種別 1： 両端柱): how the horizontal
-''' longitudinal load Hys is found, Hys = T1 × |cosφs2 − cosφs11| with φs11 = tan⁻¹(h1 / S1).
+''' longitudinal load Hys is found, Hys = T1 × |cosφs2 − cosφs11| with φs11 = tan-1(h1 / S1).
 ''' S_ActRept_16_2_1 prints the same in CGS units.
 ''' </summary>
 Partial Public Class S_ActRept_06_2_1
@@ -20,7 +20,7 @@ Partial Public Class S_ActRept_06_2_1
             tani = "  (kgf)"
         End If
 
-        Hys_φs11.Text = "φs11 = tan⁻¹( " & Format(g_sShityuJoken.SHW, "0.0") & " / " & Format(g_sShityuJoken.SSW, "0.0") _
+        Hys_φs11.Text = "φs11 = tan-1( " & Format(g_sShityuJoken.SHW, "0.0") & " / " & Format(g_sShityuJoken.SSW, "0.0") _
                         & " ) = " & Format(kekka.SFAIS11, "0.0") & "  (°)"
         Hys_Hys.Text = "Hys = " & Format(g_RikakuResult_s.Rows(m_unit).Item("HCHUTMAX"), "0.00") _
                        & " × | cos(" & Format(kekka.SFAIS2, "0.0") & ") - cos(" & Format(kekka.SFAIS11, "0.0") & ") | = " _

@@ -4,20 +4,20 @@
 ''' </summary>
 Friend Module S_ActRept_Layout
 
-    Private Const COLS As Integer = 7
-    Private Const CELL_W As Single = 1.0!
+    Private Const ROW_W As Single = 7.0!
     Private Const CELL_H As Single = 0.2!
 
     ''' <summary>
-    ''' Places the controls left to right in cells of 1 × 0.2 inch, seven to a row, from top down.
-    ''' A line becomes a point at its cell, as its length is not known.
+    ''' Places the controls left to right, cols cells of 0.2 inch height to a row of 7 inches, from
+    ''' top down. A line becomes a point at its cell, as its length is not known.
     ''' </summary>
     ''' <returns>The top below the last row, for the section height.</returns>
-    Friend Function PlainPlace(ByVal top As Single, ByVal ParamArray ctrls() As DataDynamics.ActiveReports.ARControl) As Single
+    Friend Function PlainPlace(ByVal top As Single, ByVal cols As Integer, ByVal ParamArray ctrls() As DataDynamics.ActiveReports.ARControl) As Single
+        Dim cellW As Single = ROW_W / cols
         Dim i As Integer
         For i = 0 To ctrls.Length - 1
-            Dim x As Single = (i Mod COLS) * CELL_W
-            Dim y As Single = top + (i \ COLS) * CELL_H
+            Dim x As Single = (i Mod cols) * cellW
+            Dim y As Single = top + (i \ cols) * CELL_H
             If TypeOf ctrls(i) Is DataDynamics.ActiveReports.Line Then
                 With CType(ctrls(i), DataDynamics.ActiveReports.Line)
                     .X1 = x
@@ -28,11 +28,11 @@ Friend Module S_ActRept_Layout
             Else
                 ctrls(i).Left = x
                 ctrls(i).Top = y
-                ctrls(i).Width = CELL_W
+                ctrls(i).Width = cellW
                 ctrls(i).Height = CELL_H
             End If
         Next
-        Return top + ((ctrls.Length + COLS - 1) \ COLS) * CELL_H
+        Return top + ((ctrls.Length + cols - 1) \ cols) * CELL_H
     End Function
 
 End Module
