@@ -37,7 +37,7 @@ Partial Class FrmShityuSasnsyo
         Me.lblFile = New System.Windows.Forms.Label
         Me.rtxtMessage = New System.Windows.Forms.RichTextBox
         Me.gpbMessage = New System.Windows.Forms.GroupBox
-        Me.fileView = New WindowsApplication1.DataGridView_Cust
+        Me.fileView = New DblSakuCal.DataGridView_Cust
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -282,7 +282,7 @@ Partial Class FrmShityuSasnsyo
     Friend WithEvents Group3 As System.Windows.Forms.GroupBox
     Private WithEvents rtxtMessage As System.Windows.Forms.RichTextBox
     Friend WithEvents gpbMessage As System.Windows.Forms.GroupBox
-    Friend WithEvents fileView As WindowsApplication1.DataGridView_Cust
+    Friend WithEvents fileView As DblSakuCal.DataGridView_Cust
     Friend WithEvents lblsakuName As System.Windows.Forms.Label
     Friend WithEvents lblFile As System.Windows.Forms.Label
     Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
