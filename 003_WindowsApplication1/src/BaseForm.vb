@@ -379,6 +379,9 @@ Public Class BaseForm
     End Sub
 
     Private Sub dgv_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+        ' Mono's grid also raises CellEndEdit when its handle is created, before any editing
+        ' control has been shown.
+        If TextEditCtrl Is Nothing Then Exit Sub
         RemoveHandler TextEditCtrl.KeyPress, AddressOf TextEditCtrl_KeyPress
     End Sub
 

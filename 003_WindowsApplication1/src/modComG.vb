@@ -31,6 +31,23 @@ Module modComG
     ''メインフォーム設定
     Public Sub GComMainSet(ByVal mainFrm As Form)
         m_mainForm = mainFrm
+        RemoveHandler Application.Idle, AddressOf FormEnableRestore
+        AddHandler Application.Idle, AddressOf FormEnableRestore
+    End Sub
+
+    ''' <summary>
+    ''' Mono では、閉じずに非表示（Hide）で終わったモーダル画面が、表示中に無効にした画面を有効に戻さない
+    ''' （前へ、メインメニューへで戻った画面が操作できなくなる）。Windows と同じく、最前面のモーダル画面
+    ''' （無ければ表示中の全画面）を有効に戻す。
+    ''' </summary>
+    Private Sub FormEnableRestore(ByVal sender As Object, ByVal e As EventArgs)
+        Dim top As Form = Nothing
+        For Each f As Form In Application.OpenForms
+            If f.Visible AndAlso f.Modal Then top = f
+        Next
+        For Each f As Form In Application.OpenForms
+            If f.Visible AndAlso Not f.Enabled AndAlso (top Is Nothing OrElse f Is top) Then f.Enabled = True
+        Next
     End Sub
 
     ''メインフォーム表示
