@@ -668,19 +668,24 @@ Partial Public Class FrmWireSakuRikakuJoken
     ''' <summary>
     ''' Gives each rope grid exactly one row, which CheckDatagridNULL relies on when it reads only
     ''' row 0. Each grid starts on column 4, the only column these grids validate and truncate.
+    ''' EndEdit: Mono starts editing the current cell (EditOnEnter) at once, before the form is shown,
+    ''' and would write that empty edit back over the modulus showDialog_sansyo puts in.
     ''' </summary>
     Protected Sub DataGridSetting1()
         With Me.DataGridView_Syu
             .RowCount = 1
             .CurrentCell = .Rows(0).Cells(4)
+            .EndEdit()
         End With
         With Me.DataGridView_Yoko
             .RowCount = 1
             .CurrentCell = .Rows(0).Cells(4)
+            .EndEdit()
         End With
         With Me.DataGridView_Maki
             .RowCount = 1
             .CurrentCell = .Rows(0).Cells(4)
+            .EndEdit()
         End With
     End Sub
 
