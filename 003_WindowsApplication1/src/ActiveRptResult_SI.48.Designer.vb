@@ -1594,6 +1594,20 @@ Partial Public Class ActiveRptResult_SI
         '
         'TextBox136
         '
+        Me.TextBox136.Border.BottomColor = System.Drawing.Color.Black
+        Me.TextBox136.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox136.Border.LeftColor = System.Drawing.Color.Black
+        Me.TextBox136.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox136.Border.RightColor = System.Drawing.Color.Black
+        Me.TextBox136.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox136.Border.TopColor = System.Drawing.Color.Black
+        Me.TextBox136.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox136.CanGrow = False
+        Me.TextBox136.Height = 0.1940104!
+        Me.TextBox136.Left = 3.671131!
+        Me.TextBox136.Name = "TextBox136"
+        Me.TextBox136.Style = "text-align: center; vertical-align: middle; "
+        Me.TextBox136.Text = "/"
         Me.TextBox136.Top = 0.0431174!
         Me.TextBox136.Width = 0.25!
         '
