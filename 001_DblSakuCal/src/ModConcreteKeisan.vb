@@ -13,6 +13,11 @@ Module ModConcreteKeisan
     Public sKisakuCon_CGS As InputDataKisakuCon
 
     ''' <summary>
+    ''' レポートの注釈（dlgConTyuusyaku で入力、FrmConActRpt がレポートと PDF のファイル名に載せる）
+    ''' </summary>
+    Public ipBox As String = ""
+
+    ''' <summary>
     ''' True means the check passed. A call with AnkaFlag False leaves ggblnHippari, ggblnSendan and
     ''' ggConKeisan as the previous call left them.
     ''' </summary>
