@@ -491,10 +491,10 @@ Partial Public Class ActReptCon_02
         '
         Me.Label29.Height = 0.125!
         Me.Label29.HyperLink = Nothing
-        Me.Label29.Left = 2.65!
+        Me.Label29.Left = 2.4!
         Me.Label29.Name = "Label29"
         Me.Label29.Style = "ddo-char-set: 128; font-size: 6.75pt; "
-        Me.Label29.Text = "2"
+        Me.Label29.Text = "3"
         Me.Label29.Top = 1.08333!
         Me.Label29.Width = 0.0833333!
         '
@@ -513,7 +513,7 @@ Partial Public Class ActReptCon_02
         '
         Me.Label10.Height = 0.172244!
         Me.Label10.HyperLink = Nothing
-        Me.Label10.Left = 3.8125!
+        Me.Label10.Left = 3!
         Me.Label10.Name = "Label10"
         Me.Label10.Style = "text-align: center; "
         Me.Label10.Text = "4"
@@ -523,13 +523,13 @@ Partial Public Class ActReptCon_02
         'Line2
         '
         Me.Line2.Height = 0!
-        Me.Line2.Left = 3.78125!
+        Me.Line2.Left = 2.97917!
         Me.Line2.LineWeight = 1.0!
         Me.Line2.Name = "Line2"
         Me.Line2.Top = 1.45833!
-        Me.Line2.Width = 0.197917!
-        Me.Line2.X1 = 3.78125!
-        Me.Line2.X2 = 3.97917!
+        Me.Line2.Width = 0.177083!
+        Me.Line2.X1 = 2.97917!
+        Me.Line2.X2 = 3.15625!
         Me.Line2.Y1 = 1.45833!
         Me.Line2.Y2 = 1.45833!
         '
@@ -537,7 +537,7 @@ Partial Public Class ActReptCon_02
         '
         Me.Label11.Height = 0.172244!
         Me.Label11.HyperLink = Nothing
-        Me.Label11.Left = 3.8125!
+        Me.Label11.Left = 3!
         Me.Label11.Name = "Label11"
         Me.Label11.Style = "text-align: center; "
         Me.Label11.Text = "3"
@@ -548,7 +548,7 @@ Partial Public Class ActReptCon_02
         '
         Me.Label12.Height = 0.172244!
         Me.Label12.HyperLink = Nothing
-        Me.Label12.Left = 3.97917!
+        Me.Label12.Left = 3.16667!
         Me.Label12.Name = "Label12"
         Me.Label12.Style = "text-align: left; "
         Me.Label12.Text = "・h1 ・tan θ}"
@@ -559,7 +559,7 @@ Partial Public Class ActReptCon_02
         '
         Me.Label13.Height = 0.125!
         Me.Label13.HyperLink = Nothing
-        Me.Label13.Left = 4.28!
+        Me.Label13.Left = 3.46!
         Me.Label13.Name = "Label13"
         Me.Label13.Style = "ddo-char-set: 128; font-size: 6.75pt; "
         Me.Label13.Text = "2"
@@ -570,7 +570,7 @@ Partial Public Class ActReptCon_02
         '
         Me.Label14.Height = 0.125!
         Me.Label14.HyperLink = Nothing
-        Me.Label14.Left = 4.62!
+        Me.Label14.Left = 3.8!
         Me.Label14.Name = "Label14"
         Me.Label14.Style = "ddo-char-set: 128; font-size: 6.75pt; "
         Me.Label14.Text = "2"
@@ -603,7 +603,7 @@ Partial Public Class ActReptCon_02
         '
         Me.Label31.Height = 0.125!
         Me.Label31.HyperLink = Nothing
-        Me.Label31.Left = 1.95!
+        Me.Label31.Left = 1.66!
         Me.Label31.Name = "Label31"
         Me.Label31.Style = "ddo-char-set: 128; font-size: 6.75pt; "
         Me.Label31.Text = "3"

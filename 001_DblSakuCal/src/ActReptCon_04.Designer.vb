@@ -981,7 +981,7 @@ Partial Public Class ActReptCon_04
         Me.Label54.Style = ""
         Me.Label54.Text = "π・d・τ・na・2"
         Me.Label54.Top = 3.85458!
-        Me.Label54.Width = 1.1!
+        Me.Label54.Width = 1.6!
         '
         'Label58
         '
@@ -1445,7 +1445,7 @@ Partial Public Class ActReptCon_04
         Me.Label83.Style = ""
         Me.Label83.Text = "σt   ：アンカー材の引張応力度"
         Me.Label83.Top = 6.35!
-        Me.Label83.Width = 1.9!
+        Me.Label83.Width = 3!
         '
         'Label85
         '
@@ -1456,7 +1456,7 @@ Partial Public Class ActReptCon_04
         Me.Label85.Style = ""
         Me.Label85.Text = "σs   ：アンカー材のせん断応力度"
         Me.Label85.Top = 6.55833!
-        Me.Label85.Width = 1.9!
+        Me.Label85.Width = 3!
         '
         'Label76
         '
@@ -1467,7 +1467,7 @@ Partial Public Class ActReptCon_04
         Me.Label76.Style = ""
         Me.Label76.Text = "ℓt   ：アンカー材の付着長"
         Me.Label76.Top = 6.76667!
-        Me.Label76.Width = 1.9!
+        Me.Label76.Width = 3!
         '
         'Line11
         '

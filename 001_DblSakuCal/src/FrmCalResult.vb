@@ -135,9 +135,9 @@ Public Class FrmCalResult
                 lblDaiHandan.ForeColor = Color.Red
             End If
 
-            lblWireσt.Text = Format$(sKisakuCon_SI.SIGT1, "#####0")
+            lblWireσt.Text = Format$(sKisakuCon_SI.SIGT1, "#####0.0#")
             lblWIreTaniσt.Text = "(N/mm²)"
-            lblWIreσta.Text = Format$(sKisakuCon_SI.SIGT, "#####0")
+            lblWIreσta.Text = Format$(sKisakuCon_SI.SIGT, "##0.0")
             lblWireTani_σta.Text = "(N/mm²)"
             σtJo.Visible = False
 
@@ -224,7 +224,7 @@ Public Class FrmCalResult
                 lblSenHandan.ForeColor = Color.Red
             End If
 
-            lblWirelt.Text = Format$(Convert.ToDouble(sKisakuCon_SI.LT) + 0.9, "#####0")
+            lblWirelt.Text = Format$(Convert.ToDouble(sKisakuCon_CGS.LT) + 0.9, "#####0")
             ltJo.Visible = True
         End If
 
@@ -328,7 +328,7 @@ Public Class FrmCalResult
         lblSui_G.Text = Format$(sKisakuCon_SI.G2, "#####0.00#")
         lblSuiTani_G.Text = "(kN)"
         lblSui_T.Text = Format$(sKisakuCon_SI.T1, "#####0.0")
-        lblSuiTani_T.Text = "(KN)"
+        lblSuiTani_T.Text = "(kN)"
         lblSui_Vc.Text = Format$(sKisakuCon_SI.VCC, "#####0.00")
         lblSui_F.Text = Format$(sKisakuCon_SI.SF, "0.0")
         lblSui_SF.Text = Format$(sKisakuCon_SI.HAN4, "#0.0#")

@@ -33,9 +33,9 @@ Partial Class FrmConActRpt
         Me.Viewer1.Location = New System.Drawing.Point(0, 0)
         Me.Viewer1.Name = "Viewer1"
         Me.Viewer1.ReportViewer.CurrentPage = 0
-        Me.Viewer1.ReportViewer.MultiplePageCols = 2
-        Me.Viewer1.ReportViewer.MultiplePageRows = 1
-        Me.Viewer1.ReportViewer.ViewType = DataDynamics.ActiveReports.Viewer.ViewType.MultiplePage
+        Me.Viewer1.ReportViewer.MultiplePageCols = 3
+        Me.Viewer1.ReportViewer.MultiplePageRows = 2
+        Me.Viewer1.ReportViewer.ViewType = DataDynamics.ActiveReports.Viewer.ViewType.Continuous
         Me.Viewer1.Size = New System.Drawing.Size(731, 460)
         Me.Viewer1.TabIndex = 0
         Me.Viewer1.TableOfContents.Text = "Table Of Contents"

@@ -232,8 +232,8 @@ Partial Public Class FrmConInput
             lblTani_τ.Text = "[kgf/cm²]"
             lblTani_σta.Text = "[kgf/cm²]"
             lblTani_σsa.Text = "[kgf/cm²]"
-            SyoumenT.Text = "T (kgf)"
-            SokumenT.Text = "T (kgf)"
+            SyoumenT.Text = "T (tf)"
+            SokumenT.Text = "T (tf)"
         Else
             '-----表示データ単位の変更---
             lblTani_q.Text = "[kN/m²]"
