@@ -136,4 +136,19 @@ Module Module2
         Return dt
     End Function
 
+    ''' <summary>
+    ''' 一括印刷: 支柱の荷重計算で読み込んだ登録データ（g_*_s）をワイヤ及び離隔検討の入力へ写します。
+    ''' 続く WireKeisan がこのデータでワイヤ検討結果を計算し直し、ワイヤの計算書が支柱と同じ索道を印刷します。
+    ''' テーブルは写しなので、ワイヤ側の変更は支柱側のデータに及びません。
+    ''' </summary>
+    Public Sub mod_copyWireData()
+        g_SakuName = g_SakuName_s
+        g_Keidt = g_Keidt_s.Copy
+        g_KenKeidt = g_KenKeidt_s.Copy
+        g_Wiredt = g_Wiredt_s.Copy
+        g_Sekkeidt = g_Sekkeidt_s.Copy
+        g_intSakudoSu = g_Keidt.Rows.Count
+        g_intRikakuSu = g_KenKeidt.Rows.Count
+    End Sub
+
 End Module
