@@ -24,7 +24,7 @@ Public Class BatchPrintTests
                     CType(PoleLoadTests.Find(f, "chkWire"), CheckBox).Checked = True
                     CType(PoleLoadTests.Find(f, "chkShityu"), CheckBox).Checked = True
                     CType(PoleLoadTests.Find(f, "rdoKn"), RadioButton).Checked = True
-                    PoleLoadTests.Click(f, "btnPrint")
+                    PoleLoadTests.Later(f, Sub() PoleLoadTests.Click(f, "btnPrint"))
                 ElseIf TypeOf f Is Viewer Then
                     Dim doc = Modals.All(f).OfType(Of DataDynamics.ActiveReports.Viewer.Viewer)().First().Document
                     pages = CType(doc.Pages.GetType().GetField("Items", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(doc.Pages), IList)

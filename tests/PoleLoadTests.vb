@@ -62,17 +62,20 @@ Public Class PoleLoadTests
 
     ''' <summary>
     ''' Opens FrmShityuSasnsyo on the files as the main menu does, chooses the first file (選択) and runs work on
-    ''' FrmShityuKaju, then closes it. Other windows go to answer (by default their first button).
+    ''' FrmShityuKaju, then closes it. Other windows go to answer (by default their first button); an answer
+    ''' that opens further windows runs that step through Later.
     ''' </summary>
     Friend Shared Sub OnKaju(ByVal files() As String, ByVal work As Action(Of Form), Optional ByVal answer As Action(Of Form) = Nothing)
         Using owner As New Form, sansyo As New FrmShityuSasnsyo
             Modals.Run(Sub() sansyo.sansyoShowDialog(files, owner),
                        Sub(f)
                            If TypeOf f Is FrmShityuSasnsyo Then
-                               Click(f, "btnSansyo")
+                               Later(f, Sub() Click(f, "btnSansyo"))
                            ElseIf TypeOf f Is FrmShityuKaju Then
-                               work(f)
-                               f.Close()
+                               Later(f, Sub()
+                                            work(f)
+                                            f.Close()
+                                        End Sub)
                            ElseIf answer IsNot Nothing Then
                                answer(f)
                            Else
@@ -80,6 +83,14 @@ Public Class PoleLoadTests
                            End If
                        End Sub)
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' Runs a step that opens further windows from the form's message loop, not from the answering timer,
+    ''' so that the timer goes on answering them.
+    ''' </summary>
+    Friend Shared Sub Later(ByVal f As Form, ByVal stepToRun As Action)
+        f.BeginInvoke(stepToRun)
     End Sub
 
     ''' <summary>Enters pole 2 (θ 10, S1 150, S2 200, h1 −10, h2 15) of the given type and presses 計算.</summary>
@@ -100,8 +111,10 @@ Public Class PoleLoadTests
         Return Modals.All(f).First(Function(c) c.Name = name)
     End Function
 
+    ''' <summary>Clicks a button or radio button (both have PerformClick).</summary>
     Friend Shared Sub Click(ByVal f As Form, ByVal name As String)
-        CType(Find(f, name), ButtonBase).PerformClick()
+        Dim c As Object = Find(f, name)
+        c.PerformClick()
     End Sub
 
     <Fact>
