@@ -74,10 +74,10 @@ Namespace Global.Cls
         End Function
 
         ''' <summary>
-        ''' 小数点第3位で四捨五入する
+        ''' 小数点第3位で四捨五入し、小数点以下2桁の値にする
         ''' </summary>
         Private Shared Function Rnd2(ByVal value As Double) As Decimal
-            Return ClsMy.MyRound(CDec(value), 2, False, "")
+            Return CDec(ClsMy.MyRound(CDec(value), 2, False, "").ToString("0.00"))
         End Function
 
     End Class

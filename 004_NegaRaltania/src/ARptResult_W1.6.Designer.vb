@@ -158,7 +158,7 @@ Partial Public Class ARptResult_W1
         '
         Me.txtDeltamBekijyou1.CanGrow = False
         Me.txtDeltamBekijyou1.Height = 0.125!
-        Me.txtDeltamBekijyou1.Left = 2.97!
+        Me.txtDeltamBekijyou1.Left = 3.02!
         Me.txtDeltamBekijyou1.Name = "txtDeltamBekijyou1"
         Me.txtDeltamBekijyou1.Style = "text-align: left; font-size: 6pt; vertical-align: bottom; "
         Me.txtDeltamBekijyou1.Text = "4"
@@ -191,7 +191,7 @@ Partial Public Class ARptResult_W1
         '
         Me.txtDeltasBekijyou1.CanGrow = False
         Me.txtDeltasBekijyou1.Height = 0.125!
-        Me.txtDeltasBekijyou1.Left = 2.86!
+        Me.txtDeltasBekijyou1.Left = 2.91!
         Me.txtDeltasBekijyou1.Name = "txtDeltasBekijyou1"
         Me.txtDeltasBekijyou1.Style = "text-align: left; font-size: 6pt; vertical-align: bottom; "
         Me.txtDeltasBekijyou1.Text = "4"
