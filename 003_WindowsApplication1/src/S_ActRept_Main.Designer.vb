@@ -14,7 +14,6 @@ Partial Public Class S_ActRept_Main
     End Sub
 
     'ActiveReports デザイナで必要です。
-    Private WithEvents ReportHeader1 As DataDynamics.ActiveReports.ReportHeader
     Private WithEvents Detail As DataDynamics.ActiveReports.Detail
     Friend WithEvents lblSakuName As DataDynamics.ActiveReports.Label
     Friend WithEvents lblShityu As DataDynamics.ActiveReports.Label
@@ -27,7 +26,6 @@ Partial Public Class S_ActRept_Main
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.ReportHeader1 = New DataDynamics.ActiveReports.ReportHeader
         Me.Detail = New DataDynamics.ActiveReports.Detail
         Me.lblSakuName = New DataDynamics.ActiveReports.Label
         Me.lblShityu = New DataDynamics.ActiveReports.Label
@@ -38,17 +36,11 @@ Partial Public Class S_ActRept_Main
         Me.PageBreak2 = New DataDynamics.ActiveReports.PageBreak
         Me.S_SubRept_3 = New DataDynamics.ActiveReports.SubReport
         '
-        'ReportHeader1
-        '
-        Me.ReportHeader1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.lblSakuName, Me.lblShityu, Me.lblTyuusyaku})
-        Me.ReportHeader1.Height = 1.0625!
-        Me.ReportHeader1.Name = "ReportHeader1"
-        '
         'Detail
         '
         Me.Detail.ColumnSpacing = 0.0!
-        Me.Detail.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.S_SubRept_1, Me.PageBreak1, Me.S_SubRept_2, Me.PageBreak2, Me.S_SubRept_3})
-        Me.Detail.Height = 0.6875!
+        Me.Detail.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.lblSakuName, Me.lblShityu, Me.lblTyuusyaku, Me.S_SubRept_1, Me.PageBreak1, Me.S_SubRept_2, Me.PageBreak2, Me.S_SubRept_3})
+        Me.Detail.Height = 1.75!
         Me.Detail.Name = "Detail"
         '
         'lblSakuName
@@ -91,7 +83,7 @@ Partial Public Class S_ActRept_Main
         Me.S_SubRept_1.Left = 0.0!
         Me.S_SubRept_1.Name = "S_SubRept_1"
         Me.S_SubRept_1.Report = Nothing
-        Me.S_SubRept_1.Top = 0.0!
+        Me.S_SubRept_1.Top = 1.0625!
         Me.S_SubRept_1.Width = 7.145177!
         '
         'PageBreak1
@@ -100,7 +92,7 @@ Partial Public Class S_ActRept_Main
         Me.PageBreak1.Left = 0.0!
         Me.PageBreak1.Name = "PageBreak1"
         Me.PageBreak1.Size = New System.Drawing.SizeF(7.145177!, 0.0625!)
-        Me.PageBreak1.Top = 0.1875!
+        Me.PageBreak1.Top = 1.25!
         Me.PageBreak1.Width = 7.145177!
         '
         'S_SubRept_2
@@ -110,7 +102,7 @@ Partial Public Class S_ActRept_Main
         Me.S_SubRept_2.Left = 0.0!
         Me.S_SubRept_2.Name = "S_SubRept_2"
         Me.S_SubRept_2.Report = Nothing
-        Me.S_SubRept_2.Top = 0.25!
+        Me.S_SubRept_2.Top = 1.3125!
         Me.S_SubRept_2.Width = 7.145177!
         '
         'PageBreak2
@@ -119,7 +111,7 @@ Partial Public Class S_ActRept_Main
         Me.PageBreak2.Left = 0.0!
         Me.PageBreak2.Name = "PageBreak2"
         Me.PageBreak2.Size = New System.Drawing.SizeF(7.145177!, 0.0625!)
-        Me.PageBreak2.Top = 0.4375!
+        Me.PageBreak2.Top = 1.5!
         Me.PageBreak2.Width = 7.145177!
         '
         'S_SubRept_3
@@ -129,7 +121,7 @@ Partial Public Class S_ActRept_Main
         Me.S_SubRept_3.Left = 0.0!
         Me.S_SubRept_3.Name = "S_SubRept_3"
         Me.S_SubRept_3.Report = Nothing
-        Me.S_SubRept_3.Top = 0.5!
+        Me.S_SubRept_3.Top = 1.5625!
         Me.S_SubRept_3.Width = 7.145177!
         '
         'S_ActRept_Main
@@ -145,7 +137,6 @@ Partial Public Class S_ActRept_Main
         Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
         Me.PageSettings.PaperWidth = 8.267716!
         Me.PrintWidth = 7.145177!
-        Me.Sections.Add(Me.ReportHeader1)
         Me.Sections.Add(Me.Detail)
     End Sub
 

@@ -1,7 +1,8 @@
 ''' <summary>
 ''' 支柱の荷重計算結果 (SI units), the report Viewer runs for the pole loads: the ropeway name, the
-''' pole and the annotation, then the sheets S_ActRept_02, S_ActRept_06_1 and S_ActRept_06_2 as
-''' sub-reports, each on its own page. S_ActRept_MainCGS prints the CGS sheets 12, 16_1 and 16_2.
+''' pole and the annotation above the sheets S_ActRept_02, S_ActRept_06_1 and S_ActRept_06_2, which
+''' follow as sub-reports, each from a new page. S_ActRept_MainCGS prints the CGS sheets 12, 16_1
+''' and 16_2.
 ''' </summary>
 Partial Public Class S_ActRept_Main
     Inherits DataDynamics.ActiveReports.ActiveReport3
@@ -9,7 +10,7 @@ Partial Public Class S_ActRept_Main
     ''' <summary>Unit system of the sheets: 1 = SI, 0 = CGS.</summary>
     Protected m_unit As Integer = 1
 
-    Private Sub ReportHeader1_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles ReportHeader1.Format
+    Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
         lblSakuName.Text = "索道名:" & g_SakuName_s
         Select Case g_sShityuJoken.SS
             Case 1
@@ -21,9 +22,7 @@ Partial Public Class S_ActRept_Main
         If Trim(g_Tyuusyaku_Shityu) <> String.Empty Then
             lblTyuusyaku.Text = g_Tyuusyaku_Shityu
         End If
-    End Sub
 
-    Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
         If m_unit = 1 Then
             Me.S_SubRept_1.Report = New S_ActRept_02
             Me.S_SubRept_2.Report = New S_ActRept_06_1

@@ -168,8 +168,9 @@ Public Class Viewer
                 Case Else
                     filename = "エンドレスタイラ方式キャリア索道設計計算結果"
             End Select
-            ' The date part is formatted as yyyyMMdd.
-            svD.FileName = filename & g_SakuName_s & "(" & Date.Now.Date.ToString("yyyyMMdd") & ")"
+            ' The date part is formatted as yyyyMMdd. The ropeway name is the one the report prints:
+            ' the pole file's for the pole report, the wire study's for the wire report and batch print.
+            svD.FileName = filename & If(Me.m_rptType = 1, g_SakuName_s, g_SakuName) & "(" & Date.Now.Date.ToString("yyyyMMdd") & ")"
 
             ' Exit Sub still runs the Finally block, so the report is disposed even when saving is
             ' cancelled.
