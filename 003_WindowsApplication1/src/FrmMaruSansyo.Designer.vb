@@ -53,7 +53,7 @@ Partial Class FrmMaruSansyo
         Dim Label5 As System.Windows.Forms.Label
         Me.btnMenu = New System.Windows.Forms.Button
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
-        Me.fileView = New WindowsApplication1.DataGridView_Cust
+        Me.fileView = New DblSakuCal.DataGridView_Cust
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -440,7 +440,7 @@ Partial Class FrmMaruSansyo
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents fileView As WindowsApplication1.DataGridView_Cust
+    Friend WithEvents fileView As DblSakuCal.DataGridView_Cust
     Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label

@@ -56,6 +56,14 @@ Public Class FrmRaltania
     End Sub
 
     '****************************************
+    '   読み込み（FrmMain_Load の後）
+    '   Wire.mdb が無い場合は FrmMain の計算ボタンと同じく「計算」を使用不可にする
+    '****************************************
+    Private Sub FrmRaltania_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        btnKeisan.Enabled = IO.File.Exists(Cls.ClsIO.PLCDataDirPath & Cls.ClsIO.WireMdbName)
+    End Sub
+
+    '****************************************
     '   全てのボタン処理
     '****************************************
     Private Sub btnMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
