@@ -137,7 +137,7 @@ Public Class ClsIO
         ' _dtWireOrg keeps the database values without the display column or the CGS scaling. Rows
         ' in both tables share one index order because one is a copy of the other.
         ClsIO._dtWireOrg = ClsIO._dtWireData.Copy()
-        For i As Integer = 0 To ClsIO._dtWireOrg.Columns.Count - 1
+        For i As Integer = ClsIO._dtWireOrg.Columns.Count - 1 To 0 Step -1
             If ClsIO._dtWireOrg.Columns(i).ColumnName = "完全種別名" Then
                 ClsIO._dtWireOrg.Columns.Remove(ClsIO._dtWireOrg.Columns("完全種別名"))
             End If

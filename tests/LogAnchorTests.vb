@@ -1,0 +1,132 @@
+Imports System.IO
+Imports System.Linq
+
+''' <summary>
+''' 根枷丸太 (log anchor): FrmKisakuMenu opened as the main menu opens it → 根枷丸太 → FrmRaltania (NegaRaltania.FrmMain),
+''' 計算 → FrmMain.calc → Cls.ClsCalc.Calc → FrmResult.
+''' </summary>
+Public Class LogAnchorTests
+
+    ''' <summary>The texts of FrmResult's labels and whether 印刷 was enabled, read while it was shown.</summary>
+    Private ReadOnly Shown As New Dictionary(Of String, String)
+    Private PrintEnabled As Boolean
+
+    ''' <summary>
+    ''' One guy wire, N = 1, CGS input (anchorage.md §2.1): FrmResult shows every check OK and both rows of the result
+    ''' hold the worked example's figures (row 0 SI, row 1 CGS).
+    ''' </summary>
+    <Fact>
+    Public Sub OneWireCalculatesWorkedExample()
+        Dim dt As DataTable = Calculate(Sub(f) Fill(f, "1000", 1))
+        Assert.Equal({20739.38D, 29.33D, 2650.72D, 706.86D, 11.79D, 0.71D, 1.33D, 24D}, Figures(dt.Rows(1)))
+        Assert.Equal({203.36D, 29.32D, 2650.72D, 706.86D, 1.16D, 0.07D, 1.33D, 23.96D}, Figures(dt.Rows(0)))
+        Assert.Contains("20739.38 [kgf]", Shown("lblNegaHikiageTairyoku"))
+        Assert.All({"lblOK1", "lblOK2_1", "lblOK2_2", "lblOK3"}, Sub(n) Assert.Equal("～ OK", Shown(n)))
+        Assert.True(PrintEnabled)
+    End Sub
+
+    ''' <summary>Two guy wires, N = 2, L = 1.00: the load at each attachment is T' = T/2 and the moment is T'・L.</summary>
+    <Fact>
+    Public Sub TwoWiresUseHalfLoadAtAttachment()
+        Dim dt As DataTable = Calculate(Sub(f) Fill(f, "1000", 2))
+        Assert.Equal({24686.46D, 34.91D, 5301.44D, 1413.72D, 9.43D, 0.35D, 0.33D, 48D}, Figures(dt.Rows(1)))
+    End Sub
+
+    ''' <summary>A load of 30000 kgf fails every check: each shows "～ Not OK" and 印刷 is disabled.</summary>
+    <Fact>
+    Public Sub OverloadShowsNotOk()
+        Calculate(Sub(f) Fill(f, "30000", 1))
+        Assert.Contains("(= 0.98 ) < 2.0", Shown("lblHikiageAnzenritsuResult"))
+        Assert.All({"lblOK1", "lblOK2_1", "lblOK2_2", "lblOK3"}, Sub(n) Assert.Equal("～ Not OK", Shown(n)))
+        Assert.False(PrintEnabled)
+    End Sub
+
+    ''' <summary>Without Wire.mdb (restore declined) FrmRaltania's 計算 is unavailable, as FrmMain's own button is.</summary>
+    <Fact>
+    Public Sub NoWireCatalogueDisablesCalculation()
+        File.Delete(Cls.ClsIO.WireMdbPath)
+        Dim enabled As Boolean = True
+        Open(Sub(f)
+                 enabled = Ctl(f, "btnKeisan").Enabled
+                 CType(Ctl(f, "btnPre"), Button).PerformClick()
+             End Sub, Modals.Choose(DialogResult.No))
+        File.Copy("./backup/Wire.mdb", Cls.ClsIO.WireMdbPath, True)
+        Assert.False(enabled)
+    End Sub
+
+    ''' <summary>
+    ''' Opens FrmKisakuMenu with an owner, as the main menu does, presses 根枷丸太 and runs drive on FrmRaltania; the
+    ''' other windows get answer. The menu is closed when drive has left FrmRaltania.
+    ''' </summary>
+    Private Sub Open(ByVal drive As Action(Of Form), ByVal answer As Action(Of Form))
+        Using owner As New Form, menu As New WindowsApplication1.FrmKisakuMenu
+            owner.Show()
+            Modals.Run(Sub() menu.ShowDialog(owner),
+                       Sub(f)
+                           If f Is menu Then
+                               f.BeginInvoke(New MethodInvoker(Sub() CType(Ctl(f, "btn1pon"), Button).PerformClick()))
+                           ElseIf TypeOf f Is WindowsApplication1.FrmRaltania Then
+                               f.BeginInvoke(New MethodInvoker(Sub()
+                                                                   drive(f)
+                                                                   menu.Close()
+                                                               End Sub))
+                           Else
+                               answer(f)
+                           End If
+                       End Sub)
+        End Using
+    End Sub
+
+    ''' <summary>Fills FrmRaltania through fill, presses 計算, keeps what FrmResult showed and returns FrmMain.DtCalcData.</summary>
+    Private Function Calculate(ByVal fill As Action(Of Form)) As DataTable
+        Directory.CreateDirectory(Cls.ClsIO.PLCDataDirPath)
+        File.Copy("./backup/Wire.mdb", Cls.ClsIO.WireMdbPath, True)
+        Shown.Clear()
+        Dim dt As DataTable = Nothing
+        Open(Sub(f)
+                 fill(f)
+                 CType(Ctl(f, "btnKeisan"), Button).PerformClick()
+                 dt = NegaRaltania.FrmMain.IstFrmMain.DtCalcData
+                 CType(Ctl(f, "btnPre"), Button).PerformClick()
+             End Sub,
+             Sub(f)
+                 If TypeOf f Is NegaRaltania.FrmResult Then
+                     For Each l In Modals.All(f).OfType(Of Label)()
+                         Shown(l.Name) = l.Text
+                     Next
+                     PrintEnabled = Ctl(f, "btnPrint").Enabled
+                     f.Close()
+                 Else
+                     Modals.Press(f)
+                 End If
+             End Sub)
+        Return dt
+    End Function
+
+    ''' <summary>The §2.1 example in CGS units with load t [kgf] and the given number of guy wires (N = wires, L = 1.00).</summary>
+    Private Sub Fill(ByVal f As Form, ByVal t As String, ByVal wires As Integer)
+        If Not CType(Ctl(f, "rdoTaniCgs"), RadioButton).Checked Then CType(Ctl(f, "rdoTaniCgs"), RadioButton).PerformClick()
+        CType(Ctl(f, "cmbRaltaniaSyubetsu"), ComboBox).SelectedIndex = 1          ' (針葉樹)あかまつ
+        CType(Ctl(f, "cmbWireSyurui"), ComboBox).SelectedIndex = 20               ' [21] 6×Fi(25) 20mm, Td 24000 kgf
+        CType(Ctl(f, "cmbShisenWireHonsuu"), ComboBox).SelectedIndex = wires - 1
+        CType(Ctl(f, "cmbDaitsukeWireHonsuu"), ComboBox).SelectedIndex = 0
+        CType(Ctl(f, "cmbNegaHonsuu"), ComboBox).SelectedIndex = wires - 1
+        For Each v In {"txtHikiageYuukouKakudo=30", "txtTaniJyuuryou=1800", "txtRaltaniaNagasa=2.50", "txtRaltaniaTyokkei=0.30",
+                       "txtRaltaniaKyoyouMage=135.0", "txtRaltaniaKyoyouSendan=15.5", "txtRaltaniaKyoyouShiatsu=25.0",
+                       "txtWireToritsukeKakudo=45", "txtNegaKajyuu=" & t, "txtNegaHukasa=2.00",
+                       "txtHikiageTairyokuAnzenritsu=2.0", "txtDaitsukiWireAnzenritsu=4.0"}
+            Ctl(f, v.Split("="c)(0)).Text = v.Split("="c)(1)
+        Next
+        If wires = 2 Then Ctl(f, "txtWireToritsukeichi").Text = "1.00"
+    End Sub
+
+    Private Shared Function Figures(ByVal r As DataRow) As Decimal()
+        Return {"根枷引揚耐力", "引揚発生安全率", "丸太断面係数", "丸太断面積", "発生曲応力度", "発生せん断応力度", "必要巻付け巾",
+                "台付ワイヤ発生安全率"}.Select(Function(c) CDec(r(c))).ToArray()
+    End Function
+
+    Private Shared Function Ctl(ByVal f As Form, ByVal name As String) As Control
+        Return f.Controls.Find(name, True)(0)
+    End Function
+
+End Class
