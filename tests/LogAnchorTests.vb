@@ -21,8 +21,7 @@ Public Class LogAnchorTests
         Assert.Equal({20739.38D, 29.33D, 2650.72D, 706.86D, 11.79D, 0.71D, 1.33D, 24D}, Figures(dt.Rows(1)))
         Assert.Equal({203.36D, 29.32D, 2650.72D, 706.86D, 1.16D, 0.07D, 1.33D, 23.96D}, Figures(dt.Rows(0)))
         Assert.Contains("20739.38 [kgf]", Shown("lblNegaHikiageTairyoku"))
-        Assert.All({"lblOK1", "lblOK2_1", "lblOK2_2", "lblOK3"}, Sub(n) Assert.Equal("～ OK", Shown(n)))
-        Assert.True(PrintEnabled)
+        AssertChecks("～ OK")
     End Sub
 
     ''' <summary>Two guy wires, N = 2, L = 1.00: the load at each attachment is T' = T/2 and the moment is T'・L.</summary>
@@ -37,8 +36,7 @@ Public Class LogAnchorTests
     Public Sub OverloadShowsNotOk()
         Calculate(Sub(f) Fill(f, "30000", 1))
         Assert.Contains("(= 0.98 ) < 2.0", Shown("lblHikiageAnzenritsuResult"))
-        Assert.All({"lblOK1", "lblOK2_1", "lblOK2_2", "lblOK3"}, Sub(n) Assert.Equal("～ Not OK", Shown(n)))
-        Assert.False(PrintEnabled)
+        AssertChecks("～ Not OK")
     End Sub
 
     ''' <summary>Without Wire.mdb (restore declined) FrmRaltania's 計算 is unavailable, as FrmMain's own button is.</summary>
@@ -118,6 +116,12 @@ Public Class LogAnchorTests
             Ctl(f, v.Split("="c)(0)).Text = v.Split("="c)(1)
         Next
         If wires = 2 Then Ctl(f, "txtWireToritsukeichi").Text = "1.00"
+    End Sub
+
+    ''' <summary>Every check on FrmResult showed mark; 印刷 was enabled only when all were OK.</summary>
+    Private Sub AssertChecks(ByVal mark As String)
+        Assert.All({"lblOK1", "lblOK2_1", "lblOK2_2", "lblOK3"}, Sub(n) Assert.Equal(mark, Shown(n)))
+        Assert.Equal(mark = "～ OK", PrintEnabled)
     End Sub
 
     Private Shared Function Figures(ByVal r As DataRow) As Decimal()
