@@ -281,8 +281,10 @@ Partial Public Class FrmConInput
     Private Sub FrmConInput_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' Only a close started by the user prompts. When the user answers Yes, Application.Exit
         ' closes the form again with a different CloseReason, so this prompt does not repeat. Any
-        ' answer other than Yes or No lets the close go ahead.
-        If e.CloseReason = CloseReason.UserClosing Then
+        ' answer other than Yes or No lets the close go ahead. 前へ and メインメニューへ hide the
+        ' form and then close it (Mono leaves the owner disabled after a modal form is only
+        ' hidden); a hidden form closes without asking.
+        If e.CloseReason = CloseReason.UserClosing AndAlso Visible Then
             Dim BtnMessage As DialogResult
             BtnMessage = S008DblEndless.MSG_ProgramExit
             If BtnMessage = DialogResult.Yes Then

@@ -177,6 +177,7 @@ Partial Public Class FrmConInput
             Case 0  '標準計算
                 Owner.Show()
                 Call Me.Hide()
+                Me.Close()
                 '================================
                 ' 次の画面へ
                 '================================
@@ -225,6 +226,7 @@ Partial Public Class FrmConInput
                     ' owner.
                     Owner.Owner.Show()
                     Call Me.Hide()
+                    Me.Close()
                 End If
                 '================================
         End Select
