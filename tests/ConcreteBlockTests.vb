@@ -82,7 +82,7 @@ Public Class ConcreteBlockTests
         ds.Tables.Add("索道名").Columns.Add("索道名")
         ds.Tables("索道名").Rows.Add("試験索道")
         Dim r As DataTable = ds.Tables.Add("ワイヤ検討結果")
-        For Each c In {"HSAKUTMAX", "OTT", "TNMAX"}
+        For Each c In {"HSAKUTMAX", "TSMAX1", "TNMAX"}
             r.Columns.Add(c, GetType(Decimal))
         Next
         r.Rows.Add(2500D, 800D, 600D)

@@ -99,7 +99,7 @@ Public Class FrmConSansyo
         ' 入力画面の T と同じ桁数（CGS 小数 2 桁、SI 小数 1 桁）
         Dim fmt As String = If(m_kgf, "0.00", "0.0")
         lblTsmax.Text = Format(CDec(row.Item("HSAKUTMAX")) / div, fmt)
-        lblTomax.Text = Format(CDec(row.Item("OTT")) / div, fmt)
+        lblTomax.Text = Format(CDec(row.Item("TSMAX1")) / div, fmt)
         lblTmmax.Text = Format(CDec(row.Item("TNMAX")) / div, fmt)
         ' 表示した値で合計するので、表の値と T が食い違わない
         lblKaju.Text = Format(CDec(lblTsmax.Text) + 2 * CDec(lblTomax.Text) + CDec(lblTmmax.Text), fmt)
