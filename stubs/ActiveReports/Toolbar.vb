@@ -132,7 +132,10 @@ Namespace Global.DataDynamics.ActiveReports.Toolbar
         End Property
 
         Friend Sub Rebuild()
-            Strip.Items.Clear()
+            ' One by one from the end: Mono's Items.Clear() throws once an auto-scaled form has laid the strip out.
+            For i As Integer = Strip.Items.Count - 1 To 0 Step -1
+                Strip.Items.RemoveAt(i)
+            Next
             For Each t As Tool In Tools
                 If TypeOf t Is Separator Then
                     Strip.Items.Add(New ToolStripSeparator)
