@@ -71,6 +71,23 @@ Public Class WireStudyTests
     End Sub
 
     ''' <summary>
+    ''' After a unit switch (which clears the ropes) the ropes are chosen again but no modulus is entered: 計算
+    ''' names the empty 弾性係数.
+    ''' </summary>
+    <Fact>
+    Public Sub UnitSwitchLeavesTheModulusToBeEntered()
+        Modals.Said.Clear()
+        Using owner As New Form, menu As New FrmWireRikakuKentouMenu
+            Study(Sub() menu.ShowDialog(owner), Nothing, change:=
+                  Sub(f)
+                      PoleLoadTests.Click(f, "rdoKn")
+                      PickRopes(f)
+                  End Sub)
+        End Using
+        Assert.Contains(Modals.Said, Function(s) s.Contains("主索ワイヤーロープの【弾性係数】が未入力です。"))
+    End Sub
+
+    ''' <summary>
     ''' Runs start and answers the study's windows as a user would: 新規データ作成 on the menu; on the input form the
     ''' worked example (new data, then change) or nothing (a loaded file), then 計算, and it is closed; on FrmDataSansyo unit kgf and 選択; on the
     ''' result the figures in kgf and kN are read, 登録 saves to saveTo when given, and the result is closed.
@@ -93,10 +110,15 @@ Public Class WireStudyTests
                                            End Sub)
                 ElseIf TypeOf f Is FrmWireSakuRikakuJoken Then
                     PoleLoadTests.Later(f, Sub()
-                                               If Not loaded Then EnterWorkedExample(f)
-                                               If change IsNot Nothing Then change(f)
-                                               PoleLoadTests.Click(f, "btnNext")
-                                               f.Close()
+                                               Try
+                                                   If Not loaded Then EnterWorkedExample(f)
+                                                   If change IsNot Nothing Then change(f)
+                                                   PoleLoadTests.Click(f, "btnNext")
+                                               Catch ex As Exception
+                                                   Modals.Said.Add(ex.GetType().Name & "|" & ex.Message)
+                                               Finally
+                                                   f.Close()
+                                               End Try
                                            End Sub)
                 ElseIf TypeOf f Is FrmWireZensakukekka Then
                     PoleLoadTests.Later(f, Sub()
@@ -126,10 +148,6 @@ Public Class WireStudyTests
     Private Shared Sub EnterWorkedExample(ByVal f As Form)
         Dim find = Function(n As String) PoleLoadTests.Find(f, n)
         Dim cell = Sub(grid As String, r As Integer, c As Integer, v As String) CType(find(grid), DataGridView).Rows(r).Cells(c).Value = v
-        Dim pick = Sub(cmb As String, item As String)
-                       Dim cb = CType(find(cmb), ComboBox)
-                       cb.SelectedIndex = cb.Items.Cast(Of Object)().ToList().FindIndex(Function(x) x.ToString().EndsWith(item))
-                   End Sub
         If CType(find("rdoKn"), RadioButton).Checked Then PoleLoadTests.Click(f, "rdoKgf")
         find("txtSakuName").Text = "試験索道"
         CType(find("cmbKeikan"), ComboBox).SelectedIndex = 1
@@ -137,7 +155,7 @@ Public Class WireStudyTests
         cell("DataGridView1", 1, 1, "180.0") : cell("DataGridView1", 1, 2, "-10.0")
         CType(find("cmbRikakuKeikan"), ComboBox).SelectedIndex = 0
         cell("DataGridView2", 0, 0, "1") : cell("DataGridView2", 0, 1, "100.0") : cell("DataGridView2", 0, 2, "5.0") : cell("DataGridView2", 0, 3, "20.0")
-        pick("cmbWireSyu", "6×Fi(25) A種 20[mm]") : pick("cmbWireYoko", "6×Fi(25) A種 12[mm]") : pick("cmbWireMaki", "6×Fi(25) A種 12[mm]")
+        PickRopes(f)
         For Each g In {"DataGridView_Syu", "DataGridView_Yoko", "DataGridView_Maki"}
             cell(g, 0, 4, "10.000")
         Next
@@ -145,6 +163,14 @@ Public Class WireStudyTests
                        ({"txtP1", "1000"}), ({"txtP2", "300"}), ({"txtP3", "50"}), ({"txtht", "30.00"}), ({"txth", "20.00"}), ({"txtL0", "0.50"}),
                        ({"txtt", "10"}), ({"txtAr", "0.30"}), ({"txtAh", "1.00"}), ({"txtuv", "30.00"}), ({"txtv", "100"}), ({"txtη", "80"})}
             find(v(0)).Text = v(1)
+        Next
+    End Sub
+
+    ''' <summary>The worked example's ropes chosen in the three rope combos.</summary>
+    Private Shared Sub PickRopes(ByVal f As Form)
+        For Each v In {({"cmbWireSyu", "6×Fi(25) A種 20[mm]"}), ({"cmbWireYoko", "6×Fi(25) A種 12[mm]"}), ({"cmbWireMaki", "6×Fi(25) A種 12[mm]"})}
+            Dim cb = CType(PoleLoadTests.Find(f, v(0)), ComboBox)
+            cb.SelectedIndex = cb.Items.Cast(Of Object)().ToList().FindIndex(Function(x) x.ToString().EndsWith(v(1)))
         Next
     End Sub
 

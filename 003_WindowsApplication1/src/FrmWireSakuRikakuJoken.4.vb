@@ -444,7 +444,7 @@ Jump:
 
         'クリア
         For i As Integer = 0 To 4
-            ' The grid cells are set to Nothing here. Clear_unit sets them to "" instead.
+            ' Nothing, as Clear_unit and cmbWireSet do: CheckDatagridNULL reports only Nothing as empty.
             DataGridView_Syu.Rows(0).Cells(i).Value = Nothing
             DataGridView_Yoko.Rows(0).Cells(i).Value = Nothing
             DataGridView_Maki.Rows(0).Cells(i).Value = Nothing
@@ -466,9 +466,9 @@ Jump:
 
         'クリア
         For i As Integer = 0 To 4
-            DataGridView_Syu.Rows(0).Cells(i).Value = ""
-            DataGridView_Yoko.Rows(0).Cells(i).Value = ""
-            DataGridView_Maki.Rows(0).Cells(i).Value = ""
+            DataGridView_Syu.Rows(0).Cells(i).Value = Nothing
+            DataGridView_Yoko.Rows(0).Cells(i).Value = Nothing
+            DataGridView_Maki.Rows(0).Cells(i).Value = Nothing
         Next
 
     End Sub
