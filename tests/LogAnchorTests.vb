@@ -48,7 +48,7 @@ Public Class LogAnchorTests
                  enabled = Ctl(f, "btnKeisan").Enabled
                  CType(Ctl(f, "btnPre"), Button).PerformClick()
              End Sub, Modals.Choose(DialogResult.No))
-        File.Copy("./backup/Wire.mdb", Cls.ClsIO.WireMdbPath, True)
+        RestoreWireMdb()
         Assert.False(enabled)
     End Sub
 
@@ -77,8 +77,7 @@ Public Class LogAnchorTests
 
     ''' <summary>Fills FrmRaltania through fill, presses 計算, keeps what FrmResult showed and returns FrmMain.DtCalcData.</summary>
     Private Function Calculate(ByVal fill As Action(Of Form)) As DataTable
-        Directory.CreateDirectory(Cls.ClsIO.PLCDataDirPath)
-        File.Copy("./backup/Wire.mdb", Cls.ClsIO.WireMdbPath, True)
+        RestoreWireMdb()
         Shown.Clear()
         Dim dt As DataTable = Nothing
         Open(Sub(f)
@@ -100,6 +99,11 @@ Public Class LogAnchorTests
              End Sub)
         Return dt
     End Function
+
+    Private Shared Sub RestoreWireMdb()
+        Directory.CreateDirectory(Cls.ClsIO.PLCDataDirPath)
+        File.Copy("./backup/Wire.mdb", Cls.ClsIO.WireMdbPath, True)
+    End Sub
 
     ''' <summary>The §2.1 example in CGS units with load t [kgf] and the given number of guy wires (N = wires, L = 1.00).</summary>
     Private Sub Fill(ByVal f As Form, ByVal t As String, ByVal wires As Integer)
