@@ -499,7 +499,7 @@ Partial Public Class ARptResult_W2
         Me.TextBox3.Left = 0.9819552!
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Style = "white-space: nowrap; vertical-align: middle; "
-        Me.TextBox3.Text = "土の単位重量 We ・・・・・・・・・・・・・・・・・・・・・"
+        Me.TextBox3.Text = "土の単位重量 We ・・・・・・・・・・・・・・・・・・・"
         Me.TextBox3.Top = 1.496063!
         Me.TextBox3.Width = 3.873221!
         '
@@ -510,7 +510,7 @@ Partial Public Class ARptResult_W2
         Me.TextBox4.Left = 0.9819552!
         Me.TextBox4.Name = "TextBox4"
         Me.TextBox4.Style = "white-space: nowrap; vertical-align: middle; "
-        Me.TextBox4.Text = "引揚力に抵抗する土の有効角度 θ ・・・・・・・・・・・・"
+        Me.TextBox4.Text = "引揚力に抵抗する土の有効角度 θ ・・・・・・・・・・"
         Me.TextBox4.Top = 1.7427!
         Me.TextBox4.Width = 3.873221!
         '
