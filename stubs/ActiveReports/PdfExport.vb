@@ -1,8 +1,8 @@
 ' Stand-in for the ActiveReports report engine (its PDF export), written from the program's callers:
 ' Export writes the document's pages to a PDF file, each page with its texts at their places and
 ' its lines and boxes (pictures are left out). The texts use the Japanese font HeiseiKakuGo-W5,
-' which PDF readers supply themselves (not embedded), in UTF-16 (UniJIS-UCS2-HW-H: half-width
-' Latin letters), so Japanese text stays readable and searchable.
+' which PDF readers supply themselves (not embedded), in UTF-16 (UniJIS-UCS2-H, with the Latin letters and
+' half-width kana set half-width), so Japanese text stays readable and searchable.
 
 Imports System.IO
 Imports System.Text
@@ -23,12 +23,12 @@ Namespace Global.DataDynamics.ActiveReports.Export.Pdf
                 "<< /Type /Catalog /Pages 2 0 R >>",
                 "<< /Type /Pages /Count " & pages.Count & " /Kids [" &
                     String.Join(" ", pages.Select(Function(p, i) (4 + 2 * i) & " 0 R")) & "] >>",
-                "<< /Type /Font /Subtype /Type0 /BaseFont /HeiseiKakuGo-W5 /Encoding /UniJIS-UCS2-HW-H " &
+                "<< /Type /Font /Subtype /Type0 /BaseFont /HeiseiKakuGo-W5 /Encoding /UniJIS-UCS2-H " &
                     "/DescendantFonts [<< /Type /Font /Subtype /CIDFontType0 /BaseFont /HeiseiKakuGo-W5 " &
                     "/CIDSystemInfo << /Registry (Adobe) /Ordering (Japan1) /Supplement 2 >> " &
                     "/FontDescriptor << /Type /FontDescriptor /FontName /HeiseiKakuGo-W5 /Flags 4 " &
                     "/FontBBox [-92 -250 1010 922] /ItalicAngle 0 /Ascent 752 /Descent -250 /CapHeight 737 /StemV 114 >> " &
-                    "/DW 1000 /W [231 632 500] >>] >>"}
+                    "/DW 1000 /W [1 95 500 327 389 500] >>] >>"}
             For i As Integer = 0 To pages.Count - 1
                 Dim content As String = PageContent(pages(i))
                 objects.Add(String.Format(Globalization.CultureInfo.InvariantCulture,
