@@ -87,6 +87,9 @@ Public Class ConcreteBlockTests
         Next
         r.Rows.Add(2500D, 800D, 600D)
         r.Rows.Add(24.5D, 7.8D, 5.9D)
+        For Each n In {"径間データ", "検討径間データ", "入力ワイヤデータ", "設計条件データ"}
+            ds.Tables.Add(n)
+        Next
         DblSakuCal.ModKansuu.DataFileSave(ds, Path.Combine(folder, "a.dat"))
         File.WriteAllText(Path.Combine(folder, "b.dat"), "not a design")
         Dim t As String = "", broken As Object() = Nothing

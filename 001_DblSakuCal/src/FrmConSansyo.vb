@@ -50,8 +50,7 @@ Public Class FrmConSansyo
         For ln As Integer = 0 To count - 1
             Dim ds As DataSet = ModKansuu.DataFileLoad(filePass(ln))
             fileView.Rows(ln).Cells(0).Value = System.IO.Path.GetFileName(filePass(ln))
-            If ds IsNot Nothing AndAlso ds.Tables.Contains("索道名") AndAlso ds.Tables.Contains("ワイヤ検討結果") _
-                    AndAlso ds.Tables("ワイヤ検討結果").Rows.Count >= 2 Then
+            If ds IsNot Nothing Then
                 m_kekka(ln) = ds.Tables("ワイヤ検討結果")
                 fileView.Rows(ln).Cells(1).Value = ds.Tables("索道名").Rows(0).Item("索道名")
             Else

@@ -10,6 +10,9 @@ Public Module ModKansuu
     ''' <summary>Extension of a saved ropeway design file.</summary>
     Public Const DATA_FILE_EXT As String = ".dat"
 
+    ''' <summary>Tables of a design file (ワイヤ検討結果: row 0 = CGS, row 1 = SI).</summary>
+    Private ReadOnly DATA_TABLES() As String = {"索道名", "径間データ", "検討径間データ", "入力ワイヤデータ", "設計条件データ", "ワイヤ検討結果"}
+
     ''' <summary>Folder chosen last, offered again by the next choice.</summary>
     Private m_LastFolder As String = ""
 
@@ -44,16 +47,26 @@ Public Module ModKansuu
     End Sub
 
     ''' <summary>Reads a design file back.</summary>
-    ''' <returns>The DataSet, or Nothing when the file can't be read as one.</returns>
+    ''' <returns>
+    ''' The DataSet, or Nothing when the file is not a design: not a DataSet, a table missing, no ropeway name or
+    ''' not both result rows.
+    ''' </returns>
     Public Function DataFileLoad(ByVal path As String) As DataSet
+        Dim ds As DataSet
         Try
             Using fs As New FileStream(path, FileMode.Open, FileAccess.Read)
                 Dim bf As New BinaryFormatter
-                Return TryCast(bf.Deserialize(fs), DataSet)
+                ds = TryCast(bf.Deserialize(fs), DataSet)
             End Using
         Catch ex As Exception
             Return Nothing
         End Try
+        If ds Is Nothing Then Return Nothing
+        For Each tbl As String In DATA_TABLES
+            If Not ds.Tables.Contains(tbl) Then Return Nothing
+        Next
+        If ds.Tables("索道名").Rows.Count = 0 OrElse ds.Tables("ワイヤ検討結果").Rows.Count < 2 Then Return Nothing
+        Return ds
     End Function
 
 End Module

@@ -27,9 +27,6 @@ Module modFileIO
         Dim tmmax() As Double
     End Structure
 
-    ''' <summary>登録データのテーブル名</summary>
-    Private ReadOnly DATA_TABLES() As String = {"索道名", "径間データ", "検討径間データ", "入力ワイヤデータ", "設計条件データ", "ワイヤ検討結果"}
-
     ''' <summary>
     ''' 参照ファイルのフォルダを選択します。
     ''' </summary>
@@ -65,7 +62,7 @@ Module modFileIO
             data(i).tomax = New Double(1) {}
             data(i).tmmax = New Double(1) {}
 
-            Dim ds As DataSet = ReadDataFile(filePass(i))
+            Dim ds As DataSet = ModKansuu.DataFileLoad(filePass(i))
             If ds IsNot Nothing Then
                 data(i).ok = True
                 data(i).saku = ds.Tables("索道名").Rows(0).Item("索道名").ToString
@@ -86,7 +83,7 @@ Module modFileIO
     ''' <param name="wire">True = ワイヤ及び離隔検討（g_*）、False = 支柱の荷重計算（g_*_s）へ読み込む</param>
     ''' <returns>True = 正常、False = 読込エラー（メッセージ表示済み）</returns>
     Public Function fileImport(ByVal fileName As String, ByVal wire As Boolean) As Boolean
-        Dim ds As DataSet = ReadDataFile(fileName)
+        Dim ds As DataSet = ModKansuu.DataFileLoad(fileName)
         If ds Is Nothing Then
             MessageBoxCust.Show("ファイルを読み込めませんでした。" & vbNewLine & Path.GetFileName(fileName), _
                                 "読込エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -150,19 +147,6 @@ Module modFileIO
                                 MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return dlg.FileName
         End Using
-    End Function
-
-    ''' <summary>
-    ''' 参照ファイルを読み込みます。登録データの 6 テーブルが揃っていなければ Nothing です。
-    ''' </summary>
-    Private Function ReadDataFile(ByVal fileName As String) As DataSet
-        Dim ds As DataSet = ModKansuu.DataFileLoad(fileName)
-        If ds Is Nothing Then Return Nothing
-        For Each tbl As String In DATA_TABLES
-            If Not ds.Tables.Contains(tbl) Then Return Nothing
-        Next
-        If ds.Tables("索道名").Rows.Count = 0 OrElse ds.Tables("ワイヤ検討結果").Rows.Count < 2 Then Return Nothing
-        Return ds
     End Function
 
 End Module
