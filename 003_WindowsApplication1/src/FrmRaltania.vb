@@ -60,7 +60,7 @@ Public Class FrmRaltania
     '   Wire.mdb が無い場合は FrmMain の計算ボタンと同じく「計算」を使用不可にする
     '****************************************
     Private Sub FrmRaltania_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        btnKeisan.Enabled = IO.File.Exists(Cls.ClsIO.PLCDataDirPath & Cls.ClsIO.WireMdbName)
+        btnKeisan.Enabled = IO.File.Exists(Cls.ClsIO.WireMdbPath)
     End Sub
 
     '****************************************
