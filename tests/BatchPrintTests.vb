@@ -14,17 +14,17 @@ Public Class BatchPrintTests
         PoleLoadTests.OnKaju(PoleLoadTests.SaveDesign("一括印刷"),
             Sub(f)
                 PoleLoadTests.Calculate(f, 2)
-                PoleLoadTests.Click(f, "rdoKn")
+                Modals.Click(f, "rdoKn")
                 kN = PoleLoadTests.Results(f)
-                PoleLoadTests.Click(f, "btnAllPrint")
+                Modals.Click(f, "btnAllPrint")
             End Sub,
             Sub(f)
                 If TypeOf f Is FrmAllPrint Then
-                    offered = {"chkWire", "chkShityu"}.Select(Function(n) PoleLoadTests.Find(f, n).Enabled).ToArray()
-                    CType(PoleLoadTests.Find(f, "chkWire"), CheckBox).Checked = True
-                    CType(PoleLoadTests.Find(f, "chkShityu"), CheckBox).Checked = True
-                    CType(PoleLoadTests.Find(f, "rdoKn"), RadioButton).Checked = True
-                    PoleLoadTests.Later(f, Sub() PoleLoadTests.Click(f, "btnPrint"))
+                    offered = {"chkWire", "chkShityu"}.Select(Function(n) Modals.Find(f, n).Enabled).ToArray()
+                    CType(Modals.Find(f, "chkWire"), CheckBox).Checked = True
+                    CType(Modals.Find(f, "chkShityu"), CheckBox).Checked = True
+                    CType(Modals.Find(f, "rdoKn"), RadioButton).Checked = True
+                    Modals.Later(f, Sub() Modals.Click(f, "btnPrint"))
                 ElseIf TypeOf f Is Viewer Then
                     Dim doc = Modals.All(f).OfType(Of DataDynamics.ActiveReports.Viewer.Viewer)().First().Document
                     pages = CType(doc.Pages.GetType().GetField("Items", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(doc.Pages), IList)

@@ -39,7 +39,7 @@ Public Class ConcreteBlockTests
     Public Sub MissingWireGetsMessage()
         Calculate(Sub(f)
                       Fill(f, "10", False)
-                      CType(Ctl(f, "cmbWire"), ComboBox).SelectedIndex = -1
+                      CType(Find(f, "cmbWire"), ComboBox).SelectedIndex = -1
                   End Sub)
         Assert.Contains("入力チェック|「台付ワイヤ」が選択されていません。", Modals.Said)
         Assert.Empty(Shown)
@@ -54,12 +54,12 @@ Public Class ConcreteBlockTests
         File.Delete(pdf)
         Calculate(Sub(f) Fill(f, "10", True), Sub(f)
                                                   If TypeOf f Is DblSakuCal.FrmCalResult Then
-                                                      f.BeginInvoke(New MethodInvoker(Sub() CType(Ctl(f, "btnNext"), Button).PerformClick()))
+                                                      f.BeginInvoke(New MethodInvoker(Sub() CType(Find(f, "btnNext"), Button).PerformClick()))
                                                   ElseIf TypeOf f Is DblSakuCal.dlgConTyuusyaku Then
-                                                      Ctl(f, "txtTyuusyaku").Text = "試験"
-                                                      f.BeginInvoke(New MethodInvoker(Sub() CType(Ctl(f, "OK_Button"), Button).PerformClick()))
+                                                      Find(f, "txtTyuusyaku").Text = "試験"
+                                                      f.BeginInvoke(New MethodInvoker(Sub() CType(Find(f, "OK_Button"), Button).PerformClick()))
                                                   ElseIf TypeOf f Is DblSakuCal.FrmConActRpt Then
-                                                      Dim v = CType(Ctl(f, "Viewer1"), DataDynamics.ActiveReports.Viewer.Viewer)
+                                                      Dim v = CType(Find(f, "Viewer1"), DataDynamics.ActiveReports.Viewer.Viewer)
                                                       Call New DataDynamics.ActiveReports.Export.Pdf.PdfExport().Export(v.Document, pdf)
                                                       f.Close()
                                                       Application.OpenForms.OfType(Of DblSakuCal.FrmCalResult)().First().Close()
@@ -94,7 +94,7 @@ Public Class ConcreteBlockTests
         File.WriteAllText(Path.Combine(folder, "b.dat"), "not a design")
         Dim t As String = "", broken As Object() = Nothing
         Open(Sub(f)
-                 If Not CType(Ctl(f, "rdoKgf"), RadioButton).Checked Then CType(Ctl(f, "rdoKgf"), RadioButton).PerformClick()
+                 If Not CType(Find(f, "rdoKgf"), RadioButton).Checked Then CType(Find(f, "rdoKgf"), RadioButton).PerformClick()
                  ' as ヘルプ→基礎に加わる荷重 T 参照 does once the folder is chosen
                  Dim count As Integer
                  Dim sansyo As New DblSakuCal.FrmConSansyo
@@ -102,12 +102,12 @@ Public Class ConcreteBlockTests
                  sansyo.SakudouNameShow(files, count)
                  sansyo.TaniServe(True)
                  sansyo.Show(f)
-                 Dim grid = CType(Ctl(sansyo, "fileView"), DataGridView)
+                 Dim grid = CType(Find(sansyo, "fileView"), DataGridView)
                  grid.CurrentCell = grid.Rows(0).Cells(0)
-                 CType(Ctl(sansyo, "btnSansyo"), Button).PerformClick()
-                 t = Ctl(f, "txtT").Text
+                 CType(Find(sansyo, "btnSansyo"), Button).PerformClick()
+                 t = Find(f, "txtT").Text
                  grid.CurrentCell = grid.Rows(1).Cells(0)
-                 broken = {Ctl(sansyo, "lblKaju").Text, Ctl(sansyo, "btnSansyo").Enabled}
+                 broken = {Find(sansyo, "lblKaju").Text, Find(sansyo, "btnSansyo").Enabled}
                  sansyo.Close()
              End Sub, AddressOf Modals.Press)
         Assert.Equal("4.70", t)
@@ -121,23 +121,10 @@ Public Class ConcreteBlockTests
     Private Sub Open(ByVal drive As Action(Of Form), ByVal answer As Action(Of Form))
         Directory.CreateDirectory(DblSakuCal.ClsDB.PLCDataDirPath)
         File.Copy("./backup/Wire.mdb", DblSakuCal.ClsDB.WireMdbPath, True)
-        Using owner As New Form, menu As New WindowsApplication1.FrmKisakuMenu
-            owner.Show()
-            Modals.Run(Sub() menu.ShowDialog(owner),
-                       Sub(f)
-                           If f Is menu Then
-                               f.BeginInvoke(New MethodInvoker(Sub() CType(Ctl(f, "btnCon"), Button).PerformClick()))
-                           ElseIf TypeOf f Is DblSakuCal.FrmConInput Then
-                               f.BeginInvoke(New MethodInvoker(Sub()
-                                                                   drive(f)
-                                                                   CType(Ctl(f, "btnMenu"), Button).PerformClick()
-                                                                   menu.Close()
-                                                               End Sub))
-                           Else
-                               answer(f)
-                           End If
-                       End Sub)
-        End Using
+        LogAnchorTests.FromKisakuMenu(Of DblSakuCal.FrmConInput)("btnCon", Sub(f)
+                                                                          drive(f)
+                                                                          Click(f, "btnMenu")
+                                                                      End Sub, answer)
     End Sub
 
     ''' <summary>Fills FrmConInput through fill and presses 計算; FrmCalResult's labels are kept, in both unit views.</summary>
@@ -146,19 +133,19 @@ Public Class ConcreteBlockTests
         Modals.Said.Clear()
         Open(Sub(f)
                  fill(f)
-                 CType(Ctl(f, "btnNext"), Button).PerformClick()
+                 CType(Find(f, "btnNext"), Button).PerformClick()
              End Sub,
              Sub(f)
                  If TypeOf f Is DblSakuCal.FrmCalResult AndAlso Shown.Count = 0 Then
                      For Each l In Modals.All(f).OfType(Of Label)()
                          Shown(l.Name) = l.Text
                      Next
-                     PrintEnabled = Ctl(f, "btnNext").Enabled
-                     CType(Ctl(f, "rdoKgf"), RadioButton).PerformClick()
+                     PrintEnabled = Find(f, "btnNext").Enabled
+                     CType(Find(f, "rdoKgf"), RadioButton).PerformClick()
                      For Each l In Modals.All(f).OfType(Of Label)()
                          Shown("CGS:" & l.Name) = l.Text
                      Next
-                     CType(Ctl(f, "rdoKn"), RadioButton).PerformClick()
+                     CType(Find(f, "rdoKn"), RadioButton).PerformClick()
                  End If
                  If answer IsNot Nothing Then
                      answer(f)
@@ -172,23 +159,19 @@ Public Class ConcreteBlockTests
 
     ''' <summary>The §6.1 sample in SI units with load t [kN], with or without the anchor check.</summary>
     Private Sub Fill(ByVal f As Form, ByVal t As String, ByVal anka As Boolean)
-        If Not CType(Ctl(f, "rdoKn"), RadioButton).Checked Then CType(Ctl(f, "rdoKn"), RadioButton).PerformClick()
-        CType(Ctl(f, "cmbWire"), ComboBox).SelectedIndex = 0                   ' [1] 6×19 8mm, Td 31.1 kN
-        CType(Ctl(f, "ChkAnka"), CheckBox).Checked = anka
+        If Not CType(Find(f, "rdoKn"), RadioButton).Checked Then CType(Find(f, "rdoKn"), RadioButton).PerformClick()
+        CType(Find(f, "cmbWire"), ComboBox).SelectedIndex = 0                   ' [1] 6×19 8mm, Td 31.1 kN
+        CType(Find(f, "ChkAnka"), CheckBox).Checked = anka
         For Each v In {"txtγe=1.60", "txtq=589.0", "txtqf=392.0", "txtθ=30", "txtγc=2.30", "txtμ=0.50", "txtT=" & t,
                        "txtα=40", "txtB1=2.00", "txtB2=3.00", "txth1=2.00", "txtSunT=1.00", "txtHw=0.00", "txtWireHonsu=2",
                        "txtF=2.0", "txtFd=4.0"}
-            Ctl(f, v.Split("="c)(0)).Text = v.Split("="c)(1)
+            Find(f, v.Split("="c)(0)).Text = v.Split("="c)(1)
         Next
         If anka Then
             For Each v In {"txtd=5.00", "txtAnkaHonsu=2", "txtτ=1.2", "txtσta=167.0", "txtσsa=96.0"}
-                Ctl(f, v.Split("="c)(0)).Text = v.Split("="c)(1)
+                Find(f, v.Split("="c)(0)).Text = v.Split("="c)(1)
             Next
         End If
     End Sub
-
-    Private Shared Function Ctl(ByVal f As Control, ByVal name As String) As Control
-        Return f.Controls.Find(name, True)(0)
-    End Function
 
 End Class

@@ -45,8 +45,8 @@ Public Class LogAnchorTests
         File.Delete(Cls.ClsIO.WireMdbPath)
         Dim enabled As Boolean = True
         Open(Sub(f)
-                 enabled = Ctl(f, "btnKeisan").Enabled
-                 CType(Ctl(f, "btnPre"), Button).PerformClick()
+                 enabled = Find(f, "btnKeisan").Enabled
+                 CType(Find(f, "btnPre"), Button).PerformClick()
              End Sub, Modals.Choose(DialogResult.No))
         RestoreWireMdb()
         Assert.False(enabled)
@@ -54,16 +54,24 @@ Public Class LogAnchorTests
 
     ''' <summary>
     ''' Opens FrmKisakuMenu with an owner, as the main menu does, presses 根枷丸太 and runs drive on FrmRaltania; the
-    ''' other windows get answer. The menu is closed when drive has left FrmRaltania.
+    ''' other windows get answer.
     ''' </summary>
     Private Sub Open(ByVal drive As Action(Of Form), ByVal answer As Action(Of Form))
+        FromKisakuMenu(Of WindowsApplication1.FrmRaltania)("btn1pon", drive, answer)
+    End Sub
+
+    ''' <summary>
+    ''' Opens FrmKisakuMenu with an owner, as the main menu does, presses button and runs drive on the form of type T
+    ''' it opens; the other windows get answer. The menu is closed when drive has left that form.
+    ''' </summary>
+    Friend Shared Sub FromKisakuMenu(Of T As Form)(ByVal button As String, ByVal drive As Action(Of Form), ByVal answer As Action(Of Form))
         Using owner As New Form, menu As New WindowsApplication1.FrmKisakuMenu
             owner.Show()
             Modals.Run(Sub() menu.ShowDialog(owner),
                        Sub(f)
                            If f Is menu Then
-                               f.BeginInvoke(New MethodInvoker(Sub() CType(Ctl(f, "btn1pon"), Button).PerformClick()))
-                           ElseIf TypeOf f Is WindowsApplication1.FrmRaltania Then
+                               f.BeginInvoke(New MethodInvoker(Sub() CType(Find(f, button), Button).PerformClick()))
+                           ElseIf TypeOf f Is T Then
                                f.BeginInvoke(New MethodInvoker(Sub()
                                                                    drive(f)
                                                                    menu.Close()
@@ -82,16 +90,16 @@ Public Class LogAnchorTests
         Dim dt As DataTable = Nothing
         Open(Sub(f)
                  fill(f)
-                 CType(Ctl(f, "btnKeisan"), Button).PerformClick()
+                 CType(Find(f, "btnKeisan"), Button).PerformClick()
                  dt = NegaRaltania.FrmMain.IstFrmMain.DtCalcData
-                 CType(Ctl(f, "btnPre"), Button).PerformClick()
+                 CType(Find(f, "btnPre"), Button).PerformClick()
              End Sub,
              Sub(f)
                  If TypeOf f Is NegaRaltania.FrmResult Then
                      For Each l In Modals.All(f).OfType(Of Label)()
                          Shown(l.Name) = l.Text
                      Next
-                     PrintEnabled = Ctl(f, "btnPrint").Enabled
+                     PrintEnabled = Find(f, "btnPrint").Enabled
                      f.Close()
                  Else
                      Modals.Press(f)
@@ -107,19 +115,19 @@ Public Class LogAnchorTests
 
     ''' <summary>The §2.1 example in CGS units with load t [kgf] and the given number of guy wires (N = wires, L = 1.00).</summary>
     Private Sub Fill(ByVal f As Form, ByVal t As String, ByVal wires As Integer)
-        If Not CType(Ctl(f, "rdoTaniCgs"), RadioButton).Checked Then CType(Ctl(f, "rdoTaniCgs"), RadioButton).PerformClick()
-        CType(Ctl(f, "cmbRaltaniaSyubetsu"), ComboBox).SelectedIndex = 1          ' (針葉樹)あかまつ
-        CType(Ctl(f, "cmbWireSyurui"), ComboBox).SelectedIndex = 20               ' [21] 6×Fi(25) 20mm, Td 24000 kgf
-        CType(Ctl(f, "cmbShisenWireHonsuu"), ComboBox).SelectedIndex = wires - 1
-        CType(Ctl(f, "cmbDaitsukeWireHonsuu"), ComboBox).SelectedIndex = 0
-        CType(Ctl(f, "cmbNegaHonsuu"), ComboBox).SelectedIndex = wires - 1
+        If Not CType(Find(f, "rdoTaniCgs"), RadioButton).Checked Then CType(Find(f, "rdoTaniCgs"), RadioButton).PerformClick()
+        CType(Find(f, "cmbRaltaniaSyubetsu"), ComboBox).SelectedIndex = 1          ' (針葉樹)あかまつ
+        CType(Find(f, "cmbWireSyurui"), ComboBox).SelectedIndex = 20               ' [21] 6×Fi(25) 20mm, Td 24000 kgf
+        CType(Find(f, "cmbShisenWireHonsuu"), ComboBox).SelectedIndex = wires - 1
+        CType(Find(f, "cmbDaitsukeWireHonsuu"), ComboBox).SelectedIndex = 0
+        CType(Find(f, "cmbNegaHonsuu"), ComboBox).SelectedIndex = wires - 1
         For Each v In {"txtHikiageYuukouKakudo=30", "txtTaniJyuuryou=1800", "txtRaltaniaNagasa=2.50", "txtRaltaniaTyokkei=0.30",
                        "txtRaltaniaKyoyouMage=135.0", "txtRaltaniaKyoyouSendan=15.5", "txtRaltaniaKyoyouShiatsu=25.0",
                        "txtWireToritsukeKakudo=45", "txtNegaKajyuu=" & t, "txtNegaHukasa=2.00",
                        "txtHikiageTairyokuAnzenritsu=2.0", "txtDaitsukiWireAnzenritsu=4.0"}
-            Ctl(f, v.Split("="c)(0)).Text = v.Split("="c)(1)
+            Find(f, v.Split("="c)(0)).Text = v.Split("="c)(1)
         Next
-        If wires = 2 Then Ctl(f, "txtWireToritsukeichi").Text = "1.00"
+        If wires = 2 Then Find(f, "txtWireToritsukeichi").Text = "1.00"
     End Sub
 
     ''' <summary>Every check on FrmResult showed mark; 印刷 was enabled only when all were OK.</summary>
@@ -131,10 +139,6 @@ Public Class LogAnchorTests
     Private Shared Function Figures(ByVal r As DataRow) As Decimal()
         Return {"根枷引揚耐力", "引揚発生安全率", "丸太断面係数", "丸太断面積", "発生曲応力度", "発生せん断応力度", "必要巻付け巾",
                 "台付ワイヤ発生安全率"}.Select(Function(c) CDec(r(c))).ToArray()
-    End Function
-
-    Private Shared Function Ctl(ByVal f As Form, ByVal name As String) As Control
-        Return f.Controls.Find(name, True)(0)
     End Function
 
 End Class

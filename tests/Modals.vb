@@ -61,6 +61,25 @@ Public Module Modals
         Return String.Join(" ", All(f).OfType(Of Label)().Select(Function(l) l.Text))
     End Function
 
+    ''' <summary>The control of that name inside c.</summary>
+    Public Function Find(ByVal c As Control, ByVal name As String) As Control
+        Return All(c).First(Function(x) x.Name = name)
+    End Function
+
+    ''' <summary>Clicks a button or radio button (both have PerformClick).</summary>
+    Public Sub Click(ByVal f As Form, ByVal name As String)
+        Dim c As Object = Find(f, name)
+        c.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Runs a step that opens further windows from the form's message loop, not from the answering timer,
+    ''' so that the timer goes on answering them.
+    ''' </summary>
+    Public Sub Later(ByVal f As Form, ByVal stepToRun As Action)
+        f.BeginInvoke(stepToRun)
+    End Sub
+
     ''' <summary>Every control inside c, depth first.</summary>
     Public Function All(ByVal c As Control) As IEnumerable(Of Control)
         Dim list As New List(Of Control)

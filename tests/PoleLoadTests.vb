@@ -85,14 +85,6 @@ Public Class PoleLoadTests
         End Using
     End Sub
 
-    ''' <summary>
-    ''' Runs a step that opens further windows from the form's message loop, not from the answering timer,
-    ''' so that the timer goes on answering them.
-    ''' </summary>
-    Friend Shared Sub Later(ByVal f As Form, ByVal stepToRun As Action)
-        f.BeginInvoke(stepToRun)
-    End Sub
-
     ''' <summary>Enters pole 2 (θ 10, S1 150, S2 200, h1 −10, h2 15) of the given type and presses 計算.</summary>
     Friend Shared Sub Calculate(ByVal f As Form, ByVal type As Integer)
         For Each v In {({"txtNo", "2"}), ({"txtAngle", "10"}), ({"txtS1", "150.0"}), ({"txtS2", "200.0"}), ({"txth1", "-10.0"}), ({"txth2", "15.0"})}
@@ -106,16 +98,6 @@ Public Class PoleLoadTests
     Friend Shared Function Results(ByVal f As Form) As String()
         Return {"lblVs", "lblVsb", "lblHys", "lblHx", "lblHxb"}.Select(Function(n) Find(f, n).Text).ToArray()
     End Function
-
-    Friend Shared Function Find(ByVal f As Form, ByVal name As String) As Control
-        Return Modals.All(f).First(Function(c) c.Name = name)
-    End Function
-
-    ''' <summary>Clicks a button or radio button (both have PerformClick).</summary>
-    Friend Shared Sub Click(ByVal f As Form, ByVal name As String)
-        Dim c As Object = Find(f, name)
-        c.PerformClick()
-    End Sub
 
     <Fact>
     Public Sub CalculatesTheWorkedExampleFromASavedDesign()

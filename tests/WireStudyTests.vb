@@ -43,7 +43,7 @@ Public Class WireStudyTests
         Dim figs As String()() = Nothing, listed As String = ""
         Using owner As New Form, sansyo As New FrmDataSansyo
             figs = Study(Sub() sansyo.showDialog(owner, files), Nothing,
-                         Sub(f) listed = CType(PoleLoadTests.Find(f, "fileView"), DataGridView).Rows(0).Cells(1).Value)
+                         Sub(f) listed = CType(Modals.Find(f, "fileView"), DataGridView).Rows(0).Cells(1).Value)
         End Using
         Assert.Equal("試験索道", listed)
         Assert.Equal(KGF, figs(0))
@@ -59,7 +59,7 @@ Public Class WireStudyTests
         Using owner As New Form, menu As New FrmWireRikakuKentouMenu
             Study(Sub() menu.ShowDialog(owner), Nothing, change:=
                   Sub(f)
-                      Dim find = Function(n As String) PoleLoadTests.Find(f, n)
+                      Dim find = Function(n As String) Modals.Find(f, n)
                       CType(find("cmbKeikan"), ComboBox).SelectedIndex = 0
                       CType(find("DataGridView1"), DataGridView).Rows(0).SetValues(1, "2.0", "0.0")
                       CType(find("cmbRikakuKeikan"), ComboBox).SelectedIndex = 0
@@ -80,7 +80,7 @@ Public Class WireStudyTests
         Using owner As New Form, menu As New FrmWireRikakuKentouMenu
             Study(Sub() menu.ShowDialog(owner), Nothing, change:=
                   Sub(f)
-                      PoleLoadTests.Click(f, "rdoKn")
+                      Modals.Click(f, "rdoKn")
                       PickRopes(f)
                   End Sub)
         End Using
@@ -100,20 +100,20 @@ Public Class WireStudyTests
         Modals.Run(start,
             Sub(f)
                 If TypeOf f Is FrmWireRikakuKentouMenu Then
-                    PoleLoadTests.Later(f, Sub() PoleLoadTests.Click(f, "btnShinki"))
+                    Modals.Later(f, Sub() Modals.Click(f, "btnShinki"))
                 ElseIf TypeOf f Is FrmDataSansyo Then
                     loaded = True
                     If onSansyo IsNot Nothing Then onSansyo(f)
-                    PoleLoadTests.Later(f, Sub()
-                                               PoleLoadTests.Click(f, "rdoKgf")
-                                               PoleLoadTests.Click(f, "btnSansyo")
+                    Modals.Later(f, Sub()
+                                               Modals.Click(f, "rdoKgf")
+                                               Modals.Click(f, "btnSansyo")
                                            End Sub)
                 ElseIf TypeOf f Is FrmWireSakuRikakuJoken Then
-                    PoleLoadTests.Later(f, Sub()
+                    Modals.Later(f, Sub()
                                                Try
                                                    If Not loaded Then EnterWorkedExample(f)
                                                    If change IsNot Nothing Then change(f)
-                                                   PoleLoadTests.Click(f, "btnNext")
+                                                   Modals.Click(f, "btnNext")
                                                Catch ex As Exception
                                                    Modals.Said.Add(ex.GetType().Name & "|" & ex.Message)
                                                Finally
@@ -121,12 +121,12 @@ Public Class WireStudyTests
                                                End Try
                                            End Sub)
                 ElseIf TypeOf f Is FrmWireZensakukekka Then
-                    PoleLoadTests.Later(f, Sub()
+                    Modals.Later(f, Sub()
                                                Try
                                                    figs(0) = Figures(f)
-                                                   PoleLoadTests.Click(f, "rdoKn")
+                                                   Modals.Click(f, "rdoKn")
                                                    figs(1) = Figures(f)
-                                                   If saveTo IsNot Nothing Then PoleLoadTests.Click(f, "btnNext")
+                                                   If saveTo IsNot Nothing Then Modals.Click(f, "btnNext")
                                                Catch ex As Exception
                                                    figs(1) = {ex.Message}
                                                Finally
@@ -146,9 +146,9 @@ Public Class WireStudyTests
 
     ''' <summary>The worked example typed into the input form (unit kgf).</summary>
     Private Shared Sub EnterWorkedExample(ByVal f As Form)
-        Dim find = Function(n As String) PoleLoadTests.Find(f, n)
+        Dim find = Function(n As String) Modals.Find(f, n)
         Dim cell = Sub(grid As String, r As Integer, c As Integer, v As String) CType(find(grid), DataGridView).Rows(r).Cells(c).Value = v
-        If CType(find("rdoKn"), RadioButton).Checked Then PoleLoadTests.Click(f, "rdoKgf")
+        If CType(find("rdoKn"), RadioButton).Checked Then Modals.Click(f, "rdoKgf")
         find("txtSakuName").Text = "試験索道"
         CType(find("cmbKeikan"), ComboBox).SelectedIndex = 1
         cell("DataGridView1", 0, 1, "250.0") : cell("DataGridView1", 0, 2, "30.0")
@@ -169,7 +169,7 @@ Public Class WireStudyTests
     ''' <summary>The worked example's ropes chosen in the three rope combos.</summary>
     Private Shared Sub PickRopes(ByVal f As Form)
         For Each v In {({"cmbWireSyu", "6×Fi(25) A種 20[mm]"}), ({"cmbWireYoko", "6×Fi(25) A種 12[mm]"}), ({"cmbWireMaki", "6×Fi(25) A種 12[mm]"})}
-            Dim cb = CType(PoleLoadTests.Find(f, v(0)), ComboBox)
+            Dim cb = CType(Modals.Find(f, v(0)), ComboBox)
             cb.SelectedIndex = cb.Items.Cast(Of Object)().ToList().FindIndex(Function(x) x.ToString().EndsWith(v(1)))
         Next
     End Sub
@@ -177,8 +177,8 @@ Public Class WireStudyTests
     ''' <summary>T, Tmax and sf of the three ropes, and the clearance C of the first check, as the result shows them.</summary>
     Private Shared Function Figures(ByVal f As Form) As String()
         Dim names() As String = {"lblT1", "lblT1max", "lblsf2", "lblTs", "lblTsmax", "lblsf3", "lblTh", "lblThmax", "lblsf4"}
-        Return names.Select(Function(n) PoleLoadTests.Find(f, n).Text).
-               Concat({CStr(CType(PoleLoadTests.Find(f, "kekkaView"), DataGridView).Rows(0).Cells(6).Value)}).ToArray()
+        Return names.Select(Function(n) Modals.Find(f, n).Text).
+               Concat({CStr(CType(Modals.Find(f, "kekkaView"), DataGridView).Rows(0).Cells(6).Value)}).ToArray()
     End Function
 
 End Class
