@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Linq
+Imports System.Reflection
 Imports DblSakuCal
 Imports WindowsApplication1
 
@@ -99,20 +100,32 @@ Public Class PoleLoadTests
         Return {"lblVs", "lblVsb", "lblHys", "lblHx", "lblHxb"}.Select(Function(n) Find(f, n).Text).ToArray()
     End Function
 
+    ''' <summary>The worked example in kgf and kN; 印刷 in kgf previews the CGS sheets 12, 16_1 and 16_2 on three pages.</summary>
     <Fact>
     Public Sub CalculatesTheWorkedExampleFromASavedDesign()
-        Dim sakuName As String = "", kgf() As String = Nothing, kN() As String = Nothing
+        Dim sakuName As String = "", kgf() As String = Nothing, kN() As String = Nothing, cgsPages As Integer = 0
         OnKaju(SaveDesign("テスト索道"),
                Sub(f)
                    sakuName = Find(f, "lblSakuName").Text
                    Calculate(f, 2)
                    kgf = Results(f)
+                   Click(f, "btnPrint")
                    Click(f, "rdoKn")
                    kN = Results(f)
+               End Sub,
+               Sub(f)
+                   If TypeOf f Is Viewer Then
+                       Dim doc = Modals.All(f).OfType(Of DataDynamics.ActiveReports.Viewer.Viewer)().First().Document
+                       cgsPages = CType(doc.Pages.GetType().GetField("Items", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(doc.Pages), IList).Count
+                       f.Close()
+                   Else
+                       Modals.Press(f)
+                   End If
                End Sub)
         Assert.Equal("テスト索道", sakuName)
         Assert.Equal({"592.24", "344.89", "101.25", "737.10", "2278.44"}, kgf)
         Assert.Equal({"5.81", "3.38", "0.99", "7.23", "22.31"}, kN)
+        Assert.Equal(3, cgsPages)
     End Sub
 
     <Fact>

@@ -474,7 +474,7 @@ Partial Public Class ActiveRptResult_CGS
         Me.Ps_Bunshi.Style = "text-align: center; font-size: 9pt; font-family: ＭＳ 明朝; "
         Me.Ps_Bunshi.Text = "(Tt - Ta)"
         Me.Ps_Bunshi.Top = 64.85068!
-        Me.Ps_Bunshi.Width = 1.293956!
+        Me.Ps_Bunshi.Width = 1.638412!
         '
         'Ps_Bunbo
         '
@@ -493,7 +493,7 @@ Partial Public Class ActiveRptResult_CGS
         Me.Ps_Bunbo.Style = "text-align: center; font-size: 9pt; font-family: ＭＳ 明朝; "
         Me.Ps_Bunbo.Text = "(Tt - Ta)"
         Me.Ps_Bunbo.Top = 64.99698!
-        Me.Ps_Bunbo.Width = 1.293956!
+        Me.Ps_Bunbo.Width = 1.638412!
         '
         'Label725
         '
@@ -605,6 +605,15 @@ Partial Public Class ActiveRptResult_CGS
         Me.Label131.Text = "-3"
         Me.Label131.Top = 7.197916!
         Me.Label131.Width = 0.15625!
+        '
+        'Label28
+        '
+        Me.Label28.Height = 0.1458333!
+        Me.Label28.Left = 3.145174!
+        Me.Label28.Style = "font-size: 9pt; font-family: ＭＳ 明朝; "
+        Me.Label28.Text = ">"
+        Me.Label28.Top = 63.69705!
+        Me.Label28.Width = 0.1153851!
         '
         'MakiAnzen
         '

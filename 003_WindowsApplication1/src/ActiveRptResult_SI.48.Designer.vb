@@ -1347,6 +1347,15 @@ Partial Public Class ActiveRptResult_SI
         Me.Line40.Y1 = 10.87197!
         Me.Line40.Y2 = 10.87197!
         '
+        'Label28
+        '
+        Me.Label28.Height = 0.1458333!
+        Me.Label28.Left = 3.103508!
+        Me.Label28.Style = "text-align: left; font-size: 9pt; font-family: ＭＳ 明朝; "
+        Me.Label28.Text = ">"
+        Me.Label28.Top = 61.90538!
+        Me.Label28.Width = 0.1362184!
+        '
         'MakiAnzen
         '
         Me.MakiAnzen.Height = 0.1458333!

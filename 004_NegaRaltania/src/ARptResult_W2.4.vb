@@ -379,6 +379,7 @@ Partial Public Class ARptResult_W2
             Me.txtKyoyouMageOuryokudo.Text = "@@ [N/mm²]".Replace("@@", _drInputSI.Item("丸太の許容曲げ応力度δm").ToString)
 
             'δm'
+            Me.txtDeltamTeigiBunshi.Text = "T'・L・10³"
             Me.txtDeltamBunshi.Text = "@1×@2×10³".Replace("@1", (Convert.ToDecimal(_drInputSI.Item("根枷に加わる全荷重T")) / 2D).ToString).Replace("@2", _drInputSI.Item("ワイヤの取付位置L").ToString)
             ' The denominator of δm' is the same section modulus Z printed above, read from the
             ' result row.

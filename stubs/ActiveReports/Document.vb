@@ -160,7 +160,8 @@ Namespace Global.DataDynamics.ActiveReports.Document
                         Using f As New Font(FontName, Math.Max(it.FontSize * ppi / 72, 1), If(it.Bold, FontStyle.Bold, FontStyle.Regular), GraphicsUnit.World),
                               b As New SolidBrush(it.Color),
                               sf As New StringFormat With {.Alignment = it.Align, .LineAlignment = it.VAlign}
-                            g.DrawString(it.Text, f, b, r(it.X, it.Y, it.W, it.H), sf)
+                            ' 行は PDF と同じ所で分ける（Mono の GDI+ は空白の並びや日本語を別の所で折り返す）
+                            g.DrawString(String.Join(vbLf, Export.Pdf.PdfExport.Wrap(it.Text, it.W, it.FontSize / 72)), f, b, r(it.X, it.Y, it.W, it.H), sf)
                         End Using
                     Case PageItem.Kinds.Line
                         Using p As New Pen(it.Color, Math.Max(it.Weight * ppi / 96, 1))

@@ -106,7 +106,7 @@ Namespace Global.DataDynamics.ActiveReports.Export.Pdf
         ''' <summary>
         ''' 改行と枠の幅で行に分ける（折り返した行の頭の空白は落とす）
         ''' </summary>
-        Private Shared Function Wrap(ByVal text As String, ByVal width As Single, ByVal size As Single) As List(Of String)
+        Friend Shared Function Wrap(ByVal text As String, ByVal width As Single, ByVal size As Single) As List(Of String)
             Dim lines As New List(Of String)
             For Each part As String In text.Replace(vbCrLf, vbLf).Split(CChar(vbLf), CChar(vbCr))
                 Dim line As String = ""
