@@ -2,6 +2,7 @@ Imports PLCMessage
 
 Module modComG
     Private m_mainForm As Form
+    Private m_appEndAsked As Boolean
     ''' <summary>
     ''' Rounds half away from zero despite its name. With DecPoint 2, 1.235 gives Floor(124.0)/100 =
     ''' 1.24 and -1.235 gives -1.24. Zero takes the Else branch: Ceiling(-0.5) is 0.
@@ -23,9 +24,19 @@ Module modComG
     End Function
 
     ''アプリケーションを終了処理終了
+    ''' <summary>
+    ''' Mono は無効な画面を閉じず（開いた画面の下でメイン画面は無効）、モーダル画面の下で閉じたメイン画面では
+    ''' Application.Run が終わらない。Windows と同じく確認（メイン画面の FormClosing）が出るよう閉じる間だけ有効にし、
+    ''' いいえなら元に戻し、はいならここで終了する。
+    ''' </summary>
     Public Sub GComAppEnd()
         ' GComMainSet must have been called first.
+        Dim enabled As Boolean = m_mainForm.Enabled
+        m_mainForm.Enabled = True
         m_mainForm.Close()
+        If m_mainForm.IsDisposed Then Environment.Exit(0)
+        m_mainForm.Enabled = enabled
+        m_appEndAsked = True
     End Sub
 
     ''メインフォーム設定
@@ -33,7 +44,20 @@ Module modComG
         m_mainForm = mainFrm
         RemoveHandler Application.Idle, AddressOf FormEnableRestore
         AddHandler Application.Idle, AddressOf FormEnableRestore
+        Application.AddMessageFilter(New TitleBarCloseFilter)
     End Sub
+
+    ''' <summary>
+    ''' Mono はタイトルバーの×を SC_CLOSE の後に WM_CLOSE でも送る。SC_CLOSE を GComAppEnd に回す画面は Windows では
+    ''' 閉じないので、GComAppEnd の直後に来た WM_CLOSE は捨てる。
+    ''' </summary>
+    Private Class TitleBarCloseFilter
+        Implements IMessageFilter
+        Public Function PreFilterMessage(ByRef m As System.Windows.Forms.Message) As Boolean Implements IMessageFilter.PreFilterMessage
+            PreFilterMessage = m_appEndAsked AndAlso m.Msg = &H10   'WM_CLOSE
+            m_appEndAsked = False
+        End Function
+    End Class
 
     ''' <summary>
     ''' Mono では、閉じずに非表示（Hide）で終わったモーダル画面が、表示中に無効にした画面を有効に戻さない
