@@ -88,6 +88,36 @@ Public Class WireStudyTests
     End Sub
 
     ''' <summary>
+    ''' A first start in a fresh profile (its own AppDomain, user.config under a new XDG_DATA_HOME) reads the unit as
+    ''' the input form does and saves the settings; read back from user.config the unit is still kgf ("CGS").
+    ''' </summary>
+    <Fact>
+    Public Sub SavedUnitSettingKeepsTheDefault()
+        Dim profile As String = Path.Combine(Path.GetTempPath(), "EndlessT_Profile")
+        If Directory.Exists(profile) Then Directory.Delete(profile, True)
+        Dim old As String = Environment.GetEnvironmentVariable("XDG_DATA_HOME")
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", profile)
+        Dim start As AppDomain = AppDomain.CreateDomain("start", Nothing, AppDomain.CurrentDomain.SetupInformation)
+        Try
+            start.DoCallBack(AddressOf SaveAndReloadUnit)
+            Assert.Equal({"CGS", "CGS"}, {start.GetData("first"), start.GetData("next")})
+        Finally
+            AppDomain.Unload(start)
+            Environment.SetEnvironmentVariable("XDG_DATA_HOME", old)
+        End Try
+    End Sub
+
+    ''' <summary>My.Settings' unit as the input form reads it, then saved and read again from user.config.</summary>
+    Private Shared Sub SaveAndReloadUnit()
+        Dim settings = CType(GetType(FrmWireSakuRikakuJoken).Assembly.GetType("WindowsApplication1.My.MySettings").
+                             GetProperty("Default").GetValue(Nothing), System.Configuration.ApplicationSettingsBase)
+        AppDomain.CurrentDomain.SetData("first", settings("TaniTrans"))
+        settings.Save()
+        settings.Reload()
+        AppDomain.CurrentDomain.SetData("next", settings("TaniTrans"))
+    End Sub
+
+    ''' <summary>
     ''' Runs start and answers the study's windows as a user would: 新規データ作成 on the menu; on the input form the
     ''' worked example (new data, then change) or nothing (a loaded file), then 計算, and it is closed; on FrmDataSansyo unit kgf and 選択; on the
     ''' result the figures in kgf and kN are read, 登録 saves to saveTo when given, and the result is closed.
