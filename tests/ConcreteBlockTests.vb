@@ -26,6 +26,16 @@ Public Class ConcreteBlockTests
         Assert.True(PrintEnabled)
     End Sub
 
+    ''' <summary>FrmCalResult keeps its designed size under Mono's fonts, so its 12-px labels draw their figures.</summary>
+    <Fact>
+    Public Sub ResultKeepsDesignedSize()
+        Dim size As Size
+        Calculate(Sub(f) Fill(f, "10", True), Sub(f)
+                                                  If TypeOf f Is DblSakuCal.FrmCalResult Then size = f.ClientSize : f.Close() Else Modals.Press(f)
+                                              End Sub)
+        Assert.Equal(New Size(799, 616), size)
+    End Sub
+
     ''' <summary>T = 500 kN lifts the block: the uplift check is NOT OK (SF 1.3 &lt; 2.0) and 印刷 is disabled.</summary>
     <Fact>
     Public Sub OverloadIsNotOk()
