@@ -380,7 +380,7 @@ Partial Class FrmCalResult
         Label27.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Label27.Location = New System.Drawing.Point(15, 97)
         Label27.Name = "Label27"
-        Label27.Size = New System.Drawing.Size(204, 11)
+        Label27.Size = New System.Drawing.Size(204, 12)
         Label27.TabIndex = 17
         Label27.Tag = ""
         Label27.Text = "水平力必要安全率              F ="

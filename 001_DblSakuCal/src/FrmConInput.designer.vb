@@ -835,7 +835,7 @@ Partial Class FrmConInput
         Me.Label14.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label14.Location = New System.Drawing.Point(142, 309)
         Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(25, 10)
+        Me.Label14.Size = New System.Drawing.Size(25, 12)
         Me.Label14.TabIndex = 27
         Me.Label14.Text = "ﾜｲﾔ"
         '
@@ -845,7 +845,7 @@ Partial Class FrmConInput
         Me.Label13.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label13.Location = New System.Drawing.Point(22, 446)
         Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(74, 11)
+        Me.Label13.Size = New System.Drawing.Size(74, 12)
         Me.Label13.TabIndex = 27
         Me.Label13.Text = "ｺﾝｸﾘｰﾄﾌﾞﾛｯｸ"
         '
