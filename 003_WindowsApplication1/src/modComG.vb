@@ -3,6 +3,7 @@ Imports PLCMessage
 Module modComG
     Private m_mainForm As Form
     Private m_appEndAsked As Boolean
+    Private ReadOnly m_closeFilter As New TitleBarCloseFilter
     ''' <summary>
     ''' Rounds half away from zero despite its name. With DecPoint 2, 1.235 gives Floor(124.0)/100 =
     ''' 1.24 and -1.235 gives -1.24. Zero takes the Else branch: Ceiling(-0.5) is 0.
@@ -44,7 +45,8 @@ Module modComG
         m_mainForm = mainFrm
         RemoveHandler Application.Idle, AddressOf FormEnableRestore
         AddHandler Application.Idle, AddressOf FormEnableRestore
-        Application.AddMessageFilter(New TitleBarCloseFilter)
+        Application.RemoveMessageFilter(m_closeFilter)
+        Application.AddMessageFilter(m_closeFilter)
     End Sub
 
     ''' <summary>
