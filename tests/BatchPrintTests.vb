@@ -26,8 +26,7 @@ Public Class BatchPrintTests
                     CType(Modals.Find(f, "rdoKn"), RadioButton).Checked = True
                     Modals.Later(f, Sub() Modals.Click(f, "btnPrint"))
                 ElseIf TypeOf f Is Viewer Then
-                    Dim doc = Modals.All(f).OfType(Of DataDynamics.ActiveReports.Viewer.Viewer)().First().Document
-                    pages = CType(doc.Pages.GetType().GetField("Items", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(doc.Pages), IList)
+                    pages = Modals.Pages(f)
                     f.Close()
                 Else
                     Modals.Press(f)

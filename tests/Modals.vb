@@ -80,6 +80,12 @@ Public Module Modals
         f.BeginInvoke(stepToRun)
     End Sub
 
+    ''' <summary>The pages the report viewer on f previews (the stand-in keeps them in Document.Pages.Items).</summary>
+    Public Function Pages(ByVal f As Form) As IList
+        Dim doc = All(f).OfType(Of DataDynamics.ActiveReports.Viewer.Viewer)().First().Document
+        Return CType(doc.Pages.GetType().GetField("Items", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(doc.Pages), IList)
+    End Function
+
     ''' <summary>Every control inside c, depth first.</summary>
     Public Function All(ByVal c As Control) As IEnumerable(Of Control)
         Dim list As New List(Of Control)

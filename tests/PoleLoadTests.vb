@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Linq
-Imports System.Reflection
 Imports DblSakuCal
 Imports WindowsApplication1
 
@@ -115,8 +114,7 @@ Public Class PoleLoadTests
                End Sub,
                Sub(f)
                    If TypeOf f Is Viewer Then
-                       Dim doc = Modals.All(f).OfType(Of DataDynamics.ActiveReports.Viewer.Viewer)().First().Document
-                       cgsPages = CType(doc.Pages.GetType().GetField("Items", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(doc.Pages), IList).Count
+                       cgsPages = Modals.Pages(f).Count
                        f.Close()
                    Else
                        Modals.Press(f)
