@@ -39,17 +39,22 @@ Public Class LogAnchorTests
         AssertChecks("～ Not OK")
     End Sub
 
-    ''' <summary>Without Wire.mdb (restore declined) FrmRaltania's 計算 is unavailable, as FrmMain's own button is.</summary>
+    ''' <summary>
+    ''' Without Wire.mdb (restore declined) FrmRaltania's 計算 is unavailable, as FrmMain's own button is; its caption
+    ''' 「根枷に加わる全荷重 T」 (MS UI Gothic) ends before the dot leader laid over it, so its T shows.
+    ''' </summary>
     <Fact>
     Public Sub NoWireCatalogueDisablesCalculation()
         File.Delete(Cls.ClsIO.WireMdbPath)
-        Dim enabled As Boolean = True
+        Dim enabled As Boolean = True, room As Integer = -1
         Open(Sub(f)
                  enabled = Find(f, "btnKeisan").Enabled
+                 room = Find(f, "lblLine6").Left - Find(f, "lblNegaKajyuu").Right
                  CType(Find(f, "btnPre"), Button).PerformClick()
              End Sub, Modals.Choose(DialogResult.No))
         RestoreWireMdb()
         Assert.False(enabled)
+        Assert.True(room >= 0, "lblNegaKajyuu overruns lblLine6 by " & -room & " px")
     End Sub
 
     ''' <summary>
