@@ -159,8 +159,8 @@ Namespace Global.DataDynamics.ActiveReports.Document
                     Case PageItem.Kinds.Text
                         Using f As New Font(FontName, Math.Max(it.FontSize * ppi / 72, 1), If(it.Bold, FontStyle.Bold, FontStyle.Regular), GraphicsUnit.World),
                               b As New SolidBrush(it.Color),
-                              sf As New StringFormat With {.Alignment = it.Align, .LineAlignment = it.VAlign}
-                            ' 行は PDF と同じ所で分ける（Mono の GDI+ は空白の並びや日本語を別の所で折り返す）
+                              sf As New StringFormat(StringFormatFlags.NoWrap Or StringFormatFlags.NoClip) With {.Alignment = it.Align, .LineAlignment = it.VAlign}
+                            ' 行は PDF と同じ所で分け、PDF と同じく折り返さず枠で切らない（Mono の GDI+ は空白の並びや日本語を別の所で折り返し、字を枠より広く測る）
                             g.DrawString(String.Join(vbLf, Export.Pdf.PdfExport.Wrap(it.Text, it.W, it.FontSize / 72)), f, b, r(it.X, it.Y, it.W, it.H), sf)
                         End Using
                     Case PageItem.Kinds.Line
