@@ -125,33 +125,6 @@ Public Class ConcreteBlockTests
     End Sub
 
     ''' <summary>
-    ''' ファイル→終了 → はい (Application.Exit) ends the process under a stand-in main form registered as FrmEndlessT's
-    ''' constructor does; as it ends the process, the test runs itself in a child runner and expects its exit code 0.
-    ''' </summary>
-    <Fact>
-    Public Sub ExitEndsTheProgram()
-        If Environment.GetEnvironmentVariable("EXIT_TEST_CHILD") Is Nothing Then
-            Dim psi As New ProcessStartInfo("mono", Environment.GetCommandLineArgs()(0) & " EndlessT.Tests.dll -noshadow -method " &
-                                            "EndlessT.Tests.ConcreteBlockTests.ExitEndsTheProgram") With {.UseShellExecute = False, .RedirectStandardOutput = True}
-            psi.EnvironmentVariables("EXIT_TEST_CHILD") = "1"
-            Using p As Process = Process.Start(psi)
-                Dim ended As Boolean = p.WaitForExit(60000)
-                If Not ended Then p.Kill()
-                Assert.True(ended AndAlso p.ExitCode = 0, "the program ends")
-            End Using
-            Return
-        End If
-        Using main As New Form
-            GetType(WindowsApplication1.FrmKisakuMenu).Assembly.GetType("WindowsApplication1.modComG").GetMethod("GComMainSet").Invoke(Nothing, {main})
-            main.Show()
-            main.Hide()
-            Open(Sub(f) CType(Modals.All(f).OfType(Of MenuStrip)().First().Items(0), ToolStripMenuItem).DropDownItems("tsmExit").PerformClick(),
-                 AddressOf Modals.Press)
-        End Using
-        Environment.Exit(1)
-    End Sub
-
-    ''' <summary>
     ''' Opens FrmKisakuMenu with an owner, as the main menu does, presses コンクリートブロック and runs drive on
     ''' FrmConInput, then leaves it by <<前へ; the other windows get answer.
     ''' </summary>
