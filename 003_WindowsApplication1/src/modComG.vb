@@ -66,10 +66,10 @@ Module modComG
     ''' （前へ、メインメニューへで戻った画面が操作できなくなる）。Windows と同じく、最前面のモーダル画面
     ''' （無ければ表示中の全画面）を有効に戻す。
     ''' Mono の Application.Exit は全画面を閉じて破棄しても終了メッセージを一つしか送らず、外側のモーダル画面の
-    ''' ループは画面の無いまま待ち続ける。メイン画面が破棄されて画面が無くなっていれば、Windows と同じくここで終了する。
+    ''' ループは画面の無いまま待ち続ける（終了後に出た画面も閉じない）。メイン画面が破棄されていれば、Windows と同じくここで終了する。
     ''' </summary>
     Private Sub FormEnableRestore(ByVal sender As Object, ByVal e As EventArgs)
-        If m_mainForm.IsDisposed AndAlso Application.OpenForms.Count = 0 Then Environment.Exit(0)
+        If m_mainForm.IsDisposed Then Environment.Exit(0)
         Dim top As Form = Nothing
         For Each f As Form In Application.OpenForms
             If f.Visible AndAlso f.Modal Then top = f
