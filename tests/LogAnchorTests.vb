@@ -61,23 +61,23 @@ Public Class LogAnchorTests
     ''' ファイル→終了 on FrmRaltania asks 「プログラムを終了してもよろしいですか？」 through the main form's FormClosing, and No
     ''' leaves every window as it was. FrmEndlessT can't be built here (licence check): a stand-in with its confirmation,
     ''' hidden under the dialogs as the menu hides itself, is registered through modComG.GComMainSet as its constructor does.
+    ''' It stays undisposed for the rest of the run: the program ends once its main form is disposed.
     ''' </summary>
     <Fact>
     Public Sub ExitAsksAndNoLeavesTheWindows()
         Modals.Said.Clear()
         Dim after As String = ""
-        Using main As New Form
-            AddHandler main.FormClosing, Sub(s, e) e.Cancel = PLCMessage.S017EndlessT.MSG_ProgramExit() = DialogResult.No
-            GetType(WindowsApplication1.FrmRaltania).Assembly.GetType("WindowsApplication1.modComG").GetMethod("GComMainSet").Invoke(Nothing, {main})
-            main.Show()
-            main.Hide()
-            Open(Sub(f)
-                     Modals.All(f).OfType(Of MenuStrip)().First().Items.OfType(Of ToolStripMenuItem)().
-                         Select(Function(m) m.DropDownItems("tsmExit")).First(Function(i) i IsNot Nothing).PerformClick()
-                     after = String.Join(",", f.Visible, main.IsDisposed, main.Enabled)
-                     CType(Find(f, "btnPre"), Button).PerformClick()
-                 End Sub, Modals.Choose(DialogResult.No))
-        End Using
+        Dim main As New Form
+        AddHandler main.FormClosing, Sub(s, e) e.Cancel = PLCMessage.S017EndlessT.MSG_ProgramExit() = DialogResult.No
+        GetType(WindowsApplication1.FrmRaltania).Assembly.GetType("WindowsApplication1.modComG").GetMethod("GComMainSet").Invoke(Nothing, {main})
+        main.Show()
+        main.Hide()
+        Open(Sub(f)
+                 Modals.All(f).OfType(Of MenuStrip)().First().Items.OfType(Of ToolStripMenuItem)().
+                     Select(Function(m) m.DropDownItems("tsmExit")).First(Function(i) i IsNot Nothing).PerformClick()
+                 after = String.Join(",", f.Visible, main.IsDisposed, main.Enabled)
+                 CType(Find(f, "btnPre"), Button).PerformClick()
+             End Sub, Modals.Choose(DialogResult.No))
         Assert.Contains("プログラムの終了|プログラムを終了してもよろしいですか？", Modals.Said)
         Assert.Equal("True,False,False", after)
     End Sub
