@@ -252,8 +252,8 @@ Partial Public Class ActReptCon_02
             SF2_12.Text = Format(sKisakuCon_CGS.B2, "#0.00")
             SF2_13.Text = Format(sKisakuCon_CGS.T2, "#0.00")
             SF2_14_1.Text = Format(sKisakuCon_CGS.T1, "#0.00")
-            ' SF2_14_1 and SF2_14_2 both show T1, but only SF2_14_1 gets the second decimal here.
-            SF2_14_2.Text = Format(sKisakuCon_CGS.T1, "#0.0")
+            ' SF2_14_1 and SF2_14_2 both show T1, and both get the second decimal here.
+            SF2_14_2.Text = Format(sKisakuCon_CGS.T1, "#0.00")
             SF2_15_1.Text = Format(sKisakuCon_CGS.S1, "#0")
             SF2_15_2.Text = Format(sKisakuCon_CGS.S1, "#0")
 
