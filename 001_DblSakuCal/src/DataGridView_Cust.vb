@@ -265,9 +265,11 @@ Public Class DataGridView_Cust
                     If e.Modifiers <> Keys.Shift Then
                         Me.NextCellMove(True)
                         e.Handled = True
+                        Return True
                     Else
                         Me.PreviousCellMove(True)
                         e.Handled = True
+                        Return True
                     End If
                 End If
             ElseIf EnterFocus = EnterMode_Type.LeftRight Then
@@ -340,7 +342,7 @@ Public Class DataGridView_Cust
                 ' This counts the rows left after deleting the selected ones. For example, 10
                 ' rows with 3 selected and a limit of 8 gives 7, so the delete is blocked.
                 ' Rows.Count includes the new-row placeholder when users can add rows.
-                Dim mcnt = Me.Rows.Count - Me.SelectedRows.Count
+                Dim mcnt = Me.Rows.Count - Me.SelectedRows.Count - If(Me.AllowUserToAddRows, 1, 0)
                 If mcnt < Me.NotDeleteRowCount Then
                     MessageBoxCust.Show("レコードを【" & NotDeleteRowCount & "行】以下にすることはできません。", "行削除上限オーバー", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Else
