@@ -27,7 +27,7 @@ Partial Public Class FrmConInput
     Private Sub ComboBox1_KeyPress(ByVal sender As System.Object, _
                 ByVal e As System.Windows.Forms.KeyPressEventArgs) _
                 Handles cmbWire.KeyPress, cmbDoshitusu.KeyPress, cmbTsuchiKind.KeyPress
-        Dim KeyASC As Short
+        Dim KeyASC As Integer
         KeyASC = Asc(e.KeyChar)
         KeyASC = 0
         ' Every typed character is discarded, so the three combo boxes can be changed only by
@@ -210,7 +210,7 @@ Partial Public Class FrmConInput
             Call Check.CheckValueScope(ctl, "1.00", "100.00", False, True)
             txtqf = ctl
             If txtqf.Text <> "" Then
-                txtqf.Text = Format(MathSn.MyRoundDown(CDec(txtqf.Text), 3, False, txtqf.Tag), "##0.00")
+                txtqf.Text = Format(MathSn.MyRoundDown(CDec(txtqf.Text), 2, False, txtqf.Tag), "##0.00")
             End If
         Else
             Dim ctl As TextBox
@@ -218,7 +218,7 @@ Partial Public Class FrmConInput
             Call Check.CheckValueScope(ctl, "10.0", "1000.0", False, True)
             txtqf = ctl
             If txtqf.Text <> "" Then
-                txtqf.Text = Format(MathSn.MyRoundDown(CDec(txtqf.Text), 2, False, txtqf.Tag), "###0.0")
+                txtqf.Text = Format(MathSn.MyRoundDown(CDec(txtqf.Text), 1, False, txtqf.Tag), "###0.0")
             End If
         End If
     End Sub
@@ -300,7 +300,7 @@ Partial Public Class FrmConInput
             Call Check.CheckValueScope(ctl, "1", "100", False, True)
             txtτ = ctl
             If txtτ.Text <> "" Then
-                txtτ.Text = Format(MathSn.MyRoundDown(CDec(txtτ.Text), 2, False, txtτ.Tag), "##0")
+                txtτ.Text = Format(MathSn.MyRoundDown(CDec(txtτ.Text), 0, False, txtτ.Tag), "##0")
             End If
         Else
             Dim ctl As TextBox
