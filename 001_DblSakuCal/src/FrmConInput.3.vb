@@ -124,6 +124,7 @@ Partial Public Class FrmConInput
     End Sub
 
     Private Sub txtSunT_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSunT.Leave
+        Dim scopeOk As Boolean = True
         If txth1.Text = "" Then
             If CheckValueScope(txtSunT, "0.10", "5.00") = False Then
                 txth2.Text = ""
@@ -133,12 +134,16 @@ Partial Public Class FrmConInput
             ' empty, the fixed cap of 5.00 applies instead.
             If CheckValueScope(txtSunT, "0.10", Format(CDec(txth1.Text), "#0.00")) = False Then
                 txth2.Text = ""
+                scopeOk = False
             End If
         End If
         ' Unlike most handlers here, rounding runs whether or not the range check passed. Only an
         ' empty box is skipped.
         If txtSunT.Text <> "" Then
             txtSunT.Text = Format(MathSn.MyRoundDown(CDec(txtSunT.Text), 2, False, txtSunT.Tag), "#0.00")
+        End If
+        If scopeOk = False Then
+            txth2.Text = ""
         End If
         SyoumenSt.ForeColor = Drawing.Color.Black
     End Sub
@@ -183,7 +188,7 @@ Partial Public Class FrmConInput
     End Sub
 
     Private Sub txth1_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txth1.LostFocus
-        If txtSunT.Text <> "" And txth1.Text <> "" Then
+        If txtSunT.Text <> "" And txth1.Text <> "" AndAlso CDec(txth1.Text) >= CDec(txtSunT.Text) Then
             Dim s As Decimal
             s = CDec(txth1.Text) - CDec(txtSunT.Text)
             ' Recomputes h2 when h1 loses focus, since h1 has no TextChanged handler of its own.
