@@ -189,7 +189,7 @@ Partial Public Class FrmConInput
         Else
             txtγe.Text = TaniTrans(15.7D, TaniTrans_Type.N_T, 2).ToString
             txtγc.Text = TaniTrans(22.6D, TaniTrans_Type.N_T, 2).ToString
-            txtq.Text = TaniTrans(589D, TaniTrans_Type.N_T, 1).ToString
+            txtq.Text = TaniTrans(589D, TaniTrans_Type.N_T, 2).ToString
             txtθ.Text = "30"
             txtF.Text = "2"
             cmbWire.SelectedIndex = 39
@@ -405,13 +405,14 @@ Partial Public Class FrmConInput
         Str = "  <<寸法 t>>" & Environment.NewLine & Environment.NewLine
         Str += "　寸法 tを入力" & Environment.NewLine
         ' The upper bound of t follows h1 when h1 is filled, since h2 = h1 - t must not go
-        ' negative. With h1 = 2 the hint reads "0.10～2.00". h1 must hold decimal text here, or
-        ' CDec throws.
-        If txth1.Text = "" Then
+        ' negative. With h1 = 2 the hint reads "0.10～2.00". When h1 is not a number, the default
+        ' range is shown.
+        Dim decH1 As Decimal
+        If txth1.Text = "" OrElse Not Decimal.TryParse(txth1.Text, decH1) Then
             Str += " 【入力可能範囲 0.10～5.00】" & Environment.NewLine
         Else
             Str += " 【入力可能範囲 0.10～" & _
-            Format(CDec(txth1.Text), "#0.00") & "】" & Environment.NewLine
+            Format(decH1, "#0.00") & "】" & Environment.NewLine
         End If
         rtxtMessage.Text = Str
 
@@ -425,11 +426,12 @@ Partial Public Class FrmConInput
         Str += "　寸法 h1を入力" & Environment.NewLine
         ' The lower bound of h1 follows t, mirroring the check on txtSunT. With t = 1 the hint
         ' reads "1.00～6.00".
-        If txtSunT.Text = "" Then
+        Dim decT As Decimal
+        If txtSunT.Text = "" OrElse Not Decimal.TryParse(txtSunT.Text, decT) Then
             Str += " 【入力可能範囲 0.1～6.00】" & Environment.NewLine
         Else
             Str += " 【入力可能範囲 " & _
-                Format(CDec(txtSunT.Text), "#0.00") & "～6.00】" & Environment.NewLine
+                Format(decT, "#0.00") & "～6.00】" & Environment.NewLine
         End If
 
         rtxtMessage.Text = Str
