@@ -244,9 +244,11 @@ Module ModConcreteKeisan
             sKisakuCon_SI.LT = CDec((sKisakuCon_SI.T1 * 10) / (PI * sKisakuCon_SI.AD * sKisakuCon_SI.TAU * sKisakuCon_SI.HONA * 2))
             ' LT is not part of this condition; T1 10, AD 1, TAU 1 and HONA 2 give 100/12.57 ≈
             ' 7.96. = binds tighter than And, so the last term is ggblnSendan = True. The flag is
-            ' only ever set True, so when any check fails it keeps its earlier value.
+            ' set False when any check fails.
             If ggblnHiki And ggblnH And ggblnDai And ggblnHippari And ggblnSendan = True Then
                 ggConKeisan = True
+            Else
+                ggConKeisan = False
 
             End If
 
@@ -393,10 +395,12 @@ Module ModConcreteKeisan
             'LT
             sKisakuCon_CGS.LT = CDec((sKisakuCon_CGS.T1 * 10) / (PI * sKisakuCon_CGS.AD * sKisakuCon_CGS.TAU * sKisakuCon_CGS.HONA * 2))
 
-            ' Follows the same rule as the SI function: the flag is only set True here and is
-            ' never reset.
+            ' Follows the same rule as the SI function: the flag is set True when all checks pass
+            ' and False otherwise.
             If ggblnHiki And ggblnH And ggblnDai And ggblnHippari And ggblnSendan = True Then
                 ggConKeisan = True
+            Else
+                ggConKeisan = False
 
             End If
 
