@@ -45,12 +45,12 @@ Public Class dlgConTyuusyaku
         testString1 = txtTyuusyaku.Text                             'テストする文字列
 
         sjDate = System.Text.Encoding.GetEncoding("Shift_JIS")
-        count = sjDate.GetByteCount(testString1) 'shift-jis byte length
+        count = sjDate.GetByteCount(testString1 & e.KeyChar) 'shift-jis byte length
 
 
-        ' The count is taken on the text before this key. A full-width character is 2 bytes in
+        ' The count includes the character of this key. A full-width character is 2 bytes in
         ' Shift_JIS, so 60 bytes means 30 full-width or 60 half-width characters.
-        If count >= 60 Then
+        If count > 60 Then
             If e.KeyChar = vbCr Then SelectNextControl(ActiveControl, True, True, True, True)
 
             ' At the limit only Backspace and "." are let through.
