@@ -6,6 +6,7 @@ Public Class dlgDentaku
     ' * 変換ボタン
     ' ******************************************************************************
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        Try
 
         'kn→tf 又は tf → kN
         If txt1.Text <> "" Then
@@ -57,6 +58,10 @@ Public Class dlgDentaku
                 txtchange3.Text = "[N/㎡]"
             End If
         End If
+
+        Catch ex As InvalidCastException
+            MessageBox.Show("数値を入力してください。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End Try
 
     End Sub
 
