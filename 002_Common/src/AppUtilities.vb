@@ -95,8 +95,8 @@ Public Class ClsMy
             ' that culture.
             If E2 > Decimal.Parse(textBox.Text) OrElse Decimal.Parse(textBox.Text) > E1 Then
                 Dim msg As String = "入力値が範囲外です。範囲:" _
-                                    & String.Format(scpStart, "0.00") & "～" _
-                                    & String.Format(scpEnd, "0.00")
+                                    & E2.ToString("0.00") & "～" _
+                                    & E1.ToString("0.00")
                 Win.Forms.MessageBoxCust.Show(msg, _
                 "入力値の規定オーバー", MessageBoxButtons.OK, _
                 MessageBoxIcon.Information)
@@ -196,13 +196,15 @@ Public Class ClsMy
         ElseIf bln = False Then
             Dim R As Integer
             Dim MinDec As Decimal
+            Dim Found As Boolean = False
             For R = 0 To (srlMax - 1)
                 ' With bln False, scopeStart is ignored and this finds the smallest element at or
                 ' above scopeEnd. With {1, 5, 9, 12} and scopeEnd 10 the result is 12. It returns
                 ' 0 when none qualifies.
                 If scopeEnd <= value(R) Then
-                    If MinDec = 0 Then
+                    If Not Found Then
                         MinDec = value(R)
+                        Found = True
                     ElseIf MinDec > value(R) Then
                         MinDec = value(R)
                     End If
@@ -236,10 +238,12 @@ Public Class ClsMy
         ElseIf bln = False Then
             Dim R As Integer
             Dim MinDec As Decimal
+            Dim Found As Boolean = False
             For R = 0 To (srlMax - 1)
                 If scopeEnd <= Decimal.Parse(value(R).ToString) Then
-                    If MinDec = 0 Then
+                    If Not Found Then
                         MinDec = Decimal.Parse(value(R).ToString)
+                        Found = True
                     ElseIf MinDec > Decimal.Parse(value(R).ToString) Then
                         MinDec = Decimal.Parse(value(R).ToString)
                     End If
@@ -282,10 +286,12 @@ Public Class ClsMy
 
         ElseIf bln = False Then
             Dim MinDec As Decimal
+            Dim Found As Boolean = False
             For R = 0 To srlMax
                 If scopeEnd <= ScopeArray(R) Then
-                    If MinDec = 0 Then
+                    If Not Found Then
                         MinDec = ScopeArray(R)
+                        Found = True
                     ElseIf MinDec > ScopeArray(R) Then
                         MinDec = ScopeArray(R)
                     End If
@@ -706,7 +712,7 @@ Public Class ClsMy
         ElseIf ScreenWidth >= frm.Width AndAlso ScreenHeight < frm.Height Then 'メニュー欄込みフォームの高さが画面より大きくなった場合
             If ScreenX = 0 AndAlso ScreenY <> 0 Then
                 ParentX = MyRoundDown(((ScreenWidth - frm.Width) / 2), 0)
-                ParentY = 0
+                ParentY = ScreenY
             ElseIf ScreenX <> 0 AndAlso ScreenY = 0 Then
                 ParentX = MyRoundDown(((ScreenWidth - frm.Width) / 2), 0) + ScreenX
                 ParentY = ScreenY
