@@ -35,15 +35,14 @@ Public Class dlgTyuusyaku
         ' 60 Shift_JIS bytes equals 30 full-width characters.
         byteVal = sjisEnc.GetByteCount(str)
 
-        If byteVal = 60 Then
+        If byteVal >= 60 Then
             'Enterキーでカーソル移動
             If e.KeyChar = Convert.ToChar(Keys.Enter) Then
                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
             End If
 
             'BackSpaceキー(カーソルキー)の入力を許可する
-            If e.KeyChar <> Convert.ToChar(Keys.Back) And _
-                e.KeyChar <> Convert.ToChar(Keys.Delete) Then
+            If e.KeyChar <> Convert.ToChar(Keys.Back) Then
                 'キー入力しない
                 e.KeyChar = Convert.ToChar(0)
                 ' A zero character drops the keystroke.
