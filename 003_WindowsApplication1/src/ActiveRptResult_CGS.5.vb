@@ -26,14 +26,21 @@ Partial Public Class ActiveRptResult_CGS
     End Sub
 
     Private Sub ActiveRpt_PageEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.PageEnd
-        ' The dialog closes only when the page count reaches PAGE_NUM (11). If the report renders
-        ' fewer pages, it stays open.
+        ' The dialog closes here when the page count reaches PAGE_NUM (11). If the report renders
+        ' fewer pages, ReportEnd closes it.
         If m_nowPage = PAGE_NUM Then
             m_waitDlg.CloseDlg()
         End If
         ' Advances after the close check, so the page that closes the dialog still counts as
         ' PAGE_NUM.
         m_nowPage += 1
+    End Sub
+
+    Private Sub ActiveRpt_ReportEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportEnd
+        ' Closes the dialog when the report ended before reaching PAGE_NUM pages.
+        If m_waitDlg IsNot Nothing AndAlso m_nowPage <= PAGE_NUM Then
+            m_waitDlg.CloseDlg()
+        End If
     End Sub
 
     Private Sub ActiveRptResult_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
@@ -106,8 +113,7 @@ Partial Public Class ActiveRptResult_CGS
                 strSyu = " G種"
             Case 5      '特殊
                 strSyu = " 特殊"
-            ' strSyu is not reset here. After the message the suffix stays empty for row 0, and
-            ' for rows 1 and 2 the previous rope's suffix is printed.
+            ' After the message the suffix stays empty for row 0; rows 1 and 2 reset it.
             Case Else
                 MsgBox("データベースエラー")
         End Select
@@ -138,8 +144,9 @@ Partial Public Class ActiveRptResult_CGS
                 strSyu = " G種"
             Case 5      '特殊
                 strSyu = " 特殊"
-            ' An unknown code keeps the suffix from row 0.
+            ' An unknown code prints no suffix.
             Case Else
+                strSyu = ""
                 MsgBox("データベースエラー")
         End Select
         ' Same layout as the main rope, filled from row 1.
@@ -169,8 +176,9 @@ Partial Public Class ActiveRptResult_CGS
                 strSyu = " G種"
             Case 5      '特殊
                 strSyu = " 特殊"
-            ' An unknown code keeps the suffix from row 1.
+            ' An unknown code prints no suffix.
             Case Else
+                strSyu = ""
                 MsgBox("データベースエラー")
         End Select
         ' Same layout again, filled from row 2.

@@ -51,6 +51,7 @@ Namespace Global.DataDynamics.ActiveReports
         Public Event ReportStart As EventHandler
         Public Event PageStart As EventHandler
         Public Event PageEnd As EventHandler
+        Public Event ReportEnd As EventHandler
         Public Event FetchData(ByVal sender As Object, ByVal eArgs As FetchEventArgs)
 
         Public ReadOnly Property Sections As New SectionCollection
@@ -100,6 +101,7 @@ Namespace Global.DataDynamics.ActiveReports
             For Each p As Page In Document.Pages.Items
                 p.SetPageCount(Document.Pages.Items.Count)
             Next
+            RaiseEvent ReportEnd(Me, EventArgs.Empty)
             Document.OnChanged()
         End Sub
 
