@@ -260,7 +260,7 @@ Public Class BaseForm
     ''' <param name="txtBox">対象コントロール</param>
     ''' <param name="input_CGS">CGS単位での入力値</param>
     ''' <param name="input_SI">SI単位での入力値</param>
-    Protected Sub SetInput(ByVal txtBox As TextBox, ByVal input_CGS As INPUT, Optional ByVal input_SI As INPUT = INPUT.PLUS)
+    Protected Sub SetInput(ByVal txtBox As TextBox, ByVal input_CGS As INPUT, Optional ByVal input_SI As INPUT = INPUT.NON)
         Dim limit As S_LIMIT
         limit.CGS = input_CGS
         limit.SI = input_SI
@@ -360,7 +360,7 @@ Public Class BaseForm
     ''' <param name="dgvClm">対象コントロール</param>
     ''' <param name="input_CGS">CGS単位での入力値</param>
     ''' <param name="input_SI">SI単位での入力値</param>
-    Protected Sub setDgvInput(ByVal dgvClm As DataGridViewColumn, ByVal input_CGS As INPUT, Optional ByVal input_SI As INPUT = INPUT.PLUS)
+    Protected Sub setDgvInput(ByVal dgvClm As DataGridViewColumn, ByVal input_CGS As INPUT, Optional ByVal input_SI As INPUT = INPUT.NON)
         Dim limit As S_LIMIT
         limit.CGS = input_CGS
         limit.SI = input_SI
