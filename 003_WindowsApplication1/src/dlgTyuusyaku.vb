@@ -37,7 +37,7 @@ Public Class dlgTyuusyaku
         ' full-width characters.
         size = enc.GetByteCount(txtTyuusyaku.Text)
 
-        If size = 60 Then
+        If size >= 60 Then
             'エンターキー押下時は、別のコントロールへフォーカス移動
             If (e.KeyChar = ControlChars.Cr) Then
                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
