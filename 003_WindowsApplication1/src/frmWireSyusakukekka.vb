@@ -91,7 +91,7 @@ Public Class frmWireSyusakukekka
             Case WM_SYSCOMMAND
                 ' The close button and system menu end the whole application, and Exit Sub skips
                 ' MyBase.WndProc so the default form close never runs.
-                If m.WParam.ToInt32() = SC_CLOSE Then
+                If (m.WParam.ToInt32() And &HFFF0) = SC_CLOSE Then
                     Call GComAppEnd()
                     Exit Sub
                 End If
