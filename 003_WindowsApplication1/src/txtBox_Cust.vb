@@ -241,11 +241,11 @@ Public Class txtBox_Cust
         Dim aa As String = Me.Text
 
 
-        ' Rejects a "." typed into empty text. Rejects any key but "." when the text is exactly
+        ' Rejects a "." typed into empty text. Rejects any key but "." or Enter when the text is exactly
         ' "0", so "0" then "5" clears the box. Rejects a second "." when the text already holds
         ' one after its first character.
         If aa = "" And keyAscii = 46 Then
-        ElseIf aa = "0" And keyAscii <> 46 Then
+        ElseIf aa = "0" And keyAscii <> 46 And keyAscii <> Windows.Forms.Keys.Enter Then
         ElseIf aa.IndexOf(".") > 0 And keyAscii = 46 Then
             '入力値に"."が含まれている　かつ　新規入力キーが"."
             '処理なし
