@@ -46,7 +46,7 @@ Partial Public Class ARptResult_W2
             '丸太の直径ACテキストボックス
             Me.txtRaltaniaDanmensekiShikiMainBunshi.Text = _drInputCGS("丸太の直径C").ToString
             '丸太断面積式テキストボックス
-            Me.txtRaltaniaDanmensekiShikiMain.Text = "A = π ・ ( ――― )² ・ N ・ 10  = π × ( ――― )² × @ × 10  =".Replace("@", _drInputSI("根枷の本数N").ToString)
+            Me.txtRaltaniaDanmensekiShikiMain.Text = "A = π ・ ( ――― )² ・ N ・ 10  = π × ( ――― )² × @ × 10  =".Replace("@", _drInputCGS("根枷の本数N").ToString)
             '丸太断面積テキストボックス
             Me.txtRaltaniaDanmenseki.Text = "@@ [cm²]".Replace("@@", _drResultCGS("丸太断面積").ToString)
             '丸太の許容せん断応力度δsテキストボックス
