@@ -286,10 +286,10 @@ Partial Public Class FrmMain
                             If _ctl.Text = "" AndAlso _ctl.Enabled Then
                                 Dim _rowValues(1) As Object
                                 ' Boxes inside a group box get the key "group TabIndex + 1" then
-                                ' "." then their own TabIndex. A group at TabIndex 2 holding a box
-                                ' at TabIndex 5 gives 3.5, so missing entries sort by group first,
-                                ' then by position inside the group.
-                                _rowValues(0) = Convert.ToDecimal((_con.TabIndex + 1).ToString & "." & CType(_ctl, TextBox).TabIndex)
+                                ' "." then their own TabIndex padded to ten digits. A group at
+                                ' TabIndex 2 holding a box at TabIndex 5 gives 3.0000000005, so
+                                ' missing entries sort by group first, then by position inside the group.
+                                _rowValues(0) = Convert.ToDecimal((_con.TabIndex + 1).ToString & "." & CType(_ctl, TextBox).TabIndex.ToString("D10"))
                                 _rowValues(1) = CType(_ctl, TextBox).Name
                                 dt.Rows.Add(_rowValues)
                             End If
@@ -299,7 +299,7 @@ Partial Public Class FrmMain
                             If _ctl Is cmbRaltaniaSyubetsu Then
                                 If _ctl.Text = "" OrElse _ctl.Text = "<<任意入力>>" Then
                                     Dim _rowValues(1) As Object
-                                    _rowValues(0) = Convert.ToDecimal((_con.TabIndex + 1).ToString & "." & CType(_ctl, ComboBox).TabIndex)
+                                    _rowValues(0) = Convert.ToDecimal((_con.TabIndex + 1).ToString & "." & CType(_ctl, ComboBox).TabIndex.ToString("D10"))
                                     _rowValues(1) = CType(_ctl, ComboBox).Name
                                     dt.Rows.Add(_rowValues)
                                 End If
