@@ -219,7 +219,7 @@ Public Class FrmReport
                 If chusyaku <> "" Then
                     chusyaku = "【" & chusyaku & "】"
                 End If
-                oSaveFileDialog.FileName = "エンドレスタイラ方式キャリア索道（根枷丸太の検討結果）" & _
+                oSaveFileDialog.FileName = "エンドレスタイラ方式キャリア索道（根枷丸太の検討結果）" & chusyaku & _
                                            "(" & System.DateTime.Now.Date.ToString("yyyyMMdd") & ")"
                 If oSaveFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     ' A new report instance is run for the export, separate from the one shown in
