@@ -27,12 +27,19 @@ Partial Public Class ActiveRptResult_SI
 
         ' The check runs before the increment, so it compares against the page just completed.
         ' With PAGE_NUM = 3 the dialog closes after page 3 and m_nowPage ends at 4. If fewer pages
-        ' are produced than PAGE_NUM, this branch is never reached and the dialog stays open.
+        ' are produced than PAGE_NUM, ReportEnd closes it.
         If (m_nowPage = PAGE_NUM) Then
             m_waitDlg.CloseDlg()
         End If
         m_nowPage += 1
 
+    End Sub
+
+    Private Sub ActiveRpt_ReportEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportEnd
+        ' Closes the dialog when the report ended before reaching PAGE_NUM pages.
+        If m_waitDlg IsNot Nothing AndAlso m_nowPage <= PAGE_NUM Then
+            m_waitDlg.CloseDlg()
+        End If
     End Sub
 
 End Class

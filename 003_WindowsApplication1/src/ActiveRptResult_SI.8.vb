@@ -30,8 +30,8 @@ Partial Public Class ActiveRptResult_SI
                 wStr = " G種"
             Case 5
                 wStr = " 特殊"
-            ' A code outside 0 to 5 shows a message but does not stop the report; wStr keeps its
-            ' previous value.
+            ' A code outside 0 to 5 shows a message but does not stop the report, and prints no
+            ' suffix.
             Case Else
                 MsgBox("データベースエラー")
         End Select
@@ -58,6 +58,7 @@ Partial Public Class ActiveRptResult_SI
             Case 5
                 wStr = " 特殊"
             Case Else
+                wStr = ""
                 MsgBox("データベースエラー")
         End Select
         OuWire.Text = g_Wiredt.Rows(1)("種別") & wStr
@@ -81,6 +82,7 @@ Partial Public Class ActiveRptResult_SI
             Case 5
                 wStr = " 特殊"
             Case Else
+                wStr = ""
                 MsgBox("データベースエラー")
         End Select
         MakiWire.Text = g_Wiredt.Rows(2)("種別") & wStr
