@@ -122,7 +122,7 @@ Public Class ClsCH
     Public Const J03_PLSAIKA_MSK_SAIKAPLWEIGHT_HUTANHANI_BUNBO As String = "【最大想定荷重時】の載荷電力線重量の負担範囲(分母)"
     Public Const J03_PLSAIKA_MSK_SAIKAPLWINDPRE_HUTANSUU As String = "【最大想定荷重時】の載荷電力線風圧の負担条数"
     Public Const J03_PLSAIKA_MSK_SAIKAPLWINDPRE_HUTANHANI_BUNSHI As String = "【最大想定荷重時】の載荷電力線風圧の負担範囲(分子)"
-    Public Const J03_PLSAIKA_MSK_SAIKAPLWINDPRE_HUTANHANI_BUNBO As String = "【最大想定荷重時】の載荷電力線負圧の負担範囲(分母)"
+    Public Const J03_PLSAIKA_MSK_SAIKAPLWINDPRE_HUTANHANI_BUNBO As String = "【最大想定荷重時】の載荷電力線風圧の負担範囲(分母)"
     Public Const J03_PLSAIKA_SG_SAIKAPLWEIGHT_HUTANSUU As String = "【作業時】の載荷電力線重量の負担条数"
     Public Const J03_PLSAIKA_SG_SAIKAPLWEIGHT_HUTANHANI_BUNSHI As String = "【作業時】の載荷電力線重量の負担範囲(分子)"
     Public Const J03_PLSAIKA_SG_SAIKAPLWEIGHT_HUTANHANI_BUNBO As String = "【作業時】の載荷電力線重量の負担範囲(分母)"
