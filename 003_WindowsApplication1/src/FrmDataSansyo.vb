@@ -206,7 +206,7 @@ Public Class FrmDataSansyo
             ' message is not passed to the base class.
             Case WM_SYSCOMMAND
                 '閉じるボタンから閉じる場合
-                If m.WParam.ToInt32 = SC_CLOSE Then
+                If (m.WParam.ToInt32 And &HFFF0) = SC_CLOSE Then
                     'アプリケーションの終了
                     GComAppEnd()
                     Exit Sub

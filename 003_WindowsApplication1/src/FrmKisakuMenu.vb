@@ -102,7 +102,7 @@ Public Class FrmKisakuMenu
                 ' A Close request from the title bar or system menu ends the whole application
                 ' through GComAppEnd and is not passed on, so this form never closes itself that
                 ' way.
-                If m.WParam.ToInt32() = SC_CLOSE Then
+                If (m.WParam.ToInt32() And &HFFF0) = SC_CLOSE Then
                     ' Closeボタンが押された時の処理
                     Call GComAppEnd()
                     Exit Sub

@@ -163,7 +163,7 @@ Public Class FrmRaltania
             ' A title-bar close is turned into closing the main form and is not passed on to the
             ' base, so this form never closes itself this way.
             Case WM_SYSCOMMAND   '印刷プレビュー右上クリック
-                If m.WParam.ToInt32() = SC_CLOSE Then
+                If (m.WParam.ToInt32() And &HFFF0) = SC_CLOSE Then
                     GComAppEnd()
                     Exit Sub
                 End If

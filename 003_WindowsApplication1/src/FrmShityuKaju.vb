@@ -316,7 +316,7 @@ Public Class FrmShityuKaju
 
                 ' A close from the title bar or system menu is passed to GComAppEnd instead of the
                 ' base handler, so the form itself is not closed here.
-                If m.WParam.ToInt32 = SC_CLOSE Then
+                If (m.WParam.ToInt32 And &HFFF0) = SC_CLOSE Then
 
                     GComAppEnd()
                     Exit Sub

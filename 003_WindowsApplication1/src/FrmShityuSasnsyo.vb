@@ -150,7 +150,7 @@ Public Class FrmShityuSasnsyo
                 ' A close from the title-bar button or system menu goes to GComAppEnd instead of
                 ' closing only this form, and Exit Sub keeps the base handler from also processing
                 ' it.
-                Select Case m.WParam.ToInt32()
+                Select Case m.WParam.ToInt32() And &HFFF0
                     Case SC_CLOSE
                         Call GComAppEnd()
                         Exit Sub

@@ -63,7 +63,7 @@ Public Class FrmWireMakisakukekka
             Case WM_SYSCOMMAND
                 ' Return skips the base handler, so the close box never closes just this form and
                 ' GComAppEnd decides instead.
-                If m.WParam.ToInt32() = SC_CLOSE Then
+                If (m.WParam.ToInt32() And &HFFF0) = SC_CLOSE Then
                     GComAppEnd()
                     Return
                 End If

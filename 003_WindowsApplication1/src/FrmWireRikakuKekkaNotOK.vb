@@ -65,7 +65,7 @@ Public Class FrmWireRikakuKekkaNotOK
             Case WM_SYSCOMMAND
                 ' Closing from the title bar or system menu ends the whole application; Exit Sub
                 ' keeps the message from the base handler, so this form never closes on its own.
-                If m.WParam.ToInt32() = SC_CLOSE Then
+                If (m.WParam.ToInt32() And &HFFF0) = SC_CLOSE Then
                     Call GComAppEnd()
                     Exit Sub
                 End If

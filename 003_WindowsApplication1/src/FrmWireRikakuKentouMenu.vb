@@ -93,7 +93,7 @@ Public Class FrmWireRikakuKentouMenu
         ' without reaching the base handler, so this form is never closed on its own that way.
         Select Case m.Msg
             Case WM_SYSCOMMAND
-                If m.WParam.ToInt32() = SC_CLOSE Then
+                If (m.WParam.ToInt32() And &HFFF0) = SC_CLOSE Then
                     modComG.GComAppEnd()
                     Return
                 End If

@@ -393,7 +393,7 @@ Partial Public Class FrmWireSakuRikakuJoken
             Case WM_SYSCOMMAND 'システムメニューが選ばれた時
                 ' The close box runs GComAppEnd, and the message is not passed on, so the default
                 ' close does not run from this path.
-                If m.WParam.ToInt32() = SC_CLOSE Then
+                If (m.WParam.ToInt32() And &HFFF0) = SC_CLOSE Then
                     'このUIを閉じようとした時
                     Call GComAppEnd()
                     Return

@@ -266,7 +266,7 @@ Public Class FrmWireZensakukekka
         Select Case m.Msg
             ' ×ボタンで閉じる場合
             Case WM_SYSCOMMAND
-                If m.WParam.ToInt32 = SC_CLOSE Then
+                If (m.WParam.ToInt32 And &HFFF0) = SC_CLOSE Then
                     GComAppEnd()    'アプリケーション終了要求時処理
                     Exit Sub
                 End If
