@@ -125,21 +125,21 @@ Partial Public Class FrmConInput
 
     Private Sub txtSunT_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSunT.Leave
         Dim scopeOk As Boolean = True
-        If txth1.Text = "" Then
+        If Not IsNumeric(txth1.Text) Then
             If CheckValueScope(txtSunT, "0.10", "5.00") = False Then
                 txth2.Text = ""
             End If
         Else
             ' The upper bound of SunT is the current h1, so SunT can never exceed h1. When h1 is
-            ' empty, the fixed cap of 5.00 applies instead.
+            ' empty or not a number, the fixed cap of 5.00 applies instead.
             If CheckValueScope(txtSunT, "0.10", Format(CDec(txth1.Text), "#0.00")) = False Then
                 txth2.Text = ""
                 scopeOk = False
             End If
         End If
         ' Unlike most handlers here, rounding runs whether or not the range check passed. Only an
-        ' empty box is skipped.
-        If txtSunT.Text <> "" Then
+        ' empty or non-numeric box is skipped.
+        If IsNumeric(txtSunT.Text) Then
             txtSunT.Text = Format(MathSn.MyRoundDown(CDec(txtSunT.Text), 2, False, txtSunT.Tag), "#0.00")
         End If
         If scopeOk = False Then
@@ -149,7 +149,7 @@ Partial Public Class FrmConInput
     End Sub
 
     Private Sub txth1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txth1.Leave
-        If txtSunT.Text = "" Then
+        If Not IsNumeric(txtSunT.Text) Then
             If CheckValueScope(txth1, "0.10", "6.00") = False Then
                 txth2.Text = ""
             End If
@@ -160,7 +160,7 @@ Partial Public Class FrmConInput
                 txth2.Text = ""
             End If
         End If
-        If txth1.Text <> "" Then
+        If IsNumeric(txth1.Text) Then
             txth1.Text = Format(MathSn.MyRoundDown(CDec(txth1.Text), 2, False, txth1.Tag), "#0.00")
         End If
         SokumenH1.ForeColor = Drawing.Color.Black
@@ -179,7 +179,7 @@ Partial Public Class FrmConInput
     End Sub
 
     Private Sub txtSunT_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSunT.TextChanged
-        If txtSunT.Text <> "" And txth1.Text <> "" Then
+        If IsNumeric(txtSunT.Text) And IsNumeric(txth1.Text) Then
             ' h2 is always h1 minus SunT. For example, 3.00 - 0.50 gives 2.50. Because this runs
             ' on every text change, h2 follows each edit of SunT.
             txth2.Text = CDec(txth1.Text) - CDec(txtSunT.Text)
@@ -188,7 +188,7 @@ Partial Public Class FrmConInput
     End Sub
 
     Private Sub txth1_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txth1.LostFocus
-        If txtSunT.Text <> "" And txth1.Text <> "" AndAlso CDec(txth1.Text) >= CDec(txtSunT.Text) Then
+        If IsNumeric(txtSunT.Text) And IsNumeric(txth1.Text) AndAlso CDec(txth1.Text) >= CDec(txtSunT.Text) Then
             Dim s As Decimal
             s = CDec(txth1.Text) - CDec(txtSunT.Text)
             ' Recomputes h2 when h1 loses focus, since h1 has no TextChanged handler of its own.
