@@ -56,6 +56,31 @@ Public Class ConcreteBlockTests
     End Sub
 
     ''' <summary>
+    ''' A lone "." in 寸法 t while h1 holds a value, and in the unit calculator (ツール→単位変換電卓), is answered with a
+    ''' message, not an error.
+    ''' </summary>
+    <Fact>
+    Public Sub LoneDecimalPointBreaksNothing()
+        Dim failed As Exception = Nothing
+        Modals.Said.Clear()
+        Open(Sub(f)
+                 Try
+                     Fill(f, "10", False)
+                     Find(f, "txtSunT").Text = "."
+                     Dim d As New DblSakuCal.dlgDentaku
+                     d.Show(f)
+                     Find(d, "txt1").Text = "."
+                     CType(Find(d, "OK_Button"), Button).PerformClick()
+                     d.Close()
+                 Catch ex As Exception
+                     failed = ex
+                 End Try
+             End Sub, AddressOf Modals.Press)
+        Assert.Null(failed)
+        Assert.Contains(Modals.Said, Function(s) s.EndsWith("|数値を入力してください。"))
+    End Sub
+
+    ''' <summary>
     ''' 印刷 → 注釈 → FrmConActRpt: with anchors the report has two pages (ActReptCon_02 and _04) and saves as a PDF.
     ''' </summary>
     <Fact>
