@@ -1,6 +1,6 @@
 ' Stand-in for the maker's library Gslsn08 (it can't be had here), written from its callers
-' (CheckValueScope in DblSakuCal FrmConInput.2/.3.vb, WindowsApplication1 FrmShityuKaju.vb and
-' FrmWireSakuRikakuJoken.5.vb).
+' (CheckValueScope in DblSakuCal FrmConInput, WindowsApplication1 FrmShityuKaju.vb and
+' FrmWireSakuRikakuJoken).
 Namespace Sys
 
     ''' <summary>

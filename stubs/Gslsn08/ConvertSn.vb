@@ -1,5 +1,5 @@
 ' Stand-in for the maker's library Gslsn08 (it can't be had here), written from its callers
-' (TaniTrans in DblSakuCal FrmConInput.3/.4/.5.vb and dlgDentaku.vb, WindowsApplication1
+' (TaniTrans in DblSakuCal FrmConInput and dlgDentaku.vb, WindowsApplication1
 ' dlgTaniDentaku.vb). Each member's direction is worked out from the units of what the callers put
 ' in and of what they do with the result (labels, ranges and defaults beside them).
 Namespace Sys
@@ -13,13 +13,13 @@ Namespace Sys
         ''' 換算の種類
         ''' </summary>
         Public Enum TaniTrans_Type
-            ''' <summary>÷9.80665: kN→tf, kN/m²→tf/m², N/mm²→kgf/mm² (FrmConInput.4: SI entry to the CGS set)</summary>
+            ''' <summary>÷9.80665: kN→tf, kN/m²→tf/m², N/mm²→kgf/mm² (FrmConInput: SI entry to the CGS set)</summary>
             NToKgf = 1
-            ''' <summary>×0.0980665: kgf/cm²→N/mm² (FrmConInput.4: CGS τ, σta, σsa to the SI set)</summary>
+            ''' <summary>×0.0980665: kgf/cm²→N/mm² (FrmConInput: CGS τ, σta, σsa to the SI set)</summary>
             NToKn = 2
-            ''' <summary>×9.80665: t/m³→kN/m³, tf/m²→kN/m², tf→kN (FrmConInput.4: CGS entry and γ to the SI set)</summary>
+            ''' <summary>×9.80665: t/m³→kN/m³, tf/m²→kN/m², tf→kN (FrmConInput: CGS entry and γ to the SI set)</summary>
             SiToCgs = 3
-            ''' <summary>×100/9.80665: N/mm²→kgf/cm² (FrmConInput.5: CGS defaults 1.2, 167, 96 N/mm²)</summary>
+            ''' <summary>×100/9.80665: N/mm²→kgf/cm² (FrmConInput: CGS defaults 1.2, 167, 96 N/mm²)</summary>
             N_mm2 = 4
             ''' <summary>÷9.80665: N→kgf, N/㎡→kgf/㎡ (dlgDentaku)</summary>
             N_kgf = 5
@@ -33,7 +33,7 @@ Namespace Sys
             kgf2KN = 9
             ''' <summary>×1000/9.80665: kN→kgf (dlgTaniDentaku)</summary>
             kN2kgf = 10
-            ''' <summary>÷9.80665: kN→tf, kN/m³→t/m³ (FrmConInput.3/.5: 15.7 kN/m³ gives 1.60 t/m³; FrmConInput.3 passes the number 14)</summary>
+            ''' <summary>÷9.80665: kN→tf, kN/m³→t/m³ (FrmConInput: 15.7 kN/m³ gives 1.60 t/m³; FrmConInput passes the number 14)</summary>
             N_T = 14
         End Enum
 

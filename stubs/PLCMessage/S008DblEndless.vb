@@ -1,5 +1,5 @@
 ' Stand-in for the maker's library PLCMessage (it can't be had here), written from its callers in
-' DblSakuCal (FrmConInput.3/.4/.5.vb): the messages of the concrete block program.
+' DblSakuCal (FrmConInput): the messages of the concrete block program.
 
 ''' <summary>
 ''' コンクリートブロック(DblSakuCal)のメッセージ

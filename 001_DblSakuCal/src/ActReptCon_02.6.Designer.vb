@@ -1,3 +1,0 @@
-Partial Public Class ActReptCon_02
-    Inherits DataDynamics.ActiveReports.ActiveReport3
-End Class

@@ -1,4 +1,0 @@
-Partial Public Class ActiveRptResult_SI
-    Inherits DataDynamics.ActiveReports.ActiveReport3
-
-End Class
