@@ -105,10 +105,10 @@ Public Class ClsDB
 
             ElseIf ans = Windows.Forms.DialogResult.Yes Then
                 'はい復元
-                Dim bFfileName As String = "./backup/" & FileName
+                Dim backupPath As String = "./backup/" & FileName
                 Dim toFile As String = path
                 '存在確認
-                If File.Exists(bFfileName) = False Then
+                If File.Exists(backupPath) = False Then
                     MessageBoxCust.Show(ErrorMsg, ErrorMsgTitle, _
                             MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False
@@ -116,7 +116,7 @@ Public Class ClsDB
                     ' The folder is created before copying, because File.Copy fails when the
                     ' target folder is missing.
                     Directory.CreateDirectory(PLCDataDirPath)
-                    File.Copy(bFfileName, toFile)
+                    File.Copy(backupPath, toFile)
                 End If
             End If
         End If

@@ -280,17 +280,17 @@ Public Class FrmCalResult
     '中柱検討結果table印刷(CR)
     Private Sub btnNext_Click(ByVal sender As System.Object, _
                               ByVal e As System.EventArgs) Handles btnBack.Click, btnNext.Click
-        Dim cv As dlgConTyuusyaku
+        Dim tyuusyakuDlg As dlgConTyuusyaku
 
         ' Both buttons share this handler and are told apart by the Tag set in the designer: "0"
         ' for the print button and "1" for the close button.
         Select Case sender.tag
             Case 0
-                cv = New dlgConTyuusyaku
+                tyuusyakuDlg = New dlgConTyuusyaku
                 ' The dialog gets the unit currently selected, because each unit click updates
                 ' ShowTani.
-                cv.TaniServe(ShowTani, AnkaFlg)
-                cv.ShowDialog()
+                tyuusyakuDlg.TaniServe(ShowTani, AnkaFlg)
+                tyuusyakuDlg.ShowDialog()
             Case 1
                 Me.Close()
         End Select

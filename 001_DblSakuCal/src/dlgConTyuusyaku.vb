@@ -38,14 +38,14 @@ Public Class dlgConTyuusyaku
 
     Private Sub txtTyuusyaku_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtTyuusyaku.KeyPress
         '文字サイズでチェック
-        Dim testString1 As String
+        Dim currentText As String
         Dim count As Integer
-        Dim sjDate As System.Text.Encoding
+        Dim sjisEnc As System.Text.Encoding
 
-        testString1 = txtTyuusyaku.Text                             'テストする文字列
+        currentText = txtTyuusyaku.Text                             'テストする文字列
 
-        sjDate = System.Text.Encoding.GetEncoding("Shift_JIS")
-        count = sjDate.GetByteCount(testString1 & e.KeyChar) 'shift-jis byte length
+        sjisEnc = System.Text.Encoding.GetEncoding("Shift_JIS")
+        count = sjisEnc.GetByteCount(currentText & e.KeyChar) 'shift-jis byte length
 
 
         ' The count includes the character of this key. A full-width character is 2 bytes in

@@ -53,7 +53,7 @@ Public Class BaseForm
     ''' Enter moves focus like Tab and Shift+Enter moves it backwards. This works because the
     ''' designer sets KeyPreview, so the form sees keys before the focused control.
     ''' </summary>
-    Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub BaseForm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         If e.KeyCode = Keys.Enter Then
             Dim backflg As Boolean

@@ -105,7 +105,7 @@ Public Class txtBox_Cust
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub UserControl2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
+    Private Sub txtBox_Cust_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         Dim iAsc As Short
         Dim frm As Windows.Forms.Form
 
@@ -164,7 +164,7 @@ Public Class txtBox_Cust
     'OBJ: 入力値の範囲チェック
     Public Event inputEnd(ByVal sender As Object, ByVal min As Double, ByVal max As Double)
 
-    Private Sub UserControl2_Leave(ByVal sender As Object, _
+    Private Sub txtBox_Cust_Leave(ByVal sender As Object, _
                                ByVal e As System.EventArgs) _
                                Handles MyBase.Leave
 
@@ -237,16 +237,16 @@ Public Class txtBox_Cust
     ''' <returns></returns>
     ''' <remarks></remarks>
     Public Function pointCheck(ByVal keyAscii As Short) As Boolean
-        'テキストボックスの入力値を変数aaに設定
-        Dim aa As String = Me.Text
+        'テキストボックスの入力値を変数currentTextに設定
+        Dim currentText As String = Me.Text
 
 
         ' Rejects a "." typed into empty text. Rejects any key but "." or Enter when the text is exactly
         ' "0", so "0" then "5" clears the box. Rejects a second "." when the text already holds
         ' one after its first character.
-        If aa = "" And keyAscii = 46 Then
-        ElseIf aa = "0" And keyAscii <> 46 And keyAscii <> Windows.Forms.Keys.Enter Then
-        ElseIf aa.IndexOf(".") > 0 And keyAscii = 46 Then
+        If currentText = "" And keyAscii = 46 Then
+        ElseIf currentText = "0" And keyAscii <> 46 And keyAscii <> Windows.Forms.Keys.Enter Then
+        ElseIf currentText.IndexOf(".") > 0 And keyAscii = 46 Then
             '入力値に"."が含まれている　かつ　新規入力キーが"."
             '処理なし
         Else

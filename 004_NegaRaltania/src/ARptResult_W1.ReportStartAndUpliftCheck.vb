@@ -17,7 +17,7 @@ Partial Public Class ARptResult_W1
         With FrmMain.IstFrmMain
             _drInputSI = .DtInputData.Rows(0)
             _drInputCGS = .DtInputData.Rows(1)
-            _drReslutSI = .DtCalcData.Rows(0)
+            _drResultSI = .DtCalcData.Rows(0)
             _drResultCGS = .DtCalcData.Rows(1)
         End With
         ' True selects SI values and unit labels, False the gravitational ones. Every
@@ -213,16 +213,16 @@ Partial Public Class ARptResult_W1
             ' example, We=18 and H=1.5 give "   = 18 × 1.5 × { ...".
             Me.txtPsShiki1.Text = "   = @@1 × @@2 × { @@3 × @@4 × @@5 + ( @@3 + @@4 × @@5 ) × @@2 × tan(@@6)".Replace("@@1", _drInputSI.Item("土の単位重量We").ToString).Replace("@@2", _drInputSI.Item("根枷の埋設深さH").ToString).Replace("@@3", _drInputSI.Item("丸太の長さB").ToString).Replace("@@4", _drInputSI.Item("根枷の本数N").ToString).Replace("@@5", _drInputSI.Item("丸太の直径C").ToString).Replace("@@6", _drInputSI.Item("引揚力に抵抗する土の有効角度θ").ToString)
             Me.txtPsShiki2.Text = "+ ―― × @@2² × tan²(@@6) }".Replace("@@2", _drInputSI.Item("根枷の埋設深さH").ToString).Replace("@@6", _drInputSI.Item("引揚力に抵抗する土の有効角度θ").ToString)
-            Me.txtPs.Text = "   = @@ [kN]".Replace("@@", _drReslutSI.Item("根枷引揚耐力").ToString)
+            Me.txtPs.Text = "   = @@ [kN]".Replace("@@", _drResultSI.Item("根枷引揚耐力").ToString)
             Me.txtNegaKajyuu_2.Text = "@@ [kN]".Replace("@@", _drInputSI.Item("根枷に加わる全荷重T").ToString)
             Me.txtHikiageHitsuyouAnzenritsu_2.Text = (_drInputSI.Item("引揚耐力の必要安全率sf").ToString)
-            Me.txtHikiageHasseiAnzenritsuShikiBunshi.Text = _drReslutSI.Item("根枷引揚耐力").ToString
+            Me.txtHikiageHasseiAnzenritsuShikiBunshi.Text = _drResultSI.Item("根枷引揚耐力").ToString
             ' The denominator shows the vertical part of the wire load, T × sin(α). For example,
             ' T=10 kN and α=30° give 5 kN, so Ps=20 kN would read as a factor of 4.0. The factor
             ' shown next comes from the result row and is not computed here.
             Me.txtHikiageHasseiAnzenritsuShikiBunbo.Text = "( @@2 × sin(@@3) )".Replace("@@2", _drInputSI.Item("根枷に加わる全荷重T").ToString).Replace("@@3", _drInputSI.Item("ワイヤの取付角度α").ToString)
-            Me.txtHikiageHasseiAnzenritsu.Text = _drReslutSI.Item("引揚発生安全率").ToString
-            Me.txtNegaHikiageTairyokuResult.Text = "∴引揚耐力の発生安全率(= @@1 )　≧　sf = @@2　・・・・・・・・・・OK。".Replace("@@1", _drReslutSI.Item("引揚発生安全率").ToString).Replace("@@2", _drInputSI.Item("引揚耐力の必要安全率sf").ToString)
+            Me.txtHikiageHasseiAnzenritsu.Text = _drResultSI.Item("引揚発生安全率").ToString
+            Me.txtNegaHikiageTairyokuResult.Text = "∴引揚耐力の発生安全率(= @@1 )　≧　sf = @@2　・・・・・・・・・・OK。".Replace("@@1", _drResultSI.Item("引揚発生安全率").ToString).Replace("@@2", _drInputSI.Item("引揚耐力の必要安全率sf").ToString)
         ElseIf _Tani = False Then
             '重力単位系
             Me.txtPsShiki1.Text = "   = @@1 × @@2 × { @@3 × @@4 × @@5 + ( @@3 + @@4 × @@5 ) × @@2 × tan(@@6)".Replace("@@1", _drInputCGS.Item("土の単位重量We").ToString).Replace("@@2", _drInputCGS.Item("根枷の埋設深さH").ToString).Replace("@@3", _drInputCGS.Item("丸太の長さB").ToString).Replace("@@4", _drInputCGS.Item("根枷の本数N").ToString).Replace("@@5", _drInputCGS.Item("丸太の直径C").ToString).Replace("@@6", _drInputCGS.Item("引揚力に抵抗する土の有効角度θ").ToString)

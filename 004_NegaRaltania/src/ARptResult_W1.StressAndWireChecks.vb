@@ -23,7 +23,7 @@ Partial Public Class ARptResult_W1
                                                     .Replace("@.@@", _drInputSI("丸太の直径C").ToString)
             Me.txtRaltaniaDanmenKeisuuShikiBunshi1.Text = _drInputSI("根枷の本数N").ToString
 
-            Me.txtRaltaniaDanmenKeisuu.Text = "@@ [cm³]".Replace("@@", _drReslutSI("丸太断面係数").ToString)
+            Me.txtRaltaniaDanmenKeisuu.Text = "@@ [cm³]".Replace("@@", _drResultSI("丸太断面係数").ToString)
 
 
             Me.txtKyoyouMageOuryokudo.Text = "@@ [N/mm²]".Replace("@@", _drInputSI("丸太の許容曲げ応力度δm").ToString)
@@ -42,12 +42,12 @@ Partial Public Class ARptResult_W1
 
             ' Only set in SI mode. The CGS branch leaves this exponent as designed.
             Me.txtDeltamBekijyou1.Text = "3"
-            Me.txtHasseiMageOuryokudo.Text = "@@ [N/mm²]".Replace("@@", _drReslutSI("発生曲応力度").ToString)
+            Me.txtHasseiMageOuryokudo.Text = "@@ [N/mm²]".Replace("@@", _drResultSI("発生曲応力度").ToString)
 
 
             Me.txtRaltaniaMageOuryokudoResult.Text = "∴δm(= @@1 [N/mm²]　≧　δm'（= @@2 [N/mm²]）　・・・・・・・・・・OK。" _
                                                         .Replace("@@1", _drInputSI("丸太の許容曲げ応力度δm").ToString) _
-                                                        .Replace("@@2", _drReslutSI("発生曲応力度").ToString)
+                                                        .Replace("@@2", _drResultSI("発生曲応力度").ToString)
 
 
             '単位がCGS系の場合
@@ -107,7 +107,7 @@ Partial Public Class ARptResult_W1
                                                     .Replace("@", _drInputSI("根枷の本数N").ToString)
             Me.txtRaltaniaDanmensekiShikiMainBunshi.Text = _drInputSI("丸太の直径C").ToString
 
-            Me.txtRaltaniaDanmenseki.Text = "@@ [cm²]".Replace("@@", _drReslutSI("丸太断面積").ToString)
+            Me.txtRaltaniaDanmenseki.Text = "@@ [cm²]".Replace("@@", _drResultSI("丸太断面積").ToString)
 
 
             Me.txtKyoyouSendanOuryokudo.Text = "@@ [N/mm²]".Replace("@@", _drInputSI("丸太の許容せん断応力度δs").ToString)
@@ -121,12 +121,12 @@ Partial Public Class ARptResult_W1
 
 
             Me.txtDeltasBekijyou1.Text = "3"
-            Me.txtHasseiSendanOuryokudo.Text = "@@ [N/mm²]".Replace("@@", _drReslutSI("発生せん断応力度").ToString)
+            Me.txtHasseiSendanOuryokudo.Text = "@@ [N/mm²]".Replace("@@", _drResultSI("発生せん断応力度").ToString)
 
 
             Me.txtRaltaniaSendanOuryokudoResult.Text = "∴δs(= @@1 [N/mm²]　≧　δs'（= @@2 [N/mm²]）・・・・・・・・・・OK。" _
                                                         .Replace("@@1", _drInputSI("丸太の許容せん断応力度δs").ToString) _
-                                                        .Replace("@@2", _drReslutSI("発生せん断応力度").ToString)
+                                                        .Replace("@@2", _drResultSI("発生せん断応力度").ToString)
 
 
             '単位がCGS系の場合
@@ -179,8 +179,8 @@ Partial Public Class ARptResult_W1
                                                              .Replace("@2", _drInputSI("丸太の許容支圧応力度δb").ToString) _
                                                              .Replace("@3", _drInputSI("丸太の直径C").ToString)
 
-            Me.txtHitsuyouMakitsukeKin.Text = "@@ [cm]".Replace("@@", _drReslutSI("必要巻付け巾").ToString)
-            Me.txtWireMakitsukeKinKentouResult.Text = "ワイヤの巻付け巾bsは @@ [cm] 以上で施工する。".Replace("@@", _drReslutSI("必要巻付け巾").ToString)
+            Me.txtHitsuyouMakitsukeKin.Text = "@@ [cm]".Replace("@@", _drResultSI("必要巻付け巾").ToString)
+            Me.txtWireMakitsukeKinKentouResult.Text = "ワイヤの巻付け巾bsは @@ [cm] 以上で施工する。".Replace("@@", _drResultSI("必要巻付け巾").ToString)
 
         ElseIf Not _Tani Then
             Me.txtKyoyouShiatsuOuryokudo.Text = "@@ [kgf/cm²]".Replace("@@", _drInputCGS("丸太の許容支圧応力度δb").ToString)
@@ -215,8 +215,8 @@ Partial Public Class ARptResult_W1
             Me.txtSfdShikiBunbo.Text = Cls.ClsIO.DtWireData.Rows(Convert.ToInt32(_drInputSI("ワイヤ種類")))("切断荷重_SI").ToString
             Me.txtSfdShikiSubBunshi.Text = _drInputSI("根枷に加わる全荷重T").ToString
             Me.txtSfdShikiSubBunbo.Text = _drInputSI("台付けワイヤ本数").ToString
-            Me.txtDaitsukeWireHasseiAnzenritsu.Text = _drReslutSI("台付ワイヤ発生安全率").ToString
-            Me.txtDaitsukeWireKentouResult.Text = "sfd（= @@1 ） ≧ Fd（= @@2 ）".Replace("@@1", _drReslutSI("台付ワイヤ発生安全率").ToString).Replace("@@2", _drInputSI("台付ワイヤの必要安全率Fd").ToString)
+            Me.txtDaitsukeWireHasseiAnzenritsu.Text = _drResultSI("台付ワイヤ発生安全率").ToString
+            Me.txtDaitsukeWireKentouResult.Text = "sfd（= @@1 ） ≧ Fd（= @@2 ）".Replace("@@1", _drResultSI("台付ワイヤ発生安全率").ToString).Replace("@@2", _drInputSI("台付ワイヤの必要安全率Fd").ToString)
             ' In SI the load and cutting load print in kN, in CGS in kgf. The wire count prints
             ' with "本" in both systems.
             Me.txtDaitsukeSouteiKajyuu.Text = "（= " + _drInputSI("根枷に加わる全荷重T").ToString + " [kN]）"

@@ -78,7 +78,7 @@ Partial Public Class ARptResult_W1
     ''' 計算結果テーブル(SI単位系)
     ''' </summary>
     ''' <remarks></remarks>
-    Private _drReslutSI As DataRow
+    Private _drResultSI As DataRow
 
     ''' <summary>
     ''' 計算結果テーブル(CGS単位系)

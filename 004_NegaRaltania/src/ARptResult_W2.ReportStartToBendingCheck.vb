@@ -23,7 +23,7 @@ Partial Public Class ARptResult_W2
         ' least two rows or this constructor throws. All report sections read from these four
         ' rows.
         _drInputCGS = _frmMain.DtInputData.Rows(1)
-        _drReslutSI = _frmMain.DtCalcData.Rows(0)
+        _drResultSI = _frmMain.DtCalcData.Rows(0)
         _drResultCGS = _frmMain.DtCalcData.Rows(1)
 
         '単位
@@ -301,7 +301,7 @@ Partial Public Class ARptResult_W2
             Me.txtPsShiki2.Text = "+ ―― × @@2² × tan²(@@6) }".Replace("@@2", _drInputSI.Item("根枷の埋設深さH").ToString).Replace("@@6", _drInputSI.Item("引揚力に抵抗する土の有効角度θ").ToString)
 
             '根枷引揚耐力
-            Me.txtPs.Text = "   = @@ [kN]".Replace("@@", _drReslutSI.Item("根枷引揚耐力").ToString)
+            Me.txtPs.Text = "   = @@ [kN]".Replace("@@", _drResultSI.Item("根枷引揚耐力").ToString)
 
             '根枷に加わる全荷重
             Me.txtNegaKajyuu_2.Text = "@@ [kN]".Replace("@@", Convert.ToDecimal(_drInputSI.Item("根枷に加わる全荷重T")).ToString)
@@ -310,16 +310,16 @@ Partial Public Class ARptResult_W2
             Me.txtHikiageHitsuyouAnzenritsu_2.Text = _drInputSI.Item("引揚耐力の必要安全率sf").ToString
 
             '引揚耐力の発生安全率(-分子)
-            Me.txtHikiageHasseiAnzenritsuShikiBunshi.Text = _drReslutSI.Item("根枷引揚耐力").ToString
+            Me.txtHikiageHasseiAnzenritsuShikiBunshi.Text = _drResultSI.Item("根枷引揚耐力").ToString
 
             '引揚耐力の発生安全率(-分母)
             Me.txtHikiageHasseiAnzenritsuShikiBunbo.Text = "( @@2 × sin(@@3) )".Replace("@@2", Convert.ToDecimal(_drInputSI.Item("根枷に加わる全荷重T")).ToString).Replace("@@3", _drInputSI.Item("ワイヤの取付角度α").ToString)
 
             '引揚耐力の発生安全率(-結果)
-            Me.txtHikiageHasseiAnzenritsu.Text = _drReslutSI.Item("引揚発生安全率").ToString
+            Me.txtHikiageHasseiAnzenritsu.Text = _drResultSI.Item("引揚発生安全率").ToString
 
             '結果
-            Me.txtNegaHikiageTairyokuResult.Text = "∴引揚耐力の発生安全率(= @@1 )　≧　sf = @@2　・・・・・・・・・・OK。".Replace("@@1", _drReslutSI.Item("引揚発生安全率").ToString).Replace("@@2", _drInputSI.Item("引揚耐力の必要安全率sf").ToString)
+            Me.txtNegaHikiageTairyokuResult.Text = "∴引揚耐力の発生安全率(= @@1 )　≧　sf = @@2　・・・・・・・・・・OK。".Replace("@@1", _drResultSI.Item("引揚発生安全率").ToString).Replace("@@2", _drInputSI.Item("引揚耐力の必要安全率sf").ToString)
 
         ElseIf _Tani = False Then
 
@@ -373,7 +373,7 @@ Partial Public Class ARptResult_W2
             Me.txtRaltaniaDanmenKeisuuShikiBunshi1.Text = _drInputSI.Item("根枷の本数N").ToString
             ' In the SI branch Z is printed in cm³, and this numerator uses ×10³ where the CGS one
             ' uses ×10².
-            Me.txtRaltaniaDanmenKeisuu.Text = "@@ [cm³]".Replace("@@", _drReslutSI.Item("丸太断面係数").ToString)
+            Me.txtRaltaniaDanmenKeisuu.Text = "@@ [cm³]".Replace("@@", _drResultSI.Item("丸太断面係数").ToString)
 
             '丸太の許容曲げ応力度
             Me.txtKyoyouMageOuryokudo.Text = "@@ [N/mm²]".Replace("@@", _drInputSI.Item("丸太の許容曲げ応力度δm").ToString)
@@ -383,13 +383,13 @@ Partial Public Class ARptResult_W2
             Me.txtDeltamBunshi.Text = "@1×@2×10³".Replace("@1", (Convert.ToDecimal(_drInputSI.Item("根枷に加わる全荷重T")) / 2D).ToString).Replace("@2", _drInputSI.Item("ワイヤの取付位置L").ToString)
             ' The denominator of δm' is the same section modulus Z printed above, read from the
             ' result row.
-            Me.txtDeltamBunbo2.Text = _drReslutSI.Item("丸太断面係数").ToString
+            Me.txtDeltamBunbo2.Text = _drResultSI.Item("丸太断面係数").ToString
 
             '発生曲応力度
-            Me.txtHasseiMageOuryokudo.Text = "@@ [N/mm²]".Replace("@@", _drReslutSI.Item("発生曲応力度").ToString)
+            Me.txtHasseiMageOuryokudo.Text = "@@ [N/mm²]".Replace("@@", _drResultSI.Item("発生曲応力度").ToString)
 
             '結果
-            Me.txtRaltaniaMageOuryokudoResult.Text = "∴δm(= @@1 [N/mm²]　≧　δm'（= @@2 [N/mm²]）　・・・・・・・・・・OK。".Replace("@@1", _drInputSI.Item("丸太の許容曲げ応力度δm").ToString).Replace("@@2", _drReslutSI.Item("発生曲応力度").ToString)
+            Me.txtRaltaniaMageOuryokudoResult.Text = "∴δm(= @@1 [N/mm²]　≧　δm'（= @@2 [N/mm²]）　・・・・・・・・・・OK。".Replace("@@1", _drInputSI.Item("丸太の許容曲げ応力度δm").ToString).Replace("@@2", _drResultSI.Item("発生曲応力度").ToString)
 
         ElseIf _Tani = False Then
 

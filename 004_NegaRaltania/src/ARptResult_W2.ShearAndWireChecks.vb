@@ -27,7 +27,7 @@ Partial Public Class ARptResult_W2
             '丸太断面積式テキストボックス
             Me.txtRaltaniaDanmensekiShikiMain.Text = "A = π ・ ( ――― )² ・ N ・ 10  = π × ( ――― )² × @ × 10  =".Replace("@", _drInputSI("根枷の本数N").ToString)
             '丸太断面積テキストボックス
-            Me.txtRaltaniaDanmenseki.Text = "@@ [cm²]".Replace("@@", _drReslutSI("丸太断面積").ToString)
+            Me.txtRaltaniaDanmenseki.Text = "@@ [cm²]".Replace("@@", _drResultSI("丸太断面積").ToString)
             '丸太の許容せん断応力度δsテキストボックス
             Me.txtKyoyouSendanOuryokudo.Text = "@@ [N/mm²]".Replace("@@", _drInputSI("丸太の許容せん断応力度δs").ToString)
             '丸太のせん断式テキストボックス
@@ -37,9 +37,9 @@ Partial Public Class ARptResult_W2
             ' other order, "@" would also eat the "@" characters of "@.@@".
             Me.txtDeltasBunbo.Text = "π×@.@@²×@×10".Replace("@.@@", _drInputSI("丸太の直径C").ToString).Replace("@", _drInputSI("根枷の本数N").ToString)
             '丸太の発生せん断応力度δ'sテキストボックス
-            Me.txtHasseiSendanOuryokudo.Text = "@@ [N/mm²]".Replace("@@", _drReslutSI("発生せん断応力度").ToString)
+            Me.txtHasseiSendanOuryokudo.Text = "@@ [N/mm²]".Replace("@@", _drResultSI("発生せん断応力度").ToString)
             '丸太のせん断応力度検討結果テキストボックス
-            Me.txtRaltaniaSendanOuryokudoResult.Text = "∴δs(= @@1 [N/mm²]　≧　δs'（= @@2 [N/mm²]）・・・・・・・・・・OK。".Replace("@@1", _drInputSI("丸太の許容せん断応力度δs").ToString).Replace("@@2", _drReslutSI("発生せん断応力度").ToString)
+            Me.txtRaltaniaSendanOuryokudoResult.Text = "∴δs(= @@1 [N/mm²]　≧　δs'（= @@2 [N/mm²]）・・・・・・・・・・OK。".Replace("@@1", _drInputSI("丸太の許容せん断応力度δs").ToString).Replace("@@2", _drResultSI("発生せん断応力度").ToString)
 
         ElseIf _Tani = False Then
             'cgs
@@ -79,9 +79,9 @@ Partial Public Class ARptResult_W2
             '根枷1本当たりの巻木Tテキストボックス
             Me.txtNeedMakikinBunbo.Text = "@1 × @2 × @3 × 10".Replace("@1", _drInputSI("根枷の本数N").ToString).Replace("@2", _drInputSI("丸太の許容支圧応力度δb").ToString).Replace("@3", _drInputSI("丸太の直径C").ToString)
             '必要巻付け長さ bsテキストボックス
-            Me.txtHitsuyouMakitsukeKin.Text = "@@ [cm]".Replace("@@", _drReslutSI("必要巻付け巾").ToString)
+            Me.txtHitsuyouMakitsukeKin.Text = "@@ [cm]".Replace("@@", _drResultSI("必要巻付け巾").ToString)
             '必要巻付け長さ bs検討の結果テキストボックス
-            Me.txtWireMakitsukeKinKentouResult.Text = "ワイヤの巻付け巾bsは @@ [cm] 以上で施工する。".Replace("@@", _drReslutSI("必要巻付け巾").ToString)
+            Me.txtWireMakitsukeKinKentouResult.Text = "ワイヤの巻付け巾bsは @@ [cm] 以上で施工する。".Replace("@@", _drResultSI("必要巻付け巾").ToString)
 
         ElseIf _Tani = False Then
             'cgs
@@ -118,9 +118,9 @@ Partial Public Class ARptResult_W2
             '安全率式sfd副式分母テキストボックス
             Me.txtSfdShikiSubBunbo.Text = _drInputSI("台付けワイヤ本数").ToString
             '台付ワイヤ発生安全率テキストボックス
-            Me.txtDaitsukeWireHasseiAnzenritsu.Text = _drReslutSI("台付ワイヤ発生安全率").ToString
+            Me.txtDaitsukeWireHasseiAnzenritsu.Text = _drResultSI("台付ワイヤ発生安全率").ToString
             '台付ワイヤの発生安全率検討の結果テキストボックス
-            Me.txtDaitsukeWireKentouResult.Text = "sfd（= @@1 ） ≧ Fd（= @@2 ）".Replace("@@1", _drReslutSI("台付ワイヤ発生安全率").ToString).Replace("@@2", _drInputSI("台付ワイヤの必要安全率Fd").ToString)
+            Me.txtDaitsukeWireKentouResult.Text = "sfd（= @@1 ） ≧ Fd（= @@2 ）".Replace("@@1", _drResultSI("台付ワイヤ発生安全率").ToString).Replace("@@2", _drInputSI("台付ワイヤの必要安全率Fd").ToString)
             '台付ワイヤの想定荷重Τ1
             Me.txtDaitsukeSouteiKajyuu.Text = "（= " & (CDec(_drInputSI("根枷に加わる全荷重T")) / 2).ToString & " [kN]）"
             '台付ワイヤの切断荷重Τ0_2

@@ -63,7 +63,7 @@ Partial Public Class ARptResult_W2
     ''' Input and result each have their own pair of rows, so code reading them must use these exact
     ''' field names as spelled.
     ''' </summary>
-    Private _drReslutSI As DataRow
+    Private _drResultSI As DataRow
     Private _drResultCGS As DataRow
 
     ''' <summary>
