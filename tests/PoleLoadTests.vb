@@ -5,8 +5,8 @@ Imports WindowsApplication1
 
 ''' <summary>
 ''' Pole loads (支柱の荷重計算): a saved ropeway design is listed and chosen in FrmShityuSasnsyo, opened as the
-''' main menu opens it, and calculated in FrmShityuKaju. The design carries the worked example of the gap
-''' trace (wire result rows 0 = CGS, 1 = SI; main rope 16 mm, traverse and hoist ropes 9 mm).
+''' main menu opens it, and calculated in FrmShityuKaju. The design carries the worked example
+''' (wire result rows 0 = CGS, 1 = SI; main rope 16 mm, traverse and hoist ropes 9 mm).
 ''' </summary>
 Public Class PoleLoadTests
 

@@ -6,7 +6,7 @@ Imports WindowsApplication1
 ''' <summary>
 ''' Wire and clearance study (ワイヤ及び離隔検討): FrmWireRikakuKentouMenu opened as the main menu opens it,
 ''' 新規データ作成 → input → 計算 → result; 登録 and 登録データ使用 (FrmDataSansyo) for a saved study. The input is
-''' the worked example of the gap trace (2 spans, 1 clearance point, main rope 6×Fi(25) 20 mm, traverse and
+''' the worked example (2 spans, 1 clearance point, main rope 6×Fi(25) 20 mm, traverse and
 ''' hoist ropes 6×Fi(25) 12 mm).
 ''' </summary>
 Public Class WireStudyTests
