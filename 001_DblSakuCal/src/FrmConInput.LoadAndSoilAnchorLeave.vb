@@ -27,9 +27,6 @@ Partial Public Class FrmConInput
     Private Sub ComboBox1_KeyPress(ByVal sender As System.Object, _
                 ByVal e As System.Windows.Forms.KeyPressEventArgs) _
                 Handles cmbWire.KeyPress, cmbDoshitusu.KeyPress, cmbTsuchiKind.KeyPress
-        Dim KeyASC As Integer
-        KeyASC = Asc(e.KeyChar)
-        KeyASC = 0
         ' Every typed character is discarded, so the three combo boxes can be changed only by
         ' picking from the list.
         e.Handled = True

@@ -547,7 +547,7 @@ Public Class ClsMy
     Public Shared Function TextBoxRowCount(ByVal handle As IntPtr) As Integer
         ' The handle must belong to an edit control such as a multiline TextBox. EM_GETLINECOUNT
         ' counts wrapped display lines, not only line breaks, and gives 1 for empty text.
-        Return SendMessage(handle, EM_GETLINECOUNT, CType(0, Integer), CType(0, Integer))
+        Return SendMessage(handle, EM_GETLINECOUNT, 0, 0)
     End Function
 #End Region
 

@@ -247,10 +247,10 @@ Public Class FrmShityuKaju
 
         ' Text that does not parse as a number is cleared, and focus returns to the box before any
         ' range check.
-        If Not chkValue(CType(txt, TextBox).Text) Then
+        If Not chkValue(txt.Text) Then
 
             MSG_InputErr()
-            CType(txt, TextBox).Text = ""
+            txt.Text = ""
             txt.Focus()
             Exit Sub
 

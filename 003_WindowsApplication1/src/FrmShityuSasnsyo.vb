@@ -31,7 +31,7 @@ Public Class FrmShityuSasnsyo
         Dim p_bRet As Boolean
         ' Dispatch is on the control's Name, so renaming either button in the designer silently
         ' disables it here.
-        Select Case CType(sender, Object).Name
+        Select Case sender.Name
 
             '**** 支柱の荷重計算へ ****
             Case "btnSansyo"

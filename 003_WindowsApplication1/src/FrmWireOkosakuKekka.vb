@@ -80,8 +80,7 @@ Public Class FrmWireOkosakuKekka
             ' The system menu Close and the title bar X arrive as SC_CLOSE; they end the whole
             ' application, and Exit Sub skips the base handler.
             Case WM_SYSCOMMAND
-                Dim i As System.Int32 = m.WParam.ToInt32() And &HFFF0
-                If i = SC_CLOSE Then
+                If (m.WParam.ToInt32() And &HFFF0) = SC_CLOSE Then
                     'フォームが閉じようとしている時の処理
                     GComAppEnd()
                     Exit Sub

@@ -399,7 +399,7 @@ Partial Public Class FrmWireSakuRikakuJoken
                     Return
                 End If
 
-            Case &H10
+            Case WM_CLOSE
         End Select
 
 
