@@ -24,19 +24,19 @@ Public Class FrmWireMakisakukekka
     Private Sub showSI()
         ' Row 1 holds SI results and row 0 gravitational ones; MakiAnzen is read from row 1 in
         ' both cases.
-        Me.lblTh.Text = Format(Module2.g_RikakuResult.Rows(1).Item("T5"), "##0.0")
-        Me.lblThmax.Text = Format(Module2.g_RikakuResult.Rows(1).Item("TNMAX"), "#0.0")
-        Me.lblsf4.Text = Format(Module2.g_RikakuResult.Rows(1).Item("SF6"), "###0.0")
-        Me.lblAnzen.Text = Format(Module2.g_Sekkeidt.Rows(1).Item("MakiAnzen"), "0.0")
+        Me.lblTh.Text = Format(modWireData.g_RikakuResult.Rows(1).Item("T5"), "##0.0")
+        Me.lblThmax.Text = Format(modWireData.g_RikakuResult.Rows(1).Item("TNMAX"), "#0.0")
+        Me.lblsf4.Text = Format(modWireData.g_RikakuResult.Rows(1).Item("SF6"), "###0.0")
+        Me.lblAnzen.Text = Format(modWireData.g_Sekkeidt.Rows(1).Item("MakiAnzen"), "0.0")
         Me.lblTh_uni.Text = "[kN]"
         Me.lblThmax_uni.Text = "[kN]"
     End Sub
 
     Private Sub showCGS()
-        Me.lblTh.Text = Format(Module2.g_RikakuResult.Rows(0).Item("T5"), "#0")
-        Me.lblThmax.Text = Format(Module2.g_RikakuResult.Rows(0).Item("TNMAX"), "#0")
-        Me.lblsf4.Text = Format(Module2.g_RikakuResult.Rows(0).Item("SF6"), "#0.0")
-        Me.lblAnzen.Text = Format(Module2.g_Sekkeidt.Rows(1).Item("MakiAnzen"), "0.0")
+        Me.lblTh.Text = Format(modWireData.g_RikakuResult.Rows(0).Item("T5"), "#0")
+        Me.lblThmax.Text = Format(modWireData.g_RikakuResult.Rows(0).Item("TNMAX"), "#0")
+        Me.lblsf4.Text = Format(modWireData.g_RikakuResult.Rows(0).Item("SF6"), "#0.0")
+        Me.lblAnzen.Text = Format(modWireData.g_Sekkeidt.Rows(1).Item("MakiAnzen"), "0.0")
         Me.lblTh_uni.Text = "[kgf]"
         Me.lblThmax_uni.Text = "[kgf]"
     End Sub

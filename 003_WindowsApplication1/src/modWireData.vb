@@ -5,7 +5,7 @@ Option Explicit On
 ''' 登録データ（modFileIO）から読み込んだ支柱側の写しを持ちます。
 ''' g_RikakuResult と g_Sekkeidt は行 0 = CGS、行 1 = SI です。
 ''' </summary>
-Module Module2
+Module modWireData
 
     '****************************************************************
     '   ワイヤ及び離隔検討（入力・計算・結果）
