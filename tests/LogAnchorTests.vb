@@ -40,6 +40,32 @@ Public Class LogAnchorTests
     End Sub
 
     ''' <summary>
+    ''' A log length pasted as "1e3" passes the typing check, being a number, and on leaving the box is refused with
+    ''' the range message and cleared.
+    ''' </summary>
+    <Fact>
+    Public Sub PastedExponentIsRefusedAsOutOfRange()
+        Dim failed As Exception = Nothing, left As String = Nothing
+        RestoreWireMdb()
+        Modals.Said.Clear()
+        Open(Sub(f)
+                 Try
+                     f.Activate()
+                     Find(f, "txtRaltaniaNagasa").Focus()
+                     Find(f, "txtRaltaniaNagasa").Text = "1e3"
+                     Find(f, "txtRaltaniaTyokkei").Focus()
+                     left = Find(f, "txtRaltaniaNagasa").Text
+                 Catch ex As Exception
+                     failed = ex
+                 End Try
+                 CType(Find(f, "btnPre"), Button).PerformClick()
+             End Sub, AddressOf Modals.Press)
+        Assert.Null(failed)
+        Assert.Equal("", left)
+        Assert.Contains(Modals.Said, Function(s) s.EndsWith("|入力値が範囲外です。範囲:1.00～5.00"))
+    End Sub
+
+    ''' <summary>
     ''' Without Wire.mdb (restore declined) FrmRaltania's 計算 is unavailable, as FrmMain's own button is; its caption
     ''' 「根枷に加わる全荷重 T」 (MS UI Gothic) ends before the dot leader laid over it, so its T shows.
     ''' </summary>

@@ -69,9 +69,9 @@ Public Class ClsMy
             ' check fail without any message.
             If Not Integer.TryParse(scpStart, E2) Then Return False
             If Not Integer.TryParse(scpEnd, E1) Then Return False
-            ' The text is parsed with Integer.Parse, so it must already be a valid integer, or
-            ' this line throws. Both bounds are inclusive.
-            If E2 > Integer.Parse(textBox.Text) OrElse Integer.Parse(textBox.Text) > E1 Then
+            ' Text that is not an integer is refused as out of range. Both bounds are inclusive.
+            Dim Main As Integer
+            If Not Integer.TryParse(textBox.Text, Main) OrElse E2 > Main OrElse Main > E1 Then
                 Dim msg As String = "入力値が範囲外です。範囲:" _
                                     & scpStart.ToString & "～" & scpEnd
                 Win.Forms.MessageBoxCust.Show(msg, _
@@ -91,9 +91,9 @@ Public Class ClsMy
             Dim E2 As Decimal
             If Not Decimal.TryParse(scpStart, E2) Then Return False
             If Not Decimal.TryParse(scpEnd, E1) Then Return False
-            ' Decimal.Parse follows the current culture, so the text must already be a number in
-            ' that culture.
-            If E2 > Decimal.Parse(textBox.Text) OrElse Decimal.Parse(textBox.Text) > E1 Then
+            ' Text that is not a number in the current culture is refused as out of range.
+            Dim Main As Decimal
+            If Not Decimal.TryParse(textBox.Text, Main) OrElse E2 > Main OrElse Main > E1 Then
                 Dim msg As String = "入力値が範囲外です。範囲:" _
                                     & E2.ToString("0.00") & "～" _
                                     & E1.ToString("0.00")

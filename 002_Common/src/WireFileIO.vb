@@ -260,8 +260,8 @@ Public Class ClsIO
 
     Public Shared Function CsvExistent(ByVal DirPath As String, ByVal FileName As String, ByVal ErrorMsg As String, ByVal ErrorMsgTitle As String) As Boolean
 
-        If FileName.EndsWith(".mdb") = False Then
-            FileName += ".mdb"
+        If FileName.EndsWith(".csv") = False Then
+            FileName += ".csv"
         End If
 
         Dim FilePath As String = If(DirPath.EndsWith("/"), DirPath + FileName, DirPath + "/" + FileName)
@@ -340,13 +340,15 @@ Public Class ClsIO
                         i = 1
                     End If
                     r = dt.NewRow
-                    ' ItemArray throws if a line has more fields than the table has columns. The
-                    ' inner catch then returns the rows read so far, without AcceptChanges and
-                    ' without setting _AppError.
+                    ' ItemArray throws if a line has more fields than the table has columns or a
+                    ' value that does not fit its column. The inner catch then reports it, sets
+                    ' _AppError and returns the rows read so far, without AcceptChanges.
                     r.ItemArray = parser.ReadFields()
                     dt.Rows.Add(r)
                 End While
             Catch ex As Exception
+                MessageBoxCust.Show(FileName & "の読込に失敗しました。" & Environment.NewLine & Environment.NewLine & ex.Message, "CSV LoadError", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                _AppError = True
                 Return dt
             Finally
                 parser.Dispose()

@@ -172,8 +172,8 @@ Public Class Viewer
             ' the pole file's for the pole report, the wire study's for the wire report and batch print.
             svD.FileName = filename & If(Me.m_rptType = 1, g_SakuName_s, g_SakuName) & "(" & Date.Now.Date.ToString("yyyyMMdd") & ")"
 
-            ' Exit Sub still runs the Finally block, so the report is disposed even when saving is
-            ' cancelled.
+            ' Exit Sub still runs the Finally block, so the dialog is disposed even when saving is
+            ' cancelled. The report stays on screen for another save and is released at closing.
             If svD.ShowDialog() <> Windows.Forms.DialogResult.OK Then
                 Exit Sub
             End If
@@ -190,7 +190,6 @@ Public Class Viewer
         Finally
             'オブジェクト破棄
             svD.Dispose()
-            Me.m_report.Dispose()
             export.Dispose()
         End Try
         ' Reached only after a successful export, since cancel and error both leave earlier.

@@ -305,7 +305,7 @@ Module modKeisanWire
                 g_RikakuKekkadt_SI.Rows(i - 1).Item("K2") = g_KenKeidt.Rows(i - 1).Item("LS") / g_Keidt.Rows(g_KenKeidt.Rows(i - 1).Item("KNO") - 1).Item("径間長L")
                 '離隔点における懸垂曲線の方程式を求める。
                 g_RikakuKekkadt_SI.Rows(i - 1).Item("M2") = 4 * (g_RikakuKekkadt_SI.Rows(i - 1).Item("K2") - g_RikakuKekkadt_SI.Rows(i - 1).Item("K2") ^ 2)
-                g_RikakuKekkadt_SI.Rows(i - 1).Item("FX2") = g_Keidt.Rows(g_KenKeidt.Rows(i - 1).Item("KNO") - 1).Item("径間長L") * g_Sekkeidt.Rows(0).Item("S") * g_RikakuKekkadt_SI.Rows(i - 1).Item("M2")
+                g_RikakuKekkadt_SI.Rows(i - 1).Item("FX2") = g_Keidt.Rows(g_KenKeidt.Rows(i - 1).Item("KNO") - 1).Item("径間長L") * g_Sekkeidt.Rows(1).Item("S") * g_RikakuKekkadt_SI.Rows(i - 1).Item("M2")
                 'ｃｏｓ（ｘ２／Ｌ３）を求める''
                 g_RikakuKekkadt_SI.Rows(i - 1).Item("V2") = (1 + 2 * dtRow.Item("N1")) / Math.Sqrt(1 + 3 * (dtRow.Item("N1") + dtRow.Item("N1") ^ 2) * g_RikakuKekkadt_SI.Rows(i - 1).Item("M2"))
                 g_RikakuKekkadt_SI.Rows(i - 1).Item("FF2") = g_RikakuKekkadt_SI.Rows(i - 1).Item("V2") * g_RikakuKekkadt_SI.Rows(i - 1).Item("FX2")
